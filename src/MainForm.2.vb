@@ -1,0 +1,658 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Runtime.InteropServices
+Imports GetAllFiles
+
+Partial Public Class MainForm
+    Inherits Form
+
+    Dim _isRunning As Boolean = False
+    Dim _includeFolders As Boolean = False
+    Dim _includeSubfolders As Boolean = False
+    ''' <summary>
+    ''' Stop flag, cleared at the start of each operation and tested inside the loops.
+    ''' </summary>
+    Dim _confirmed As Boolean = False
+    Dim _currentPath As String = StringTable.GetString34()
+    Dim _currentExtension As String = StringTable.GetString34()
+    Dim _loadedText As String = StringTable.GetString366()
+    Dim _pendingValue As String = StringTable.GetString34()
+    ''' <summary>
+    ''' Created when the form is constructed. If the COM class is not registered, creating the form
+    ''' fails.
+    ''' </summary>
+    Dim _replacer As ComAutomationHost = CType(Activator.CreateInstance(Marshal.GetTypeFromCLSID(New Guid(StringTable.GetString367()))), ComAutomationHost)
+    Dim _fontFamily As String = StringTable.GetString34()
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ConfirmClearList(GetFileList(), StringTable.GetString368())
+    End Sub
+
+    ''
+    ' // ListView-based method
+    Public Sub ConfirmClearList(ByVal obj As ListView, ByVal msg As String)
+
+        If GetFileList().Items.Count = 0 Then
+            MsgBox(StringTable.GetString369())
+        Else
+
+            Dim answer As MsgBoxResult = MsgBox(msg, MsgBoxStyle.YesNo, StringTable.GetString370())
+
+            If answer = MsgBoxResult.Yes Then
+                GetFileList().Items.Clear()
+                ' After clearing, the count shown is zero.
+                GetStatusLabel().Text = 0
+            End If
+        End If
+
+    End Sub
+
+    Private Sub HandleAddFilesClick(sender As System.Object, e As System.EventArgs)
+        SelectFiles()
+        GetSizeLabel().Text = StringTable.GetString34()
+    End Sub
+
+    Private Sub HandleAddFolderClick(sender As System.Object, e As System.EventArgs)
+        SelectFolder()
+        GetSizeLabel().Text = StringTable.GetString34()
+    End Sub
+
+    Private Sub HandleAddFilesMenu(sender As System.Object, e As System.EventArgs)
+        SelectFiles()
+        GetSizeLabel().Text = StringTable.GetString34()
+    End Sub
+
+    Private Sub HandleAddFolderMenu(sender As System.Object, e As System.EventArgs)
+        SelectFolder()
+        GetSizeLabel().Text = StringTable.GetString34()
+    End Sub
+
+    ''
+    ' this method sets a property of a control
+    ' it checks to see if the control is owned by the calling thread
+    ' if it is not, the call is passed to the UI thread through the delegate
+    Private Sub SetPropertyThreadSafe(ByVal ctl As Object, ByVal target As Object, ByVal value As String)
+
+        ' The Boolean read by name decides whether to marshal. The re-entry through Invoke must
+        ' see it False and take the Else branch, or the call would recurse.
+        If CallByName(ctl, StringTable.GetString371(), CallType.Get) Then
+            Dim handler As New ItemProcessHandler(AddressOf SetPropertyThreadSafe)
+            Me.Invoke(handler, ctl, target, value)
+        Else
+            CallByName(target, StringTable.GetString372(), CallType.Let, value)
+
+        End If
+
+    End Sub
+
+    Private Sub AddItemToListSafe(ByVal list As ListBox, ByVal item As String)
+        ' Marshals to the UI thread when needed. Duplicate entries are ignored.
+        If list.InvokeRequired Then
+            Dim handler As New AddListItemHandler(AddressOf AddItemToListSafe)
+            Me.Invoke(handler, list, item)
+        Else
+            If list.Items.Contains(item) = False Then
+                list.Items.Add(item)
+
+            End If
+
+        End If
+    End Sub
+
+    Private Sub ProcessSelectedFiles()
+
+        On Error Resume Next
+        _confirmed = False
+        Dim totalFilesFoundint As Integer = _selectedExtensions.Length - 1
+
+
+        ' Unlicensed use caps the list at 5 rows. The check runs before the loop and again for
+        ' every file, so adding 4 files to a list of 3 adds 2 and then shows the message.
+        If AppState.IsLicensed = False Then
+            If GetFileList().Items.Count >= 5 Then
+                MsgBox(StringTable.GetString373(), MsgBoxStyle.OkOnly, Nothing)
+                _confirmed = True
+                Exit Sub
+            End If
+
+        End If
+
+        Dim deletedFiles As Integer = 0
+        deletedFiles = GetFileList().Items.Count
+
+
+        For i As Integer = 0 To totalFilesFoundint
+            If AppState.IsLicensed = False Then
+                If GetFileList().Items.Count >= 5 Then
+                    MsgBox(StringTable.GetString374(), MsgBoxStyle.OkOnly, Nothing)
+                    Exit For
+                End If
+            End If
+
+            ' The counter starts at the existing row count and rises only for files actually
+            ' added. With 10 rows already listed, the first file shows 10 and the second shows 11.
+            SetPropertyThreadSafe(GetSizeLabel(), GetSizeLabel(), String.Concat(StringTable.GetString375(), CStr(deletedFiles), StringTable.GetString376()))
+            If _confirmed = True Then
+                Exit Sub
+            End If
+
+
+            Dim file = _selectedExtensions(i)
+
+            Dim actualFileName As String = Path.GetFileName(file)
+
+            ' Files whose first two characters equal this table value are skipped and not counted.
+            Dim partsCount As String = Mid(actualFileName, 1, 2)
+
+            If partsCount = StringTable.GetString377() Then
+                GoTo SkipFileToDelete
+            End If
+
+            ' Mid keeps the dot plus two letters, so ".DOCX" becomes ".do". RunAllItems derives
+            ' _currentExtension the same way, so both must stay in step.
+            Dim fileExtension As String = Mid(Path.GetExtension(file), 1, 3).ToLower
+
+            Select Case fileExtension
+                Case StringTable.GetString378() Or StringTable.GetString379()
+                    _includeFolders = True
+                    AddListRow(GetFileList(), 0, actualFileName, file)
+            End Select
+
+            ' _includeFolders is a per-file flag. True means the row was already added above with
+            ' image 0, so the default row with image 3 is skipped and the flag is cleared for the
+            ' next file.
+            If _includeFolders = False Then
+                AddListRow(GetFileList(), 3, actualFileName, file)
+            Else
+                _includeFolders = False
+            End If
+
+            ' Skipped files jump past this increment.
+            deletedFiles += 1
+
+SkipFileToDelete:
+        Next
+
+
+    End Sub
+
+    Private Sub AddListRow(ByVal list As Object, ByVal imageIndex As Integer, ByVal fileName As String, ByVal positionID As String)
+
+        ' Same marshalling pattern as SetPropertyThreadSafe. The row check and the add are both
+        ' keyed by the full path, not the display name.
+        If CallByName(list, StringTable.GetString371(), CallType.Get) Then
+            Dim handler As New AddRowHandler(AddressOf AddListRow)
+            Me.Invoke(handler, list, imageIndex, fileName, positionID)
+        Else
+            If CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString381(), CallType.Get, positionID) = False Then
+                ' RunAllItems reads the path back from sub-item 1 and writes into sub-items 2 and
+                ' 3. The first value appended after the row is the path, so this order of appends
+                ' must stay.
+                CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString382(), CallType.Method, positionID, fileName, imageIndex)
+
+                CallByName(CallByName(CallByName(list, StringTable.GetString383(), CallType.Get, _
+                    CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString384(), CallType.Get) - 1), _
+                    StringTable.GetString385(), CallType.Get), StringTable.GetString386(), CallType.Method, positionID)
+                CallByName(CallByName(CallByName(list, StringTable.GetString383(), CallType.Get, _
+                    CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString384(), CallType.Get) - 1), _
+                    StringTable.GetString385(), CallType.Get), StringTable.GetString386(), CallType.Method, StringTable.GetString34())
+                CallByName(CallByName(CallByName(list, StringTable.GetString383(), CallType.Get, _
+                    CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString384(), CallType.Get) - 1), _
+                    StringTable.GetString385(), CallType.Get), StringTable.GetString386(), CallType.Method, StringTable.GetString34())
+                CallByName(CallByName(CallByName(list, StringTable.GetString383(), CallType.Get, _
+                    CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString384(), CallType.Get) - 1), _
+                    StringTable.GetString385(), CallType.Get), StringTable.GetString386(), CallType.Method, StringTable.GetString34())
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub SelectFiles()
+
+        GetOpenFileDialog1().Filter = StringTable.GetString387()
+        ' Cleared so an earlier selection is not reused. A cancelled dialog leaves FileNames
+        ' empty, which the check below catches.
+        GetOpenFileDialog1().FileName = vbNullString
+        GetOpenFileDialog1().ShowDialog()
+        _selectedExtensions = GetOpenFileDialog1().FileNames
+
+
+        If _selectedExtensions.Length = 0 Then
+            Return
+        End If
+
+        GetSizeLabel().Text = StringTable.GetString388()
+        GetRightPanel().BringToFront()
+
+        GetRightPanel().Visible = True
+        ' Lets the progress panel paint before the long loop starts.
+        System.Windows.Forms.Application.DoEvents()
+
+
+        ' Suspends list redrawing while rows are added. EndUpdate below restores it.
+        GetFileList().BeginUpdate()
+
+        If _selectedExtensions.Length > 0 Then
+            ProcessSelectedFiles()
+            _selectedExtensions = Nothing
+        End If
+
+        GetStatusLabel().Text = GetFileList().Items.Count
+        GetRightPanel().Visible = False
+
+        GetFileList().EndUpdate()
+
+        If GetAutoConvertCheck().Checked = True Then
+            ShowHelpPanel()
+        End If
+
+    End Sub
+
+    ''
+    ' // choose a folder, then add its files directly or after asking for the options
+    Private Sub SelectFolder()
+        On Error Resume Next
+
+        GetFolderBrowserDialog1().Description = StringTable.GetString389()
+        ' The path is reset before the dialog opens. If the user cancels, it still equals this
+        ' value and the method stops.
+        GetFolderBrowserDialog1().SelectedPath = StringTable.GetString34()
+        GetFolderBrowserDialog1().ShowDialog()
+        GetLabel21().Text = GetFolderBrowserDialog1().SelectedPath
+
+        If GetLabel21().Text = StringTable.GetString34() Then
+            MsgBox(StringTable.GetString390(), MsgBoxStyle.OkOnly, Nothing)
+            Exit Sub
+        End If
+
+        If GetOptionTwoCheck().Checked = True Then
+            ' Centres the options panel. For a height of 800, Top is 400 - 210 = 190.
+            GetPanel9().Top = Me.Height / 2 - 210
+            GetPanel9().Left = Me.Width / 2 - 200
+            GetPanel9().BringToFront()
+            GetPanel9().Visible = True
+        Else
+            ScanFolder()
+        End If
+
+    End Sub
+
+    Private Sub HandleRefreshClick(sender As System.Object, e As System.EventArgs)
+        ScanFolder()
+    End Sub
+
+    Private Sub ScanFolder()
+
+        GetPanel9().Visible = False
+
+        GetSizeLabel().Text = StringTable.GetString388()
+
+        GetRightPanel().BringToFront()
+        GetRightPanel().Visible = True
+        System.Windows.Forms.Application.DoEvents()
+
+        Dim SubFiles As Integer = 0
+
+        _confirmed = False
+        Try
+
+            If Directory.Exists(GetLabel21().Text) Then
+                Dim getFileTypes As String = StringTable.GetString391()
+
+                If GetCheckBox1().Checked = True Then
+                    getFileTypes = StringTable.GetString391()
+                End If
+
+                ' The format combo overrides the default pattern.
+                If get_ShowAlphaCheck().Checked = True Then
+                    getFileTypes = get_FormatCombo().Text
+                End If
+
+                If GetSubfolderCheck().Checked = False Then
+
+
+                    _selectedExtensions = CustomDirectory.GetFiles(GetLabel21().Text, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), SubFiles)
+
+                    If _selectedExtensions.Length > 0 Then
+                        ' The worker runs ProcessSelectedFiles off the UI thread, and that code
+                        ' reaches the list through Me.Invoke. The UI thread therefore has to keep
+                        ' pumping messages with DoEvents while it waits; blocking here would hang
+                        ' both threads. _selectedExtensions must not be replaced until the worker
+                        ' is no longer busy.
+                        GetBackgroundWorker1().RunWorkerAsync()
+
+                        ' wait for the background worker to finish
+
+                        While GetBackgroundWorker1().IsBusy = True
+                            System.Windows.Forms.Application.DoEvents()
+
+                        End While
+                        _selectedExtensions = Nothing
+                    End If
+                Else
+                    ' Breadth-first walk. lstFolders is used as a queue, and iTotalFolder tracks
+                    ' its length. Each folder's files are handed to the worker before its
+                    ' subfolders are queued.
+                    Dim lstFolders As New List(Of String)
+                    Dim iCurrFolder As Integer = 0
+                    Dim iTotalFolder As Integer = 0
+
+                    lstFolders.Add(GetLabel21().Text)
+
+                    iTotalFolder = 1
+                    iCurrFolder = 0
+
+                    Do While iCurrFolder < iTotalFolder
+                        Dim strCurrPath As String = lstFolders(iCurrFolder)
+
+                        Try
+
+                            _selectedExtensions = CustomDirectory.GetFiles(strCurrPath, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), SubFiles)
+
+
+                            If _selectedExtensions.Length > 0 Then
+                                ' Same wait as the non-recursive branch: keep pumping messages
+                                ' until the worker stops, and only then clear or reuse
+                                ' _selectedExtensions.
+                                GetBackgroundWorker1().RunWorkerAsync()
+
+                                ' wait for the background worker to finish
+
+                                While GetBackgroundWorker1().IsBusy = True
+
+                                    System.Windows.Forms.Application.DoEvents()
+
+                                End While
+
+                                _selectedExtensions = Nothing
+                            End If
+
+
+                        Finally
+
+                            iCurrFolder = iCurrFolder + 1
+                        End Try
+
+                        ' _confirmed is set by ProcessSelectedFiles when the unlicensed limit is
+                        ' reached. That ends the walk.
+                        If _confirmed = True Then Exit Do
+
+                        Try
+
+
+                            ' A folder whose subfolders cannot be listed is skipped silently, and
+                            ' the walk goes on with the rest of the queue.
+                            _selectedExtensions = Directory.GetDirectories(strCurrPath)
+
+                            If _selectedExtensions.Length > 0 Then
+                                iTotalFolder += _selectedExtensions.Length
+                                lstFolders.AddRange(_selectedExtensions)
+                            End If
+                            _selectedExtensions = Nothing
+
+                        Catch ex As Exception
+
+                        End Try
+
+                        If _confirmed = True Then Exit Do
+
+                    Loop
+                End If
+
+            Else
+                MsgBox(StringTable.GetString392(), MsgBoxStyle.OkOnly, Nothing)
+                GetRightPanel().Visible = False
+                Exit Sub
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+        GetStatusLabel().Text = StringTable.GetString393() & CStr(GetFileList().Items.Count())
+        GetRightPanel().Visible = False
+
+        If GetAutoConvertCheck().Checked = True Then
+            ShowHelpPanel()
+        End If
+
+    End Sub
+
+    Private Sub HandleWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ProcessSelectedFiles()
+    End Sub
+
+    Private Sub HandleStartClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        GetSizeLabel().Text = StringTable.GetString394()
+        GetRightPanel().Visible = True
+        System.Windows.Forms.Application.DoEvents()
+        RemoveSelectedItems()
+        GetSizeLabel().Text = StringTable.GetString34()
+        GetRightPanel().Visible = False
+    End Sub
+
+    Private Sub HandleClearClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ClearAllItems()
+    End Sub
+
+    Private Sub HandleRemoveSelectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        RemoveSelectedItems()
+    End Sub
+
+    Private Sub HandleClearListClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ClearAllItems()
+    End Sub
+
+    ''
+    ' a method to remove only selected items from the listview 
+    Private Sub RemoveSelectedItems()
+
+        _confirmed = False
+
+        Dim item As ListViewItem
+        Dim answer As MsgBoxResult
+
+        If GetFileList().Items.Count = 0 Then
+            MsgBox(StringTable.GetString395(), MsgBoxStyle.Information, StringTable.GetString396())
+        Else
+            If GetFileList().SelectedItems.Count = 0 Then
+                MsgBox(StringTable.GetString397(), MsgBoxStyle.Information, StringTable.GetString396())
+            Else
+
+                answer = MsgBox(StringTable.GetString398(), MsgBoxStyle.YesNo, StringTable.GetString399())
+
+                If answer = MsgBoxResult.Yes Then
+                    For Each item In GetFileList().SelectedItems
+
+
+                        GetFileList().Items.Remove(item)
+
+                        If _confirmed = True Then
+                            Exit For
+                        End If
+                    Next
+
+                    ' Shows the number of rows left after removal.
+                    GetStatusLabel().Text = GetFileList().Items.Count
+                End If
+
+            End If
+
+        End If
+
+    End Sub
+
+    ''
+    ' a method to remove all the items in the listview 
+    Private Sub ClearAllItems()
+
+        Dim answer As MsgBoxResult
+
+        If GetFileList().Items.Count >= 1 Then
+            answer = MsgBox(StringTable.GetString400(), MsgBoxStyle.YesNo, StringTable.GetString399())
+
+            If answer = MsgBoxResult.Yes Then
+                GetFileList().Items.Clear()
+            End If
+
+        Else
+            MsgBox(StringTable.GetString401(), MsgBoxStyle.OkOnly, Nothing)
+        End If
+
+        ' Refreshed whether or not the user confirmed.
+        GetStatusLabel().Text = GetFileList().Items.Count
+
+
+    End Sub
+
+    Private Sub HandleShowHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ShowHelpPanel()
+    End Sub
+
+    Private Sub ShowHelpPanel()
+        On Error Resume Next
+
+        GetNavigationPanel().BringToFront()
+        GetNavigationPanel().Visible = True
+
+        GetProcessButton().Focus()
+
+    End Sub
+
+    ''
+    ' processes the items in the listview one after another
+    Private Sub RunAllItems()
+
+        _currentPath = StringTable.GetString34()
+        _currentExtension = StringTable.GetString34()
+        _confirmed = False
+
+        Dim lvi As ListViewItem
+
+        _documentName = GetFontNameCombo().Text
+        _defaultItem = _documentName
+        _fontName2 = GetTargetFontCombo().Text
+
+        ' Controls stay disabled for the whole run. The For Each over Items below would fail if
+        ' the list changed during the DoEvents calls.
+        GetMainToolStrip().Enabled = False
+        GetMainLayout().Enabled = False
+
+        GetControlPanel().Enabled = False
+
+        For Each lvi In GetFileList().Items
+
+            lvi.UseItemStyleForSubItems = True
+            lvi.EnsureVisible()
+            lvi.BackColor = Color.RoyalBlue
+            lvi.ForeColor = Color.AliceBlue
+            ' Sub-item 1 holds the full path written by AddListRow.
+            _currentPath = lvi.SubItems(1).Text
+
+            _currentExtension = Mid(Path.GetExtension(_currentPath), 1, 3).ToLower
+
+            _currentItem = lvi
+            _fileExtension = Path.GetExtension(_currentPath).ToLower
+            _isRunning = False
+            lvi.SubItems(3).Text = StringTable.GetString402()
+            GetSizeLabel().Text = StringTable.GetString403() & lvi.Text & StringTable.GetString404() & lvi.Index + 1 & StringTable.GetString405() & GetFileList().Items.Count
+
+
+            _startTime = Now
+            System.Windows.Forms.Application.DoEvents()
+
+            ' One worker run per file. DoEvents keeps the window responsive and lets the worker
+            ' marshal calls back to the UI thread.
+            GetBackgroundWorker2().RunWorkerAsync()
+
+            While GetBackgroundWorker2().IsBusy = True
+                System.Windows.Forms.Application.DoEvents()
+            End While
+
+            ' If this flag was set while the worker ran, no time is written and the row turns dark
+            ' red. The flag is reset so the next file starts clear.
+            If _includeSubfolders = False Then
+                _endTime = Now
+                _elapsed = _endTime.Subtract(_startTime)
+                ' Only the Minutes and Seconds components are shown, so hours are dropped: 1 h 2
+                ' min 5 s shows as 2 and 5.
+                _currentFile = _elapsed.Minutes.ToString & StringTable.GetString406() & _elapsed.Seconds.ToString & StringTable.GetString407()
+                lvi.SubItems(3).Text = StringTable.GetString408() & _currentFile
+                lvi.ForeColor = Color.RoyalBlue
+            Else
+                lvi.ForeColor = Color.DarkRed
+                _includeSubfolders = False
+            End If
+
+            ' Sub-item 2 is filled only when it is still empty and the status is not the given
+            ' value.
+            If lvi.SubItems(3).Text <> StringTable.GetString409() And lvi.SubItems(2).Text = StringTable.GetString34() Then lvi.SubItems(2).Text = StringTable.GetString410()
+
+            lvi.BackColor = Color.Transparent
+
+            ' A stop request takes effect only after the current file has finished.
+            If _confirmed = True Then
+                Exit For
+            End If
+
+            System.Windows.Forms.Application.DoEvents()
+
+        Next
+
+        GetMainToolStrip().Enabled = True
+        GetMainLayout().Enabled = True
+
+        GetControlPanel().Enabled = True
+
+        ' Runs once, after every row has been processed or the loop was stopped.
+        CloseComObject()
+
+    End Sub
+
+    Private Sub RunIfTargetExtension()
+        ' Only files whose three-character extension matches one of these two values are copied.
+        ' All others are left untouched.
+        If _currentExtension = StringTable.GetString378() Or _currentExtension = StringTable.GetString379() Then
+            CopyFiles()
+        End If
+    End Sub
+
+    Public Sub WriteItemsToDocument(ByVal item As Object)
+
+        ' With no fonts listed there is nothing to map, so the document is left unchanged.
+        If GetFontList().Items.Count = 0 Then Exit Sub
+
+        ' Every listed font, including the first, is paired with this first entry as its
+        ' replacement value.
+        Dim tempAsign As Object = GetFontList().Items(0)
+
+        CallByName(CallByName(item, StringTable.GetString411(), CallType.Get), StringTable.GetString412(), CallType.Method)
+        CallByName(CallByName(CallByName(item, StringTable.GetString411(), CallType.Get), StringTable.GetString413(), CallType.Get), StringTable.GetString412(), CallType.Method)
+
+        For Each fontName As String In GetFontList().Items
+            Dim finder As Object = CallByName(item, StringTable.GetString411(), CallType.Get)
+            CallByName(CallByName(finder, StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, fontName)
+            CallByName(CallByName(CallByName(finder, StringTable.GetString413(), CallType.Get), StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, tempAsign)
+            CallByName(finder, StringTable.GetString416(), CallType.Let, StringTable.GetString34())
+            CallByName(CallByName(finder, StringTable.GetString413(), CallType.Get), StringTable.GetString416(), CallType.Let, StringTable.GetString34())
+            CallByName(finder, StringTable.GetString417(), CallType.Let, True)
+            CallByName(finder, StringTable.GetString418(), CallType.Let, 1)
+            CallByName(finder, StringTable.GetString419(), CallType.Let, True)
+            CallByName(finder, StringTable.GetString420(), CallType.Let, False)
+            CallByName(finder, StringTable.GetString421(), CallType.Let, False)
+            ' The argument 2 is passed by parameter name rather than by position.
+            finder.GetType().InvokeMember(StringTable.GetString422(), BindingFlags.InvokeMethod, Nothing, finder, New Object() {2}, Nothing, Nothing, New String() {StringTable.GetString423()})
+            finder = Nothing
+        Next
+
+        CallByName(CallByName(item, StringTable.GetString411(), CallType.Get), StringTable.GetString412(), CallType.Method)
+        CallByName(CallByName(CallByName(item, StringTable.GetString411(), CallType.Get), StringTable.GetString413(), CallType.Get), StringTable.GetString412(), CallType.Method)
+    End Sub
+
+End Class

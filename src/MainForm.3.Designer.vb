@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents _fontNameLabel As System.Windows.Forms.Label
+    Friend WithEvents _optionsLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents _autoCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents _showSerCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents _filesLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _toolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _toolbarAddFilesButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _toolbarAddFoldersButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _firstSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _toolbarClearFilesButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _secondSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _activateButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _extractButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _secondStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents _filesLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents _filesHeaderLabel As System.Windows.Forms.Label
+    Friend WithEvents _filesSplitter As System.Windows.Forms.SplitContainer
+    Friend WithEvents _filesPanel As System.Windows.Forms.Panel
+    Friend WithEvents _processingPanel As System.Windows.Forms.Panel
+    Friend WithEvents _processingBodyPanel As System.Windows.Forms.Panel
+    Friend WithEvents _stopButton As System.Windows.Forms.Button
+    Friend WithEvents _stopPanel As System.Windows.Forms.Panel
+    Friend WithEvents _progressHostPanel As System.Windows.Forms.Panel
+    Friend WithEvents _statusPanel As System.Windows.Forms.Panel
+    Friend WithEvents _statusBarPanel As System.Windows.Forms.Panel
+    Friend WithEvents _processingLabel As System.Windows.Forms.Label
+    Friend WithEvents _elapsedLabel As System.Windows.Forms.Label
+    Friend WithEvents _statusProLabel As System.Windows.Forms.Label
+    Friend WithEvents _processLayout As System.Windows.Forms.TableLayoutPanel
+    Private WithEvents _clearFilesButton As System.Windows.Forms.Button
+    Private WithEvents _addFolderButton As System.Windows.Forms.Button
+    Private WithEvents _addFilesButton As System.Windows.Forms.Button
+    Private WithEvents _startButton As System.Windows.Forms.Button
+    Friend WithEvents _topPanel As System.Windows.Forms.Panel
+    Friend WithEvents _bottomPanel As System.Windows.Forms.Panel
+    Friend WithEvents _fileListView As System.Windows.Forms.ListView
+    Friend WithEvents _nameHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents _sizeHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents _dateHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents _typeHeader As System.Windows.Forms.ColumnHeader
+    Private WithEvents _quitButton As System.Windows.Forms.Button
+    Friend WithEvents _buttonLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents _autoDetectCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents _mainSplitter As System.Windows.Forms.SplitContainer
+    Friend WithEvents _processPanel As System.Windows.Forms.Panel
+    Friend WithEvents _listPanel As System.Windows.Forms.Panel
+    Friend WithEvents _errorPanel As System.Windows.Forms.Panel
+    Friend WithEvents _infoPanel As System.Windows.Forms.Panel
+    Friend WithEvents _hintPanel As System.Windows.Forms.Panel
+    Friend WithEvents _copyPanel As System.Windows.Forms.Panel
+    Friend WithEvents _titleLabel As System.Windows.Forms.Label
+    Friend WithEvents _suffixText As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,384 @@
+Imports System.IO
+Imports System.Threading
+Imports Newtonsoft.Json
+Imports System.ComponentModel
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Public Sub CloseComObject()
+        Try
+            If _comObject Is Nothing = False Then
+                ' The nine properties of the returned object are set to True before the method
+                ' call on _comObject. Any COM failure is swallowed, so this can be called when the
+                ' object is already gone.
+                Dim appObject As Object = CallByName(_comObject, Resources.StringTable.GetString428(), CallType.Get)
+                CallByName(appObject, Resources.StringTable.GetString429(), CallType.Let, True)
+                CallByName(appObject, Resources.StringTable.GetString430(), CallType.Let, True)
+                CallByName(appObject, Resources.StringTable.GetString431(), CallType.Let, True)
+                CallByName(appObject, Resources.StringTable.GetString432(), CallType.Let, True)
+                CallByName(appObject, Resources.StringTable.GetString433(), CallType.Let, True)
+                CallByName(appObject, Resources.StringTable.GetString434(), CallType.Let, True)
+                CallByName(appObject, Resources.StringTable.GetString435(), CallType.Let, True)
+                CallByName(appObject, Resources.StringTable.GetString436(), CallType.Let, True)
+                CallByName(appObject, Resources.StringTable.GetString437(), CallType.Let, True)
+                appObject = Nothing
+                CallByName(_comObject, Resources.StringTable.GetString545(), CallType.Method)
+                ' Cleared so a second call skips the block.
+                _comObject = Nothing
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub AskConfirmation(sender As Object, e As EventArgs)
+        GetSizeLabel().Text = Resources.StringTable.GetString546()
+        Dim dispMessage As MsgBoxResult
+        dispMessage = MsgBox(Resources.StringTable.GetString547(), MsgBoxStyle.YesNo, Resources.StringTable.GetString548())
+        If dispMessage = MsgBoxResult.Yes Then
+            ' _confirmed is only ever set True here and is never reset in this form.
+            _confirmed = True
+        End If
+    End Sub
+
+    Private Sub HideNoticePanel(sender As Object, e As EventArgs)
+        GetPanel9().Visible = False
+    End Sub
+
+    Private Sub OnOptionTwoChanged(sender As Object, e As EventArgs)
+        ExclusiveCheck(GetCheckBox1())
+    End Sub
+
+    Public Sub ExclusiveCheck(FT As CheckBox)
+        ' Only the checked side clears the others. Unchecking then raises their handlers without
+        ' further changes, so the chain stops.
+        If FT.Checked = True Then
+            GetOptionThreeCheck().Checked = False
+            get_ShowAlphaCheck().Checked = False
+        End If
+    End Sub
+
+    Private Sub OnOptionOneChanged(sender As Object, e As EventArgs)
+        If get_ShowAlphaCheck().Checked = True Then
+            GetOptionThreeCheck().Checked = False
+            GetCheckBox1().Checked = False
+            ' The format combo is usable only while ShowAlphaCheck is ticked.
+            get_FormatCombo().Enabled = True
+        Else
+            get_FormatCombo().Enabled = False
+        End If
+    End Sub
+
+    Private Sub OnOptionThreeChanged(sender As Object, e As EventArgs)
+        If GetOptionThreeCheck().Checked = True Then
+            get_ShowAlphaCheck().Checked = False
+            GetCheckBox1().Checked = False
+        End If
+    End Sub
+
+    Private Sub OnRefreshClicked(sender As Object, e As EventArgs)
+        GetPanel9().Visible = False
+        SelectFolder()
+    End Sub
+
+    Public Sub ResizeColumns()
+        On Error Resume Next
+        ' Widths are fractions of the form width. At a width of 1000 they are 310, 210 and 150.
+        ' Columns 1 and 4 keep their own widths. On Error Resume Next ignores a list with fewer
+        ' columns.
+        GetFileList().Columns(0).Width = CInt(Width * 0.31)
+        GetFileList().Columns(2).Width = CInt(Width * 0.21)
+        GetFileList().Columns(3).Width = CInt(Width * 0.15)
+    End Sub
+
+    Private Sub OnDoWork(sender As Object, e As DoWorkEventArgs)
+        RunIfTargetExtension()
+    End Sub
+
+    Private Sub OnHelpClicked(sender As Object, e As EventArgs)
+        ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
+    End Sub
+
+    Private Sub OnAboutClicked(sender As Object, e As EventArgs)
+        ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
+    End Sub
+
+    Private Sub PickBackColor(sender As Object, e As EventArgs)
+        Dim colorPicker As ColorDialog = get_PaletteDialog()
+        ' Presetting the current colour means a cancelled dialog reapplies the existing colour.
+        colorPicker.Color = BackColor
+        colorPicker.ShowDialog()
+        BackColor = colorPicker.Color
+        GetRightPanel().BackColor = colorPicker.Color
+        GetPanel1().BackColor = colorPicker.Color
+        GetPanel9().BackColor = colorPicker.Color
+        get_SwatchPanel().BackColor = colorPicker.Color
+        Core.AppWindows.GetMainWindow().BackColor = colorPicker.Color
+        colorPicker = Nothing
+    End Sub
+
+    Private Sub OnReloadClicked(sender As Object, e As EventArgs)
+        ShowHelpPanel()
+    End Sub
+
+    Private Sub OnResetClicked(sender As Object, e As EventArgs)
+        SelectFiles()
+        GetSizeLabel().Text = Resources.StringTable.GetString34()
+    End Sub
+
+    Private Sub OnClearClicked(sender As Object, e As EventArgs)
+        SelectFolder()
+        GetSizeLabel().Text = Resources.StringTable.GetString34()
+    End Sub
+
+    Private Sub OnSortClicked(sender As Object, e As EventArgs)
+        ConfirmClearList(GetFileList(), Resources.StringTable.GetString368())
+    End Sub
+
+    Private Sub OpenHomepage2(sender As Object, e As EventArgs)
+        Process.Start(AppState.WEBSITE_URL)
+    End Sub
+
+    Private Sub OnReloadRequested(sender As Object, e As EventArgs)
+        ShowHelpPanel()
+    End Sub
+
+    Private Sub OnExitClicked(sender As Object, e As EventArgs)
+        Close()
+    End Sub
+
+    Private Sub OpenProjectPage(sender As Object, e As EventArgs)
+        Process.Start(AppState.WEBSITE_URL)
+    End Sub
+
+    Private Sub OpenSelectedLink(sender As Object, e As MouseEventArgs)
+        On Error Resume Next
+        ' SubItems(4) holds the path to open. On Error Resume Next also covers an empty selection,
+        ' where SelectedIndices(0) throws.
+        If GetFileList().Items(GetFileList().SelectedIndices(0)).SubItems(4).Text = Resources.StringTable.GetString34() Then
+            MsgBox(Resources.StringTable.GetString549(), MsgBoxStyle.OkOnly)
+        Else
+            Process.Start(GetFileList().Items(GetFileList().SelectedIndices(0)).SubItems(4).Text)
+        End If
+    End Sub
+
+    Private Sub HideStatusPanel(sender As Object, e As EventArgs)
+        GetNavigationPanel().Visible = False
+    End Sub
+
+    Private Sub StartDownload(sender As Object, e As EventArgs)
+        If GetFileList().Items.Count = 0 Then
+            MsgBox(Resources.StringTable.GetString550(), MsgBoxStyle.OkOnly)
+            Exit Sub
+        End If
+        If GetOverwriteCheckBox().Checked Then
+            ' Now is converted to text with the current culture, then the two replacements below
+            ' run before the result names the new subfolder.
+            _keywordText = Now
+            _keywordText = Replace(_keywordText, Resources.StringTable.GetString228(), Resources.StringTable.GetString281(), 1, -1)
+            _keywordText = Replace(_keywordText, Resources.StringTable.GetString277(), Resources.StringTable.GetString34(), 1, -1)
+            Directory.CreateDirectory(GetTargetFolderText().Text & Resources.StringTable.GetString287() & _keywordText)
+            ' The same name built for CreateDirectory is reused, so output goes into the folder
+            ' that was just created.
+            _currentFolder = GetTargetFolderText().Text & Resources.StringTable.GetString287() & _keywordText
+        Else
+            _currentFolder = GetTargetFolderText().Text
+        End If
+        If GetFilterTextBox().Text = Resources.StringTable.GetString34() Then
+            If GetSameFolderCheckBox().Checked = True Then
+                Dim DISP_RES As MsgBoxResult = MsgBox(Resources.StringTable.GetString551(), MsgBoxStyle.YesNo, Resources.StringTable.GetString552())
+                If DISP_RES = MsgBoxResult.Yes Then
+                    _queryText = Resources.StringTable.GetString34()
+                Else
+                    Exit Sub
+                End If
+            Else
+                _queryText = Resources.StringTable.GetString34()
+            End If
+        Else
+            ' A non-empty filter box becomes a prefixed suffix. An empty box clears _queryText,
+            ' and if "same folder" is ticked the user must confirm this first.
+            _queryText = Resources.StringTable.GetString342() & GetFilterTextBox().Text
+        End If
+        GetNavigationPanel().Visible = False
+        GetRightPanel().Visible = True
+        ' Lets the right panel paint before RunAllItems blocks the UI thread.
+        Application.DoEvents()
+        RunAllItems()
+        GetRightPanel().Visible = False
+        GetSizeLabel().Text = Resources.StringTable.GetString34()
+    End Sub
+
+    Private Sub ToggleCustomName(sender As Object, e As EventArgs)
+        If GetCustomNameCheckBox().Checked = True Then
+            ' The custom-name and same-folder boxes are always set to opposite states. Custom
+            ' naming clears and locks the filter box.
+            GetSameFolderCheckBox().Checked = False
+            GetFilterTextBox().Text = Resources.StringTable.GetString34()
+            GetFilterTextBox().Enabled = False
+        Else
+            GetSameFolderCheckBox().Checked = True
+            GetFilterTextBox().Text = Resources.StringTable.GetString553()
+            GetFilterTextBox().Enabled = True
+        End If
+    End Sub
+
+    Private Sub ToggleFolderOptions(sender As Object, e As EventArgs)
+        If GetSameFolderCheckBox().Checked = True Then
+            GetCustomNameCheckBox().Checked = False
+            ' Writing next to the source makes the target folder and the timestamped subfolder
+            ' option meaningless, so both are disabled.
+            GetTargetFolderText().Enabled = False
+            GetTargetFolderButton().Enabled = False
+            GetOverwriteCheckBox().Checked = False
+            GetOverwriteCheckBox().Enabled = False
+        Else
+            GetCustomNameCheckBox().Checked = True
+            GetTargetFolderText().Enabled = True
+            GetTargetFolderButton().Enabled = True
+            GetOverwriteCheckBox().Checked = True
+            GetOverwriteCheckBox().Enabled = True
+        End If
+    End Sub
+
+    Private Sub BrowseFolder(sender As Object, e As EventArgs)
+        GetFolderBrowserDialog1().Description = Resources.StringTable.GetString554()
+        GetFolderBrowserDialog1().ShowDialog()
+        GetTargetFolderText().Text = GetFolderBrowserDialog1().SelectedPath
+    End Sub
+
+    Private Sub AddItemToHistory(sender As Object, e As EventArgs)
+        ' Contains compares exact text, so names differing only in case are both added.
+        If GetHistoryList().Items.Contains(GetFontNameCombo().Text) = False Then
+            GetHistoryList().Items.Add(GetFontNameCombo().Text)
+        Else
+            MsgBox(Resources.StringTable.GetString555(), MsgBoxStyle.OkOnly)
+        End If
+    End Sub
+
+    Private Sub OnRunClicked(sender As Object, e As EventArgs)
+        RemoveSelectedItems()
+    End Sub
+
+    Private Sub ShowSettings(sender As Object, e As System.EventArgs)
+        Core.AppWindows.GetSettingsWindow().ShowDialog()
+    End Sub
+
+    Private Sub WaitForLoad()
+        If _fontFamily.Equals(Resources.StringTable.GetString34()) Then
+            GetFirstLabel().Text = Resources.StringTable.GetString556()
+            GetOtpPanel().BringToFront()
+            GetOtpPanel().Show()
+
+            ' Pumps messages until the background request in FetchSettingsAsync replaces
+            ' _fontFamily, keeping the window responsive while the notice panel is shown.
+            While _fontFamily = Resources.StringTable.GetString34()
+                Application.DoEvents()
+            End While
+        End If
+        GetOtpPanel().Hide()
+        ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
+    End Sub
+
+    Private Sub OnCancelWait(sender As Object, e As EventArgs)
+        WaitForLoad()
+    End Sub
+
+    Private Function SendRequest(ByVal entryText As String) As String
+        ' The field names are part of the server request format and must stay as they are.
+        Dim dataToSend As New ApiClient.RequestPayload
+        dataToSend.KDKey = entryText
+        dataToSend.CODEA = AppState.SUBSCRIPTION_CODE
+        dataToSend.CODEB = AppState.AFFILIATION_CODE
+        dataToSend.CODEC = AppState.MACHINE_CONSTANT_ID
+        dataToSend.CODED = AppState.APP_VERSION
+        Return ApiClient.PostRequest(Resources.StringTable.GetString557(), dataToSend)
+    End Function
+
+    Private Sub FetchSettingsAsync(sender As Object, e As EventArgs) Handles Me.Shown
+        _progressForm = New ProgressForm
+        _progressForm.ShowDialog()
+        ' ShowDialog is modal, so the licence thread below is created only after the progress form
+        ' has closed.
+        Dim fileOpener As New Thread(Sub()
+                                         ' _fontFamily holds the raw server reply. WaitForLoad
+                                         ' polls this field, so it must be assigned before any
+                                         ' parsing.
+                                         _fontFamily = SendRequest(AppState.STANDARD_LICENSING_ADDRESS)
+                                         If _fontFamily.Contains(Resources.StringTable.GetString807()) Then
+                                             Try
+                                                 Dim CONVERTED_REGD_B_DATA = New ApiClient.ResponseModel
+                                                 CONVERTED_REGD_B_DATA = JsonConvert.DeserializeObject(Of ApiClient.ResponseModel)(_fontFamily)
+                                                 If CONVERTED_REGD_B_DATA.KruToMan.Contains(Resources.StringTable.GetString808()) Then
+                                                     AppState.LICENSE_CHECK_DONE = True
+                                                     ' KruToMan is pipe-separated. For example, "a|b|7"
+                                                     ' gives REGD_A "a", PROCEED_W "b" and a server level
+                                                     ' of 7. With fewer than two parts the indexing
+                                                     ' throws and the outer Catch shows the exception
+                                                     ' text, but LICENSE_CHECK_DONE has already been set
+                                                     ' True.
+                                                     Dim KruToManSplit As String() = CONVERTED_REGD_B_DATA.KruToMan.Split(New Char() {"|"c})
+                                                     AppState.REGD_A = KruToManSplit(0)
+                                                     AppState.PROCEED_W = KruToManSplit(1)
+                                                     Try
+                                                         ' The third part is optional. A missing part,
+                                                         ' non-numeric text or a value outside Int16 range
+                                                         ' throws here and is ignored, so the update notice
+                                                         ' is skipped.
+                                                         Dim ServerVersionLevel As Integer = Convert.ToInt16(KruToManSplit(2))
+                                                         If ServerVersionLevel > AppState.CURRENT_REVISION Then
+                                                             MessageBox.Show(Resources.StringTable.GetString809())
+                                                         End If
+                                                     Catch
+                                                     End Try
+                                                 Else
+                                                     AppState.REGD_A = CONVERTED_REGD_B_DATA.KruToMan
+                                                     AppState.LICENSE_CHECK_DONE = False
+                                                 End If
+                                             Catch ex As Exception
+                                                 MessageBox.Show(ex.ToString)
+                                             End Try
+                                         Else
+                                             ' A reply without the expected marker still has its
+                                             ' KruToMan stored in REGD_A. A reply that fails to
+                                             ' parse leaves AppState unchanged, and nothing is
+                                             ' reported.
+                                             Try
+                                                 Dim CONVERTED_REGD_B_DATA = New ApiClient.ResponseModel
+                                                 CONVERTED_REGD_B_DATA = JsonConvert.DeserializeObject(Of ApiClient.ResponseModel)(_fontFamily)
+                                                 AppState.REGD_A = CONVERTED_REGD_B_DATA.KruToMan
+                                                 AppState.LICENSE_CHECK_DONE = False
+                                             Catch
+                                             End Try
+                                         End If
+                                     End Sub)
+        ' As a background thread it cannot keep the process alive if the user exits while the
+        ' request is pending.
+        fileOpener.IsBackground = True
+        fileOpener.Start()
+    End Sub
+
+    Private Sub ConfirmClose2(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If MessageBox.Show(Resources.StringTable.GetString558(), Resources.StringTable.GetString559(), MessageBoxButtons.YesNo) = DialogResult.Yes Then
+            ' Environment.Exit ends the process at once with exit code 1, so normal form shutdown
+            ' and Dispose do not run after a Yes.
+            Environment.Exit(1)
+        Else
+            ' Any answer other than Yes keeps the form open.
+            e.Cancel = True
+        End If
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso _components IsNot Nothing Then
+                _components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class
