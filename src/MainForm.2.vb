@@ -21,7 +21,7 @@ Partial Public Class MainForm
     ''' Created when the form is constructed. If the COM class is not registered, creating the form
     ''' fails.
     ''' </summary>
-    Dim _replacer As ComAutomationHost = CType(Activator.CreateInstance(Marshal.GetTypeFromCLSID(New Guid(StringTable.GetString367()))), ComAutomationHost)
+    Dim _replacer As ComAutomationHost = CType(CreateObject(StringTable.GetString367()), ComAutomationHost)
     Dim _fontFamily As String = StringTable.GetString34()
 
     Public Sub New()
@@ -29,23 +29,23 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ConfirmClearList(GetFileList(), StringTable.GetString368())
+        ConfirmClearList(FileList, StringTable.GetString368())
     End Sub
 
     ''
     ' // ListView-based method
     Public Sub ConfirmClearList(ByVal obj As ListView, ByVal msg As String)
 
-        If GetFileList().Items.Count = 0 Then
+        If FileList.Items.Count = 0 Then
             MsgBox(StringTable.GetString369())
         Else
 
             Dim answer As MsgBoxResult = MsgBox(msg, MsgBoxStyle.YesNo, StringTable.GetString370())
 
             If answer = MsgBoxResult.Yes Then
-                GetFileList().Items.Clear()
+                FileList.Items.Clear()
                 ' After clearing, the count shown is zero.
-                GetStatusLabel().Text = 0
+                StatusLabel.Text = 0
             End If
         End If
 
@@ -53,22 +53,22 @@ Partial Public Class MainForm
 
     Private Sub HandleAddFilesClick(sender As System.Object, e As System.EventArgs)
         SelectFiles()
-        GetSizeLabel().Text = StringTable.GetString34()
+        SizeLabel.Text = StringTable.GetString34()
     End Sub
 
     Private Sub HandleAddFolderClick(sender As System.Object, e As System.EventArgs)
         SelectFolder()
-        GetSizeLabel().Text = StringTable.GetString34()
+        SizeLabel.Text = StringTable.GetString34()
     End Sub
 
     Private Sub HandleAddFilesMenu(sender As System.Object, e As System.EventArgs)
         SelectFiles()
-        GetSizeLabel().Text = StringTable.GetString34()
+        SizeLabel.Text = StringTable.GetString34()
     End Sub
 
     Private Sub HandleAddFolderMenu(sender As System.Object, e As System.EventArgs)
         SelectFolder()
-        GetSizeLabel().Text = StringTable.GetString34()
+        SizeLabel.Text = StringTable.GetString34()
     End Sub
 
     ''
@@ -113,7 +113,7 @@ Partial Public Class MainForm
         ' Unlicensed use caps the list at 5 rows. The check runs before the loop and again for
         ' every file, so adding 4 files to a list of 3 adds 2 and then shows the message.
         If AppState.IsLicensed = False Then
-            If GetFileList().Items.Count >= 5 Then
+            If FileList.Items.Count >= 5 Then
                 MsgBox(StringTable.GetString373(), MsgBoxStyle.OkOnly, Nothing)
                 _confirmed = True
                 Exit Sub
@@ -122,12 +122,12 @@ Partial Public Class MainForm
         End If
 
         Dim deletedFiles As Integer = 0
-        deletedFiles = GetFileList().Items.Count
+        deletedFiles = FileList.Items.Count
 
 
         For i As Integer = 0 To totalFilesFoundint
             If AppState.IsLicensed = False Then
-                If GetFileList().Items.Count >= 5 Then
+                If FileList.Items.Count >= 5 Then
                     MsgBox(StringTable.GetString374(), MsgBoxStyle.OkOnly, Nothing)
                     Exit For
                 End If
@@ -135,7 +135,7 @@ Partial Public Class MainForm
 
             ' The counter starts at the existing row count and rises only for files actually
             ' added. With 10 rows already listed, the first file shows 10 and the second shows 11.
-            SetPropertyThreadSafe(GetSizeLabel(), GetSizeLabel(), String.Concat(StringTable.GetString375(), CStr(deletedFiles), StringTable.GetString376()))
+            SetPropertyThreadSafe(SizeLabel, SizeLabel, String.Concat(StringTable.GetString375(), CStr(deletedFiles), StringTable.GetString376()))
             If _confirmed = True Then
                 Exit Sub
             End If
@@ -159,14 +159,14 @@ Partial Public Class MainForm
             Select Case fileExtension
                 Case StringTable.GetString378() Or StringTable.GetString379()
                     _includeFolders = True
-                    AddListRow(GetFileList(), 0, actualFileName, file)
+                    AddListRow(FileList, 0, actualFileName, file)
             End Select
 
             ' _includeFolders is a per-file flag. True means the row was already added above with
             ' image 0, so the default row with image 3 is skipped and the flag is cleared for the
             ' next file.
             If _includeFolders = False Then
-                AddListRow(GetFileList(), 3, actualFileName, file)
+                AddListRow(FileList, 3, actualFileName, file)
             Else
                 _includeFolders = False
             End If
@@ -214,40 +214,40 @@ SkipFileToDelete:
 
     Private Sub SelectFiles()
 
-        GetOpenFileDialog1().Filter = StringTable.GetString387()
+        OpenFileDialog1.Filter = StringTable.GetString387()
         ' Cleared so an earlier selection is not reused. A cancelled dialog leaves FileNames
         ' empty, which the check below catches.
-        GetOpenFileDialog1().FileName = vbNullString
-        GetOpenFileDialog1().ShowDialog()
-        _selectedExtensions = GetOpenFileDialog1().FileNames
+        OpenFileDialog1.FileName = vbNullString
+        OpenFileDialog1.ShowDialog()
+        _selectedExtensions = OpenFileDialog1.FileNames
 
 
         If _selectedExtensions.Length = 0 Then
             Return
         End If
 
-        GetSizeLabel().Text = StringTable.GetString388()
-        GetRightPanel().BringToFront()
+        SizeLabel.Text = StringTable.GetString388()
+        RightPanel.BringToFront()
 
-        GetRightPanel().Visible = True
+        RightPanel.Visible = True
         ' Lets the progress panel paint before the long loop starts.
         System.Windows.Forms.Application.DoEvents()
 
 
         ' Suspends list redrawing while rows are added. EndUpdate below restores it.
-        GetFileList().BeginUpdate()
+        FileList.BeginUpdate()
 
         If _selectedExtensions.Length > 0 Then
             ProcessSelectedFiles()
             _selectedExtensions = Nothing
         End If
 
-        GetStatusLabel().Text = GetFileList().Items.Count
-        GetRightPanel().Visible = False
+        StatusLabel.Text = FileList.Items.Count
+        RightPanel.Visible = False
 
-        GetFileList().EndUpdate()
+        FileList.EndUpdate()
 
-        If GetAutoConvertCheck().Checked = True Then
+        If OptionOneCheck.Checked = True Then
             ShowHelpPanel()
         End If
 
@@ -258,24 +258,24 @@ SkipFileToDelete:
     Private Sub SelectFolder()
         On Error Resume Next
 
-        GetFolderBrowserDialog1().Description = StringTable.GetString389()
+        FolderBrowserDialog1.Description = StringTable.GetString389()
         ' The path is reset before the dialog opens. If the user cancels, it still equals this
         ' value and the method stops.
-        GetFolderBrowserDialog1().SelectedPath = StringTable.GetString34()
-        GetFolderBrowserDialog1().ShowDialog()
-        GetLabel21().Text = GetFolderBrowserDialog1().SelectedPath
+        FolderBrowserDialog1.SelectedPath = StringTable.GetString34()
+        FolderBrowserDialog1.ShowDialog()
+        Label21.Text = FolderBrowserDialog1.SelectedPath
 
-        If GetLabel21().Text = StringTable.GetString34() Then
+        If Label21.Text = StringTable.GetString34() Then
             MsgBox(StringTable.GetString390(), MsgBoxStyle.OkOnly, Nothing)
             Exit Sub
         End If
 
-        If GetOptionTwoCheck().Checked = True Then
+        If OptionTwoCheck.Checked = True Then
             ' Centres the options panel. For a height of 800, Top is 400 - 210 = 190.
-            GetPanel9().Top = Me.Height / 2 - 210
-            GetPanel9().Left = Me.Width / 2 - 200
-            GetPanel9().BringToFront()
-            GetPanel9().Visible = True
+            Panel9.Top = Me.Height / 2 - 210
+            Panel9.Left = Me.Width / 2 - 200
+            Panel9.BringToFront()
+            Panel9.Visible = True
         Else
             ScanFolder()
         End If
@@ -288,12 +288,12 @@ SkipFileToDelete:
 
     Private Sub ScanFolder()
 
-        GetPanel9().Visible = False
+        Panel9.Visible = False
 
-        GetSizeLabel().Text = StringTable.GetString388()
+        SizeLabel.Text = StringTable.GetString388()
 
-        GetRightPanel().BringToFront()
-        GetRightPanel().Visible = True
+        RightPanel.BringToFront()
+        RightPanel.Visible = True
         System.Windows.Forms.Application.DoEvents()
 
         Dim SubFiles As Integer = 0
@@ -301,22 +301,22 @@ SkipFileToDelete:
         _confirmed = False
         Try
 
-            If Directory.Exists(GetLabel21().Text) Then
+            If Directory.Exists(Label21.Text) Then
                 Dim getFileTypes As String = StringTable.GetString391()
 
-                If GetCheckBox1().Checked = True Then
+                If CheckBox1.Checked = True Then
                     getFileTypes = StringTable.GetString391()
                 End If
 
                 ' The format combo overrides the default pattern.
-                If get_ShowAlphaCheck().Checked = True Then
-                    getFileTypes = get_FormatCombo().Text
+                If ShowAlphaCheck.Checked = True Then
+                    getFileTypes = FormatCombo.Text
                 End If
 
-                If GetSubfolderCheck().Checked = False Then
+                If HsvRadio.Checked = False Then
 
 
-                    _selectedExtensions = CustomDirectory.GetFiles(GetLabel21().Text, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), SubFiles)
+                    _selectedExtensions = CustomDirectory.GetFiles(Label21.Text, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), SubFiles)
 
                     If _selectedExtensions.Length > 0 Then
                         ' The worker runs ProcessSelectedFiles off the UI thread, and that code
@@ -324,11 +324,11 @@ SkipFileToDelete:
                         ' pumping messages with DoEvents while it waits; blocking here would hang
                         ' both threads. _selectedExtensions must not be replaced until the worker
                         ' is no longer busy.
-                        GetBackgroundWorker1().RunWorkerAsync()
+                        BackgroundWorker1.RunWorkerAsync()
 
                         ' wait for the background worker to finish
 
-                        While GetBackgroundWorker1().IsBusy = True
+                        While BackgroundWorker1.IsBusy = True
                             System.Windows.Forms.Application.DoEvents()
 
                         End While
@@ -342,7 +342,7 @@ SkipFileToDelete:
                     Dim iCurrFolder As Integer = 0
                     Dim iTotalFolder As Integer = 0
 
-                    lstFolders.Add(GetLabel21().Text)
+                    lstFolders.Add(Label21.Text)
 
                     iTotalFolder = 1
                     iCurrFolder = 0
@@ -359,11 +359,11 @@ SkipFileToDelete:
                                 ' Same wait as the non-recursive branch: keep pumping messages
                                 ' until the worker stops, and only then clear or reuse
                                 ' _selectedExtensions.
-                                GetBackgroundWorker1().RunWorkerAsync()
+                                BackgroundWorker1.RunWorkerAsync()
 
                                 ' wait for the background worker to finish
 
-                                While GetBackgroundWorker1().IsBusy = True
+                                While BackgroundWorker1.IsBusy = True
 
                                     System.Windows.Forms.Application.DoEvents()
 
@@ -406,7 +406,7 @@ SkipFileToDelete:
 
             Else
                 MsgBox(StringTable.GetString392(), MsgBoxStyle.OkOnly, Nothing)
-                GetRightPanel().Visible = False
+                RightPanel.Visible = False
                 Exit Sub
 
             End If
@@ -415,10 +415,10 @@ SkipFileToDelete:
 
         End Try
 
-        GetStatusLabel().Text = StringTable.GetString393() & CStr(GetFileList().Items.Count())
-        GetRightPanel().Visible = False
+        StatusLabel.Text = StringTable.GetString393() & CStr(FileList.Items.Count())
+        RightPanel.Visible = False
 
-        If GetAutoConvertCheck().Checked = True Then
+        If OptionOneCheck.Checked = True Then
             ShowHelpPanel()
         End If
 
@@ -429,12 +429,12 @@ SkipFileToDelete:
     End Sub
 
     Private Sub HandleStartClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GetSizeLabel().Text = StringTable.GetString394()
-        GetRightPanel().Visible = True
+        SizeLabel.Text = StringTable.GetString394()
+        RightPanel.Visible = True
         System.Windows.Forms.Application.DoEvents()
         RemoveSelectedItems()
-        GetSizeLabel().Text = StringTable.GetString34()
-        GetRightPanel().Visible = False
+        SizeLabel.Text = StringTable.GetString34()
+        RightPanel.Visible = False
     End Sub
 
     Private Sub HandleClearClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -458,20 +458,20 @@ SkipFileToDelete:
         Dim item As ListViewItem
         Dim answer As MsgBoxResult
 
-        If GetFileList().Items.Count = 0 Then
+        If FileList.Items.Count = 0 Then
             MsgBox(StringTable.GetString395(), MsgBoxStyle.Information, StringTable.GetString396())
         Else
-            If GetFileList().SelectedItems.Count = 0 Then
+            If FileList.SelectedItems.Count = 0 Then
                 MsgBox(StringTable.GetString397(), MsgBoxStyle.Information, StringTable.GetString396())
             Else
 
                 answer = MsgBox(StringTable.GetString398(), MsgBoxStyle.YesNo, StringTable.GetString399())
 
                 If answer = MsgBoxResult.Yes Then
-                    For Each item In GetFileList().SelectedItems
+                    For Each item In FileList.SelectedItems
 
 
-                        GetFileList().Items.Remove(item)
+                        FileList.Items.Remove(item)
 
                         If _confirmed = True Then
                             Exit For
@@ -479,7 +479,7 @@ SkipFileToDelete:
                     Next
 
                     ' Shows the number of rows left after removal.
-                    GetStatusLabel().Text = GetFileList().Items.Count
+                    StatusLabel.Text = FileList.Items.Count
                 End If
 
             End If
@@ -494,11 +494,11 @@ SkipFileToDelete:
 
         Dim answer As MsgBoxResult
 
-        If GetFileList().Items.Count >= 1 Then
+        If FileList.Items.Count >= 1 Then
             answer = MsgBox(StringTable.GetString400(), MsgBoxStyle.YesNo, StringTable.GetString399())
 
             If answer = MsgBoxResult.Yes Then
-                GetFileList().Items.Clear()
+                FileList.Items.Clear()
             End If
 
         Else
@@ -506,7 +506,7 @@ SkipFileToDelete:
         End If
 
         ' Refreshed whether or not the user confirmed.
-        GetStatusLabel().Text = GetFileList().Items.Count
+        StatusLabel.Text = FileList.Items.Count
 
 
     End Sub
@@ -518,10 +518,10 @@ SkipFileToDelete:
     Private Sub ShowHelpPanel()
         On Error Resume Next
 
-        GetNavigationPanel().BringToFront()
-        GetNavigationPanel().Visible = True
+        NavigationPanel.BringToFront()
+        NavigationPanel.Visible = True
 
-        GetProcessButton().Focus()
+        ProcessButton.Focus()
 
     End Sub
 
@@ -535,18 +535,18 @@ SkipFileToDelete:
 
         Dim lvi As ListViewItem
 
-        _documentName = GetFontNameCombo().Text
+        _documentName = FontNameCombo.Text
         _defaultItem = _documentName
-        _fontName2 = GetTargetFontCombo().Text
+        _fontName2 = TargetFontCombo.Text
 
         ' Controls stay disabled for the whole run. The For Each over Items below would fail if
         ' the list changed during the DoEvents calls.
-        GetMainToolStrip().Enabled = False
-        GetMainLayout().Enabled = False
+        MainToolStrip.Enabled = False
+        MainLayout.Enabled = False
 
-        GetControlPanel().Enabled = False
+        FilterLayout.Enabled = False
 
-        For Each lvi In GetFileList().Items
+        For Each lvi In FileList.Items
 
             lvi.UseItemStyleForSubItems = True
             lvi.EnsureVisible()
@@ -561,7 +561,7 @@ SkipFileToDelete:
             _fileExtension = Path.GetExtension(_currentPath).ToLower
             _isRunning = False
             lvi.SubItems(3).Text = StringTable.GetString402()
-            GetSizeLabel().Text = StringTable.GetString403() & lvi.Text & StringTable.GetString404() & lvi.Index + 1 & StringTable.GetString405() & GetFileList().Items.Count
+            SizeLabel.Text = StringTable.GetString403() & lvi.Text & StringTable.GetString404() & lvi.Index + 1 & StringTable.GetString405() & FileList.Items.Count
 
 
             _startTime = Now
@@ -569,9 +569,9 @@ SkipFileToDelete:
 
             ' One worker run per file. DoEvents keeps the window responsive and lets the worker
             ' marshal calls back to the UI thread.
-            GetBackgroundWorker2().RunWorkerAsync()
+            BackgroundWorker2.RunWorkerAsync()
 
-            While GetBackgroundWorker2().IsBusy = True
+            While BackgroundWorker2.IsBusy = True
                 System.Windows.Forms.Application.DoEvents()
             End While
 
@@ -605,10 +605,10 @@ SkipFileToDelete:
 
         Next
 
-        GetMainToolStrip().Enabled = True
-        GetMainLayout().Enabled = True
+        MainToolStrip.Enabled = True
+        MainLayout.Enabled = True
 
-        GetControlPanel().Enabled = True
+        FilterLayout.Enabled = True
 
         ' Runs once, after every row has been processed or the loop was stopped.
         CloseComObject()
@@ -626,16 +626,16 @@ SkipFileToDelete:
     Public Sub WriteItemsToDocument(ByVal item As Object)
 
         ' With no fonts listed there is nothing to map, so the document is left unchanged.
-        If GetFontList().Items.Count = 0 Then Exit Sub
+        If FontList.Items.Count = 0 Then Exit Sub
 
         ' Every listed font, including the first, is paired with this first entry as its
         ' replacement value.
-        Dim tempAsign As Object = GetFontList().Items(0)
+        Dim tempAsign As Object = FontList.Items(0)
 
         CallByName(CallByName(item, StringTable.GetString411(), CallType.Get), StringTable.GetString412(), CallType.Method)
         CallByName(CallByName(CallByName(item, StringTable.GetString411(), CallType.Get), StringTable.GetString413(), CallType.Get), StringTable.GetString412(), CallType.Method)
 
-        For Each fontName As String In GetFontList().Items
+        For Each fontName As String In FontList.Items
             Dim finder As Object = CallByName(item, StringTable.GetString411(), CallType.Get)
             CallByName(CallByName(finder, StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, fontName)
             CallByName(CallByName(CallByName(finder, StringTable.GetString413(), CallType.Get), StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, tempAsign)

@@ -9,9 +9,7 @@ Partial Class MainForm
     Friend WithEvents _toolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents _toolbarAddFilesButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents _toolbarAddFoldersButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _firstSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents _toolbarClearFilesButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _secondSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents _activateButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents _extractButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents _secondStatusLabel As System.Windows.Forms.ToolStripStatusLabel
@@ -52,6 +50,4 @@ Partial Class MainForm
     Friend WithEvents _infoPanel As System.Windows.Forms.Panel
     Friend WithEvents _hintPanel As System.Windows.Forms.Panel
     Friend WithEvents _copyPanel As System.Windows.Forms.Panel
-    Friend WithEvents _titleLabel As System.Windows.Forms.Label
-    Friend WithEvents _suffixText As System.Windows.Forms.TextBox
 End Class

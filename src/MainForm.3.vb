@@ -34,7 +34,7 @@ Partial Public Class MainForm
 		' the caller and the Finally below does not close anything.
 		NewLateBinding.LateCall(documents, Nothing, StringTable.GetString439(), New Object() {_currentPath, False}, New String() {StringTable.GetString440(), StringTable.GetString441()}, Nothing, Nothing, True)
 
-		Call SetPropertyThreadSafe(GetFileList(), _currentItem.SubItems(3), StringTable.GetString442())
+		Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), StringTable.GetString442())
 		' The same setting made at creation is checked again after opening and put back to False
 		' if it has become True.
 		If CallByName(_comObject, StringTable.GetString427(), CallType.Get) = True Then
@@ -52,8 +52,8 @@ Partial Public Class MainForm
 		' the copy.
 		Try
 
-			Call SetPropertyThreadSafe(GetFileList(), _currentItem.SubItems(2), CStr(_totalChars))
-			If GetTargetFolderCheck().Checked = False Then
+			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(2), CStr(_totalChars))
+			If TargetFolderCheckBox.Checked = False Then
 				folder = Path.GetDirectoryName(_currentPath) & StringTable.GetString287()
 				fileName = Path.GetFileName(_currentPath)
 				extension = Path.GetExtension(_currentPath)
@@ -78,17 +78,17 @@ Partial Public Class MainForm
 				End While
 			End If
 
-			Call SetPropertyThreadSafe(GetFileList(), _currentItem.SubItems(4), _currentPath)
+			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(4), _currentPath)
 			' The copy is saved under the new path before any edits, so every later change lands
 			' in the copy and not at the original path.
 			NewLateBinding.LateCall(document, Nothing, StringTable.GetString448(), New Object() {_currentPath, False}, New String() {StringTable.GetString440(), StringTable.GetString441()}, Nothing, Nothing, True)
 
-			Call SetPropertyThreadSafe(GetFileList(), _currentItem.SubItems(3), StringTable.GetString449())
-			If GetIncludeSubfoldersCheck().Checked = True Then LoadItems(document)
-			Call SetPropertyThreadSafe(GetFileList(), _currentItem.SubItems(3), StringTable.GetString450())
+			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), StringTable.GetString449())
+			If IncludeSubfoldersCheck.Checked = True Then LoadItems(document)
+			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), StringTable.GetString450())
 
 			If CallByName(CallByName(document, StringTable.GetString451(), CallType.Get), StringTable.GetString384(), CallType.Get) >= 1 Then
-				If GetQuickModeCheck().Checked = False Then
+				If MaintainFormattingCheckBox.Checked = False Then
 					NewLateBinding.LateCall(selection, Nothing, StringTable.GetString452(), New Object() {6}, New String() {StringTable.GetString453()}, Nothing, Nothing, True)
 					NewLateBinding.LateCall(selection, Nothing, StringTable.GetString454(), New Object() {7}, New String() {StringTable.GetString455()}, Nothing, Nothing, True)
 					CallByName(CallByName(selection, StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, _documentName)
@@ -96,7 +96,7 @@ Partial Public Class MainForm
 					' The table added here is the one that tableCount points to later; its rows
 					' are read back in the second loop.
 					NewLateBinding.LateCall(CallByName(document, StringTable.GetString456(), CallType.Get), Nothing, StringTable.GetString382(), New Object() {content, 2, 1, 1, 0}, New String() {StringTable.GetString445(), StringTable.GetString457(), StringTable.GetString458(), StringTable.GetString459(), StringTable.GetString460()}, Nothing, Nothing, True)
-					Call SetPropertyThreadSafe(GetFileList(), _currentItem.SubItems(3), StringTable.GetString461())
+					Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), StringTable.GetString461())
 
 					For Each part As Object In CallByName(document, StringTable.GetString451(), CallType.Get)
 						If CallByName(CallByName(part, StringTable.GetString462(), CallType.Get), StringTable.GetString463(), CallType.Get) = True Then
@@ -105,7 +105,7 @@ Partial Public Class MainForm
 						End If
 					Next
 
-					Call SetPropertyThreadSafe(GetFileList(), _currentItem.SubItems(3), StringTable.GetString466())
+					Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), StringTable.GetString466())
 					' Lets the form handle pending messages so the status text is drawn during the
 					' long run.
 					Application.DoEvents()
@@ -205,7 +205,7 @@ Partial Public Class MainForm
 		Catch ex As Exception
 			' The error message goes into the status column, so a failed file is shown in the
 			' list.
-			Call SetPropertyThreadSafe(GetFileList(), _currentItem.SubItems(3), ex.Message)
+			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), ex.Message)
 			_includeSubfolders = True
 		Finally
 			' Runs on success and on failure: the document is closed and released here, while

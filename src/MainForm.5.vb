@@ -32,7 +32,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub AskConfirmation(sender As Object, e As EventArgs)
-        GetSizeLabel().Text = Resources.StringTable.GetString546()
+        SizeLabel.Text = Resources.StringTable.GetString546()
         Dim dispMessage As MsgBoxResult
         dispMessage = MsgBox(Resources.StringTable.GetString547(), MsgBoxStyle.YesNo, Resources.StringTable.GetString548())
         If dispMessage = MsgBoxResult.Yes Then
@@ -42,42 +42,42 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub HideNoticePanel(sender As Object, e As EventArgs)
-        GetPanel9().Visible = False
+        Panel9.Visible = False
     End Sub
 
     Private Sub OnOptionTwoChanged(sender As Object, e As EventArgs)
-        ExclusiveCheck(GetCheckBox1())
+        ExclusiveCheck(CheckBox1)
     End Sub
 
     Public Sub ExclusiveCheck(FT As CheckBox)
         ' Only the checked side clears the others. Unchecking then raises their handlers without
         ' further changes, so the chain stops.
         If FT.Checked = True Then
-            GetOptionThreeCheck().Checked = False
-            get_ShowAlphaCheck().Checked = False
+            ShowHintsCheck.Checked = False
+            ShowAlphaCheck.Checked = False
         End If
     End Sub
 
     Private Sub OnOptionOneChanged(sender As Object, e As EventArgs)
-        If get_ShowAlphaCheck().Checked = True Then
-            GetOptionThreeCheck().Checked = False
-            GetCheckBox1().Checked = False
+        If ShowAlphaCheck.Checked = True Then
+            ShowHintsCheck.Checked = False
+            CheckBox1.Checked = False
             ' The format combo is usable only while ShowAlphaCheck is ticked.
-            get_FormatCombo().Enabled = True
+            FormatCombo.Enabled = True
         Else
-            get_FormatCombo().Enabled = False
+            FormatCombo.Enabled = False
         End If
     End Sub
 
     Private Sub OnOptionThreeChanged(sender As Object, e As EventArgs)
-        If GetOptionThreeCheck().Checked = True Then
-            get_ShowAlphaCheck().Checked = False
-            GetCheckBox1().Checked = False
+        If ShowHintsCheck.Checked = True Then
+            ShowAlphaCheck.Checked = False
+            CheckBox1.Checked = False
         End If
     End Sub
 
     Private Sub OnRefreshClicked(sender As Object, e As EventArgs)
-        GetPanel9().Visible = False
+        Panel9.Visible = False
         SelectFolder()
     End Sub
 
@@ -86,9 +86,9 @@ Partial Public Class MainForm
         ' Widths are fractions of the form width. At a width of 1000 they are 310, 210 and 150.
         ' Columns 1 and 4 keep their own widths. On Error Resume Next ignores a list with fewer
         ' columns.
-        GetFileList().Columns(0).Width = CInt(Width * 0.31)
-        GetFileList().Columns(2).Width = CInt(Width * 0.21)
-        GetFileList().Columns(3).Width = CInt(Width * 0.15)
+        FileList.Columns(0).Width = CInt(Width * 0.31)
+        FileList.Columns(2).Width = CInt(Width * 0.21)
+        FileList.Columns(3).Width = CInt(Width * 0.15)
     End Sub
 
     Private Sub OnDoWork(sender As Object, e As DoWorkEventArgs)
@@ -104,15 +104,15 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub PickBackColor(sender As Object, e As EventArgs)
-        Dim colorPicker As ColorDialog = get_PaletteDialog()
+        Dim colorPicker As ColorDialog = PaletteDialog
         ' Presetting the current colour means a cancelled dialog reapplies the existing colour.
         colorPicker.Color = BackColor
         colorPicker.ShowDialog()
         BackColor = colorPicker.Color
-        GetRightPanel().BackColor = colorPicker.Color
-        GetPanel1().BackColor = colorPicker.Color
-        GetPanel9().BackColor = colorPicker.Color
-        get_SwatchPanel().BackColor = colorPicker.Color
+        RightPanel.BackColor = colorPicker.Color
+        Panel1.BackColor = colorPicker.Color
+        Panel9.BackColor = colorPicker.Color
+        SwatchPanel.BackColor = colorPicker.Color
         Core.AppWindows.GetMainWindow().BackColor = colorPicker.Color
         colorPicker = Nothing
     End Sub
@@ -123,16 +123,16 @@ Partial Public Class MainForm
 
     Private Sub OnResetClicked(sender As Object, e As EventArgs)
         SelectFiles()
-        GetSizeLabel().Text = Resources.StringTable.GetString34()
+        SizeLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
     Private Sub OnClearClicked(sender As Object, e As EventArgs)
         SelectFolder()
-        GetSizeLabel().Text = Resources.StringTable.GetString34()
+        SizeLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
     Private Sub OnSortClicked(sender As Object, e As EventArgs)
-        ConfirmClearList(GetFileList(), Resources.StringTable.GetString368())
+        ConfirmClearList(FileList, Resources.StringTable.GetString368())
     End Sub
 
     Private Sub OpenHomepage2(sender As Object, e As EventArgs)
@@ -155,37 +155,37 @@ Partial Public Class MainForm
         On Error Resume Next
         ' SubItems(4) holds the path to open. On Error Resume Next also covers an empty selection,
         ' where SelectedIndices(0) throws.
-        If GetFileList().Items(GetFileList().SelectedIndices(0)).SubItems(4).Text = Resources.StringTable.GetString34() Then
+        If FileList.Items(FileList.SelectedIndices(0)).SubItems(4).Text = Resources.StringTable.GetString34() Then
             MsgBox(Resources.StringTable.GetString549(), MsgBoxStyle.OkOnly)
         Else
-            Process.Start(GetFileList().Items(GetFileList().SelectedIndices(0)).SubItems(4).Text)
+            Process.Start(FileList.Items(FileList.SelectedIndices(0)).SubItems(4).Text)
         End If
     End Sub
 
     Private Sub HideStatusPanel(sender As Object, e As EventArgs)
-        GetNavigationPanel().Visible = False
+        NavigationPanel.Visible = False
     End Sub
 
     Private Sub StartDownload(sender As Object, e As EventArgs)
-        If GetFileList().Items.Count = 0 Then
+        If FileList.Items.Count = 0 Then
             MsgBox(Resources.StringTable.GetString550(), MsgBoxStyle.OkOnly)
             Exit Sub
         End If
-        If GetOverwriteCheckBox().Checked Then
+        If OverwriteCheckBox.Checked Then
             ' Now is converted to text with the current culture, then the two replacements below
             ' run before the result names the new subfolder.
             _keywordText = Now
             _keywordText = Replace(_keywordText, Resources.StringTable.GetString228(), Resources.StringTable.GetString281(), 1, -1)
             _keywordText = Replace(_keywordText, Resources.StringTable.GetString277(), Resources.StringTable.GetString34(), 1, -1)
-            Directory.CreateDirectory(GetTargetFolderText().Text & Resources.StringTable.GetString287() & _keywordText)
+            Directory.CreateDirectory(TargetFolderText.Text & Resources.StringTable.GetString287() & _keywordText)
             ' The same name built for CreateDirectory is reused, so output goes into the folder
             ' that was just created.
-            _currentFolder = GetTargetFolderText().Text & Resources.StringTable.GetString287() & _keywordText
+            _currentFolder = TargetFolderText.Text & Resources.StringTable.GetString287() & _keywordText
         Else
-            _currentFolder = GetTargetFolderText().Text
+            _currentFolder = TargetFolderText.Text
         End If
-        If GetFilterTextBox().Text = Resources.StringTable.GetString34() Then
-            If GetSameFolderCheckBox().Checked = True Then
+        If FilterTextBox.Text = Resources.StringTable.GetString34() Then
+            If SameFolderCheckBox.Checked = True Then
                 Dim DISP_RES As MsgBoxResult = MsgBox(Resources.StringTable.GetString551(), MsgBoxStyle.YesNo, Resources.StringTable.GetString552())
                 If DISP_RES = MsgBoxResult.Yes Then
                     _queryText = Resources.StringTable.GetString34()
@@ -198,59 +198,59 @@ Partial Public Class MainForm
         Else
             ' A non-empty filter box becomes a prefixed suffix. An empty box clears _queryText,
             ' and if "same folder" is ticked the user must confirm this first.
-            _queryText = Resources.StringTable.GetString342() & GetFilterTextBox().Text
+            _queryText = Resources.StringTable.GetString342() & FilterTextBox.Text
         End If
-        GetNavigationPanel().Visible = False
-        GetRightPanel().Visible = True
+        NavigationPanel.Visible = False
+        RightPanel.Visible = True
         ' Lets the right panel paint before RunAllItems blocks the UI thread.
         Application.DoEvents()
         RunAllItems()
-        GetRightPanel().Visible = False
-        GetSizeLabel().Text = Resources.StringTable.GetString34()
+        RightPanel.Visible = False
+        SizeLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
     Private Sub ToggleCustomName(sender As Object, e As EventArgs)
-        If GetCustomNameCheckBox().Checked = True Then
+        If TargetFolderCheckBox.Checked = True Then
             ' The custom-name and same-folder boxes are always set to opposite states. Custom
             ' naming clears and locks the filter box.
-            GetSameFolderCheckBox().Checked = False
-            GetFilterTextBox().Text = Resources.StringTable.GetString34()
-            GetFilterTextBox().Enabled = False
+            SameFolderCheckBox.Checked = False
+            FilterTextBox.Text = Resources.StringTable.GetString34()
+            FilterTextBox.Enabled = False
         Else
-            GetSameFolderCheckBox().Checked = True
-            GetFilterTextBox().Text = Resources.StringTable.GetString553()
-            GetFilterTextBox().Enabled = True
+            SameFolderCheckBox.Checked = True
+            FilterTextBox.Text = Resources.StringTable.GetString553()
+            FilterTextBox.Enabled = True
         End If
     End Sub
 
     Private Sub ToggleFolderOptions(sender As Object, e As EventArgs)
-        If GetSameFolderCheckBox().Checked = True Then
-            GetCustomNameCheckBox().Checked = False
+        If SameFolderCheckBox.Checked = True Then
+            TargetFolderCheckBox.Checked = False
             ' Writing next to the source makes the target folder and the timestamped subfolder
             ' option meaningless, so both are disabled.
-            GetTargetFolderText().Enabled = False
-            GetTargetFolderButton().Enabled = False
-            GetOverwriteCheckBox().Checked = False
-            GetOverwriteCheckBox().Enabled = False
+            TargetFolderText.Enabled = False
+            TargetFolderButton.Enabled = False
+            OverwriteCheckBox.Checked = False
+            OverwriteCheckBox.Enabled = False
         Else
-            GetCustomNameCheckBox().Checked = True
-            GetTargetFolderText().Enabled = True
-            GetTargetFolderButton().Enabled = True
-            GetOverwriteCheckBox().Checked = True
-            GetOverwriteCheckBox().Enabled = True
+            TargetFolderCheckBox.Checked = True
+            TargetFolderText.Enabled = True
+            TargetFolderButton.Enabled = True
+            OverwriteCheckBox.Checked = True
+            OverwriteCheckBox.Enabled = True
         End If
     End Sub
 
     Private Sub BrowseFolder(sender As Object, e As EventArgs)
-        GetFolderBrowserDialog1().Description = Resources.StringTable.GetString554()
-        GetFolderBrowserDialog1().ShowDialog()
-        GetTargetFolderText().Text = GetFolderBrowserDialog1().SelectedPath
+        FolderBrowserDialog1.Description = Resources.StringTable.GetString554()
+        FolderBrowserDialog1.ShowDialog()
+        TargetFolderText.Text = FolderBrowserDialog1.SelectedPath
     End Sub
 
     Private Sub AddItemToHistory(sender As Object, e As EventArgs)
         ' Contains compares exact text, so names differing only in case are both added.
-        If GetHistoryList().Items.Contains(GetFontNameCombo().Text) = False Then
-            GetHistoryList().Items.Add(GetFontNameCombo().Text)
+        If FontList.Items.Contains(FontNameCombo.Text) = False Then
+            FontList.Items.Add(FontNameCombo.Text)
         Else
             MsgBox(Resources.StringTable.GetString555(), MsgBoxStyle.OkOnly)
         End If
@@ -266,9 +266,9 @@ Partial Public Class MainForm
 
     Private Sub WaitForLoad()
         If _fontFamily.Equals(Resources.StringTable.GetString34()) Then
-            GetFirstLabel().Text = Resources.StringTable.GetString556()
-            GetOtpPanel().BringToFront()
-            GetOtpPanel().Show()
+            FirstLabel.Text = Resources.StringTable.GetString556()
+            OtpPanel.BringToFront()
+            OtpPanel.Show()
 
             ' Pumps messages until the background request in FetchSettingsAsync replaces
             ' _fontFamily, keeping the window responsive while the notice panel is shown.
@@ -276,7 +276,7 @@ Partial Public Class MainForm
                 Application.DoEvents()
             End While
         End If
-        GetOtpPanel().Hide()
+        OtpPanel.Hide()
         ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
     End Sub
 

@@ -2293,4 +2293,167 @@ Partial Class MainForm
 
     End Sub
 
+    Friend WithEvents StatusLabel1 As ToolStripStatusLabel
+    Friend WithEvents ProgressBar1 As ToolStripProgressBar
+    Friend WithEvents StatusLabel2 As ToolStripStatusLabel
+    Friend WithEvents MenuItem1 As ToolStripMenuItem
+    Friend WithEvents MenuItem2 As ToolStripMenuItem
+    Friend WithEvents MenuItem3 As ToolStripMenuItem
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+    Friend WithEvents StatusStrip1 As StatusStrip
+    Friend WithEvents ProgressLabel As ToolStripStatusLabel
+    Friend StatusLabel As ToolStripStatusLabel
+    Friend WithEvents SwatchPanel As Panel
+    Friend WithEvents HuePanel As Panel
+    Friend WithEvents SaturationPanel As Panel
+    Friend WithEvents BrightnessPanel As Panel
+    Friend WithEvents SwatchTopPanel As Panel
+    Friend WithEvents HexRadio As RadioButton
+    Friend WithEvents PickerPanel As Panel
+    Friend WithEvents OkButton As Button
+    Friend ButtonPanel As Panel
+    Friend WithEvents PreviewLabel As Label
+    Friend WithEvents AlphaRadio As RadioButton
+    Friend WithEvents TintRadio As RadioButton
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents ToolbarPanel As Panel
+    Friend StatusPanel As Panel
+    Friend WithEvents SidebarPanel As Panel
+    Friend WithEvents FooterPanel As Panel
+    Friend WithEvents Label3 As Label
+    Friend WithEvents StatusDividerPanel As Panel
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents DetailSplitter As SplitContainer
+    Friend ButtonLayout As TableLayoutPanel
+    Friend WithEvents HeaderLabel As Label
+    Friend MainSplitter As SplitContainer
+    Friend WithEvents FileList As ListView
+    Friend FileNameColumn As ColumnHeader
+    Friend WithEvents FileTypeColumn As ColumnHeader
+    Friend WithEvents SizeColumn As ColumnHeader
+    Friend DateColumn As ColumnHeader
+    Friend WithEvents LeftPanel As Panel
+    Friend WithEvents FilterLayout As TableLayoutPanel
+    Friend WithEvents FilterCancelButton As Button
+    Friend WithEvents FilterOkButton As Button
+    Friend Shadows WithEvents HelpButton As Button
+    Friend WithEvents ResetButton As Button
+    Friend WithEvents RightPanel As Panel
+    Friend WithEvents RightDividerPanel As Panel
+    Friend WithEvents BrowseButton As Button
+    Friend WithEvents RightTopBorderPanel As Panel
+    Friend WithEvents DetailsPanel As Panel
+    Friend WithEvents ContentPanel As Panel
+    Friend ListPanel As Panel
+    Friend PathLabel As Label
+    Friend WithEvents CountLabel As Label
+    Friend SizeLabel As Label
+    Friend WithEvents SideLayoutPanel As TableLayoutPanel
+    Friend MainLayout As TableLayoutPanel
+    Friend WithEvents IncludeSubfoldersCheck As CheckBox
+    Friend WithEvents OptionOneCheck As CheckBox
+    Friend WithEvents OptionTwoCheck As CheckBox
+    Friend WithEvents HintLabel As Label
+    Friend WithEvents FooterLabel As Label
+    Friend WithEvents FooterLayout As TableLayoutPanel
+    Friend WithEvents FooterApplyButton As Button
+    Friend WithEvents MainToolStrip As ToolStrip
+    Friend WithEvents OpenButton As ToolStripButton
+    Friend WithEvents SaveButton As ToolStripButton
+    Friend FirstSeparator2 As ToolStripSeparator
+    Friend WithEvents ExportButton As ToolStripButton
+    Friend SecondSeparator2 As ToolStripSeparator
+    Friend WithEvents RefreshButton As ToolStripButton
+    Friend WithEvents CloseButton As ToolStripButton
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents ColorGroup As GroupBox
+    Friend WithEvents FormatCombo As ComboBox
+    Friend WithEvents ShowAlphaCheck As CheckBox
+    Friend WithEvents ApplyButton As Button
+    Friend WithEvents RgbRadio As RadioButton
+    Friend WithEvents HsvRadio As RadioButton
+    Friend WithEvents PreviewPanel As Panel
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents ShowHintsCheck As CheckBox
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents Panel10 As Panel
+    Friend WithEvents Panel11 As Panel
+    Friend WithEvents Panel12 As Panel
+    Friend WithEvents Panel13 As Panel
+    Friend WithEvents Panel14 As Panel
+    Friend WithEvents Panel15 As Panel
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Panel16 As Panel
+    Friend WithEvents Label19 As Label
+    Friend NameColumn As ColumnHeader
+    Friend WithEvents ValueColumn As ColumnHeader
+    Friend WithEvents RedColumn As ColumnHeader
+    Friend WithEvents GreenColumn As ColumnHeader
+    Friend WithEvents BlueColumn As ColumnHeader
+    Friend WithEvents AlphaColumn As ColumnHeader
+    Friend WithEvents HexColumn As ColumnHeader
+    Friend WithEvents HueColumn As ColumnHeader
+    Friend WithEvents SaturationColumn As ColumnHeader
+    Friend WithEvents BrightnessColumn As ColumnHeader
+    Friend WithEvents RgbColumn As ColumnHeader
+    Friend WithEvents HsvColumn As ColumnHeader
+    Friend WithEvents CodeColumn As ColumnHeader
+    Friend WithEvents TitleColumn As ColumnHeader
+    Friend WithEvents LabelColumn As ColumnHeader
+    Friend WithEvents DescriptionColumn As ColumnHeader
+    Friend WithEvents IndexColumn As ColumnHeader
+    Friend WithEvents WidthColumn As ColumnHeader
+    Friend WithEvents OrderColumn As ColumnHeader
+    Friend TypeColumn As ColumnHeader
+    Friend SourceColumn As ColumnHeader
+    Friend WithEvents TargetColumn As ColumnHeader
+    Friend WithEvents ScopeColumn As ColumnHeader
+    Friend WithEvents StateColumn As ColumnHeader
+    Friend WithEvents ModeColumn As ColumnHeader
+    Friend WithEvents LevelColumn As ColumnHeader
+    Friend WithEvents ExtraColumn As ColumnHeader
+    Friend WithEvents PaletteDialog As ColorDialog
+    Friend WithEvents SaveDialog As SaveFileDialog
+    Friend WithEvents NavigationPanel As Panel
+    Friend WithEvents TreePanel As Panel
+    Friend WithEvents SearchPanel As Panel
+    Friend WithEvents SettingsPanel2 As Panel
+    Friend WithEvents GroupPanel As Panel
+    Friend InfoPanel As Panel
+    Friend WithEvents InfoLabel As Label
+    Friend WithEvents FilterTextBox As TextBox
+    Friend WithEvents CancelButton2 As Button
+    Friend WithEvents SplitButton1 As ToolStripSplitButton
+
 End Class

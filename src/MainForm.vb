@@ -23,7 +23,6 @@ Partial Public Class MainForm
     ''' NullReferenceException, so test for Nothing first. A zero-length array is a separate, valid
     ''' empty state.
     ''' </summary>
-    Dim _fileList() As String
     Dim _folderList() As String
     Dim _keywords() As String
     Dim _isCancelled As Boolean
@@ -88,7 +87,6 @@ Partial Public Class MainForm
     Friend WithEvents _directoryGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _loadOnlyCombo As System.Windows.Forms.ComboBox
     Friend WithEvents _statsPanel As System.Windows.Forms.Panel
-    Friend WithEvents _headerPanel As System.Windows.Forms.Panel
     Friend WithEvents _logPanel As System.Windows.Forms.Panel
     Friend WithEvents _progressPanel As System.Windows.Forms.Panel
     Friend WithEvents _wordStatsRadio As System.Windows.Forms.RadioButton
@@ -99,7 +97,6 @@ Partial Public Class MainForm
     Friend WithEvents _wordLabel As System.Windows.Forms.Label
     Friend WithEvents _browserStatsRadio As System.Windows.Forms.RadioButton
     Friend WithEvents _notepadStatsRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents _fontPanel As System.Windows.Forms.Panel
     Friend WithEvents _fontListPanel As System.Windows.Forms.Panel
     Friend WithEvents _fontButtonPanel As System.Windows.Forms.Panel
     Friend WithEvents _extensionsHeaderPanel As System.Windows.Forms.Panel
@@ -133,41 +130,24 @@ Partial Public Class MainForm
     Friend WithEvents _colourDialog As System.Windows.Forms.ColorDialog
     Friend WithEvents _fontLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents _fontSizeLabel As System.Windows.Forms.Label
-    Friend WithEvents _suffixLabel As System.Windows.Forms.Label
-    Friend WithEvents _settingsPanel As System.Windows.Forms.Panel
     Friend WithEvents _directoryLabel As System.Windows.Forms.Label
     Friend WithEvents _fontPanel2 As System.Windows.Forms.Panel
     Friend WithEvents _outputPanel As System.Windows.Forms.Panel
     Friend WithEvents _overwriteCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _sameFolderCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents _cancelButton As System.Windows.Forms.Button
-    Friend WithEvents _targetFolderButton As System.Windows.Forms.Button
-    Friend WithEvents _processButton As System.Windows.Forms.Button
-    Friend WithEvents _targetFolderText As System.Windows.Forms.TextBox
     Friend WithEvents _targetFolderCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents _fontLabel As System.Windows.Forms.ToolStripLabel
     Friend WithEvents _fontToolLabel As System.Windows.Forms.ToolStripLabel
     ''' <summary>
     ''' SelectedItem is Nothing while no entry is chosen. Unless DropDownStyle is DropDownList, Text
     ''' can hold a typed value that matches no entry.
     ''' </summary>
-    Friend WithEvents _fontNameCombo As System.Windows.Forms.ToolStripComboBox
-    Friend WithEvents _targetFontCombo As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents _firstSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents _secondSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _layoutPanel As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents _savedPathHeader As System.Windows.Forms.ColumnHeader
-    Friend WithEvents _addFontButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents _maintainFormatCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents _clearEmailsButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents _typingErrorCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _fontSplitter As System.Windows.Forms.SplitContainer
-    Friend WithEvents _fontList As System.Windows.Forms.ListBox
     Friend WithEvents _emailSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents _emailPanel As System.Windows.Forms.Panel
-    Friend WithEvents _firstButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _otpPanel As System.Windows.Forms.Panel
-    Friend WithEvents _firstLabel As System.Windows.Forms.Label
     Friend WithEvents _otpHintLabel As System.Windows.Forms.Label
 
 End Class

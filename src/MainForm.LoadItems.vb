@@ -1,0 +1,24 @@
+Partial Public Class MainForm
+    Inherits Form
+
+    ''' <summary>
+    ''' Adds to the font list each source-encoding font that the document uses: the source font
+    ''' and the installed fonts of the source-font combo, each tested by a formatting-only search
+    ''' over the document's main text. Runs on the conversion worker, so the list is reached
+    ''' through AddItemToListSafe.
+    ''' </summary>
+    Public Sub LoadItems(ByVal document As Object)
+        Dim candidates As New List(Of String) From {_documentName}
+        For Each fontName As Object In FontNameCombo.Items
+            candidates.Add(CStr(fontName))
+        Next
+        For Each fontName As String In candidates
+            Dim finder As Object = CallByName(CallByName(document, StringTable.GetString445(), CallType.Get), StringTable.GetString411(), CallType.Get)
+            CallByName(finder, StringTable.GetString412(), CallType.Method)
+            CallByName(finder, StringTable.GetString416(), CallType.Let, StringTable.GetString34())
+            CallByName(CallByName(finder, StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, fontName)
+            CallByName(finder, StringTable.GetString419(), CallType.Let, True)
+            If CallByName(finder, StringTable.GetString422(), CallType.Method) = True Then AddItemToListSafe(FontList, fontName)
+        Next
+    End Sub
+End Class
