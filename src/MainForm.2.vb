@@ -26,6 +26,8 @@ Partial Public Class MainForm
 
     Public Sub New()
         InitializeComponent()
+        SplitButton1.DropDownItems.AddRange(New ToolStripItem() {MenuItem1, MenuItem2, MenuItem3})
+        MainToolStrip.Items.Add(SplitButton1)
     End Sub
 
     Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -51,7 +53,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleAddFilesClick(sender As System.Object, e As System.EventArgs)
+    Private Sub HandleAddFilesClick(sender As System.Object, e As System.EventArgs) Handles HelpButton.Click
         SelectFiles()
         SizeLabel.Text = StringTable.GetString34()
     End Sub
@@ -61,12 +63,12 @@ Partial Public Class MainForm
         SizeLabel.Text = StringTable.GetString34()
     End Sub
 
-    Private Sub HandleAddFilesMenu(sender As System.Object, e As System.EventArgs)
+    Private Sub HandleAddFilesMenu(sender As System.Object, e As System.EventArgs) Handles OpenButton.Click
         SelectFiles()
         SizeLabel.Text = StringTable.GetString34()
     End Sub
 
-    Private Sub HandleAddFolderMenu(sender As System.Object, e As System.EventArgs)
+    Private Sub HandleAddFolderMenu(sender As System.Object, e As System.EventArgs) Handles ClearEmailsButton.Click
         SelectFolder()
         SizeLabel.Text = StringTable.GetString34()
     End Sub
@@ -282,7 +284,7 @@ SkipFileToDelete:
 
     End Sub
 
-    Private Sub HandleRefreshClick(sender As System.Object, e As System.EventArgs)
+    Private Sub HandleRefreshClick(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         ScanFolder()
     End Sub
 
@@ -424,11 +426,11 @@ SkipFileToDelete:
 
     End Sub
 
-    Private Sub HandleWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub HandleWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         ProcessSelectedFiles()
     End Sub
 
-    Private Sub HandleStartClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleStartClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterOkButton.Click
         SizeLabel.Text = StringTable.GetString394()
         RightPanel.Visible = True
         System.Windows.Forms.Application.DoEvents()
@@ -441,11 +443,11 @@ SkipFileToDelete:
         ClearAllItems()
     End Sub
 
-    Private Sub HandleRemoveSelectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleRemoveSelectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         RemoveSelectedItems()
     End Sub
 
-    Private Sub HandleClearListClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleClearListClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterCancelButton.Click
         ClearAllItems()
     End Sub
 
@@ -511,7 +513,7 @@ SkipFileToDelete:
 
     End Sub
 
-    Private Sub HandleShowHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleShowHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click
         ShowHelpPanel()
     End Sub
 

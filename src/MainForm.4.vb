@@ -216,11 +216,11 @@ Partial Public Class MainForm
         End While
     End Sub
 
-    Private Sub OpenPanel(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FooterApplyButton.Click
         ShowPanel()
     End Sub
 
-    Private Sub OpenHomepage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenHomepage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
         System.Diagnostics.Process.Start(AppState.HomepageUrl)
     End Sub
 
@@ -228,7 +228,7 @@ Partial Public Class MainForm
         System.Diagnostics.Process.Start(AppState.HomepageUrl)
     End Sub
 
-    Private Sub OpenDocumentation(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenDocumentation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         System.Diagnostics.Process.Start(AppState.HomepageUrl)
     End Sub
 
@@ -247,16 +247,16 @@ Partial Public Class MainForm
         CloseComObject()
     End Sub
 
-    Private Sub StartOperation(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StartOperation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         ShowHelpPanel()
     End Sub
 
-    Private Sub ClosePanel(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClosePanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click, CancelButton.Click
 
         SwatchPanel.Visible = False
         TableLayoutPanel1.Enabled = True
     End Sub
-    Private Sub HideInfoPanel(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HideInfoPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Panel1.Visible = False
         TableLayoutPanel1.Enabled = True
@@ -273,7 +273,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ExitApplication(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExitApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
         Try
             Me.TableLayoutPanel1.Enabled = True
             ' Kill ends the process at once, so FormClosing and ConfirmClose do not run and no

@@ -31,7 +31,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub AskConfirmation(sender As Object, e As EventArgs)
+    Private Sub AskConfirmation(sender As Object, e As EventArgs) Handles BrowseButton.Click
         SizeLabel.Text = Resources.StringTable.GetString546()
         Dim dispMessage As MsgBoxResult
         dispMessage = MsgBox(Resources.StringTable.GetString547(), MsgBoxStyle.YesNo, Resources.StringTable.GetString548())
@@ -41,11 +41,11 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub HideNoticePanel(sender As Object, e As EventArgs)
+    Private Sub HideNoticePanel(sender As Object, e As EventArgs) Handles Button3.Click
         Panel9.Visible = False
     End Sub
 
-    Private Sub OnOptionTwoChanged(sender As Object, e As EventArgs)
+    Private Sub OnOptionTwoChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         ExclusiveCheck(CheckBox1)
     End Sub
 
@@ -58,7 +58,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnOptionOneChanged(sender As Object, e As EventArgs)
+    Private Sub OnOptionOneChanged(sender As Object, e As EventArgs) Handles ShowAlphaCheck.CheckedChanged
         If ShowAlphaCheck.Checked = True Then
             ShowHintsCheck.Checked = False
             CheckBox1.Checked = False
@@ -69,19 +69,19 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnOptionThreeChanged(sender As Object, e As EventArgs)
+    Private Sub OnOptionThreeChanged(sender As Object, e As EventArgs) Handles ShowHintsCheck.CheckedChanged
         If ShowHintsCheck.Checked = True Then
             ShowAlphaCheck.Checked = False
             CheckBox1.Checked = False
         End If
     End Sub
 
-    Private Sub OnRefreshClicked(sender As Object, e As EventArgs)
+    Private Sub OnRefreshClicked(sender As Object, e As EventArgs) Handles ApplyButton.Click
         Panel9.Visible = False
         SelectFolder()
     End Sub
 
-    Public Sub ResizeColumns()
+    Public Sub ResizeColumns() Handles Me.Resize
         On Error Resume Next
         ' Widths are fractions of the form width. At a width of 1000 they are 310, 210 and 150.
         ' Columns 1 and 4 keep their own widths. On Error Resume Next ignores a list with fewer
@@ -91,19 +91,19 @@ Partial Public Class MainForm
         FileList.Columns(3).Width = CInt(Width * 0.15)
     End Sub
 
-    Private Sub OnDoWork(sender As Object, e As DoWorkEventArgs)
+    Private Sub OnDoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         RunIfTargetExtension()
     End Sub
 
-    Private Sub OnHelpClicked(sender As Object, e As EventArgs)
+    Private Sub OnHelpClicked(sender As Object, e As EventArgs) Handles MenuItem3.Click
         ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
     End Sub
 
-    Private Sub OnAboutClicked(sender As Object, e As EventArgs)
+    Private Sub OnAboutClicked(sender As Object, e As EventArgs) Handles MenuItem1.Click
         ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
     End Sub
 
-    Private Sub PickBackColor(sender As Object, e As EventArgs)
+    Private Sub PickBackColor(sender As Object, e As EventArgs) Handles FirstButton.Click
         Dim colorPicker As ColorDialog = PaletteDialog
         ' Presetting the current colour means a cancelled dialog reapplies the existing colour.
         colorPicker.Color = BackColor
@@ -131,7 +131,7 @@ Partial Public Class MainForm
         SizeLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
-    Private Sub OnSortClicked(sender As Object, e As EventArgs)
+    Private Sub OnSortClicked(sender As Object, e As EventArgs) Handles ExportButton.Click
         ConfirmClearList(FileList, Resources.StringTable.GetString368())
     End Sub
 
@@ -147,11 +147,11 @@ Partial Public Class MainForm
         Close()
     End Sub
 
-    Private Sub OpenProjectPage(sender As Object, e As EventArgs)
+    Private Sub OpenProjectPage(sender As Object, e As EventArgs) Handles Label3.Click
         Process.Start(AppState.WEBSITE_URL)
     End Sub
 
-    Private Sub OpenSelectedLink(sender As Object, e As MouseEventArgs)
+    Private Sub OpenSelectedLink(sender As Object, e As MouseEventArgs) Handles FileList.MouseDoubleClick
         On Error Resume Next
         ' SubItems(4) holds the path to open. On Error Resume Next also covers an empty selection,
         ' where SelectedIndices(0) throws.
@@ -162,11 +162,11 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub HideStatusPanel(sender As Object, e As EventArgs)
+    Private Sub HideStatusPanel(sender As Object, e As EventArgs) Handles CancelButton2.Click
         NavigationPanel.Visible = False
     End Sub
 
-    Private Sub StartDownload(sender As Object, e As EventArgs)
+    Private Sub StartDownload(sender As Object, e As EventArgs) Handles ProcessButton.Click
         If FileList.Items.Count = 0 Then
             MsgBox(Resources.StringTable.GetString550(), MsgBoxStyle.OkOnly)
             Exit Sub
@@ -209,7 +209,7 @@ Partial Public Class MainForm
         SizeLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
-    Private Sub ToggleCustomName(sender As Object, e As EventArgs)
+    Private Sub ToggleCustomName(sender As Object, e As EventArgs) Handles TargetFolderCheckBox.CheckedChanged
         If TargetFolderCheckBox.Checked = True Then
             ' The custom-name and same-folder boxes are always set to opposite states. Custom
             ' naming clears and locks the filter box.
@@ -223,7 +223,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ToggleFolderOptions(sender As Object, e As EventArgs)
+    Private Sub ToggleFolderOptions(sender As Object, e As EventArgs) Handles SameFolderCheckBox.CheckedChanged
         If SameFolderCheckBox.Checked = True Then
             TargetFolderCheckBox.Checked = False
             ' Writing next to the source makes the target folder and the timestamped subfolder
@@ -241,13 +241,13 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub BrowseFolder(sender As Object, e As EventArgs)
+    Private Sub BrowseFolder(sender As Object, e As EventArgs) Handles TargetFolderButton.Click
         FolderBrowserDialog1.Description = Resources.StringTable.GetString554()
         FolderBrowserDialog1.ShowDialog()
         TargetFolderText.Text = FolderBrowserDialog1.SelectedPath
     End Sub
 
-    Private Sub AddItemToHistory(sender As Object, e As EventArgs)
+    Private Sub AddItemToHistory(sender As Object, e As EventArgs) Handles AddFontButton.Click
         ' Contains compares exact text, so names differing only in case are both added.
         If FontList.Items.Contains(FontNameCombo.Text) = False Then
             FontList.Items.Add(FontNameCombo.Text)
@@ -260,7 +260,7 @@ Partial Public Class MainForm
         RemoveSelectedItems()
     End Sub
 
-    Private Sub ShowSettings(sender As Object, e As System.EventArgs)
+    Private Sub ShowSettings(sender As Object, e As System.EventArgs) Handles SplitButton1.ButtonClick
         Core.AppWindows.GetSettingsWindow().ShowDialog()
     End Sub
 
@@ -280,7 +280,7 @@ Partial Public Class MainForm
         ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
     End Sub
 
-    Private Sub OnCancelWait(sender As Object, e As EventArgs)
+    Private Sub OnCancelWait(sender As Object, e As EventArgs) Handles MenuItem2.Click
         WaitForLoad()
     End Sub
 

@@ -5,7 +5,7 @@ Public Class SettingsForm
     Inherits Form
 
     Public Sub New()
-        Text = StringTable.GetString688()
+        Text = StringTable.GetString593()
         FormBorderStyle = FormBorderStyle.FixedDialog
         StartPosition = FormStartPosition.CenterParent
         Size = New Size(320, 140)

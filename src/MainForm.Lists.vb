@@ -21,4 +21,16 @@ Partial Public Class MainForm
             If CallByName(finder, StringTable.GetString422(), CallType.Method) = True Then AddItemToListSafe(FontList, fontName)
         Next
     End Sub
+
+    ''' <summary>
+    ''' Sorts the file list by the clicked column, ascending first and descending when the same
+    ''' column is clicked again.
+    ''' </summary>
+    Private Sub SortByColumn(ByVal sender As Object, ByVal e As ColumnClickEventArgs) Handles FileList.ColumnClick
+        Dim order As SortOrder = SortOrder.Ascending
+        If _sortColumn Is FileList.Columns(e.Column) AndAlso FileList.Sorting = SortOrder.Ascending Then order = SortOrder.Descending
+        _sortColumn = FileList.Columns(e.Column)
+        FileList.Sorting = order
+        FileList.ListViewItemSorter = New ListViewItemComparer(e.Column, order)
+    End Sub
 End Class
