@@ -286,8 +286,7 @@ Public Class WordReplacement
 End Class
 
 ''' <summary>
-''' Find and replace. Text is literal except ^? (any character), ^# (digit), ^$ (letter), ^^ (caret),
-''' ^p and ^t. With Format and a Font.Name a match must lie wholly in that font; an empty Text then
+''' Find and replace. Text is literal except ^? (any character) and ^^ (caret). With Format and a Font.Name a match must lie wholly in that font; an empty Text then
 ''' matches each run of characters in it.
 ''' </summary>
 Public Class WordFind
@@ -319,7 +318,7 @@ Public Class WordFind
     ''' whole story when it is collapsed.
     ''' </summary>
     Public Function Execute(Optional ByVal Replace As Integer = 0) As Boolean
-        _pattern = Parse(If(Text, ""), "?#$")
+        _pattern = Parse(If(Text, ""), "?")
         _fontFilter = If(Format, Font.Name, "")
         Found = False
         If _pattern.Count = 0 AndAlso _fontFilter = "" Then Return False
@@ -409,24 +408,23 @@ Public Class WordFind
         End If
         Dim newFormat As CharFormat = story.Formats(first)
         If changes Then newFormat = newFormat.Changed(font.Name, font.Size, font.SizeBi)
-        Dim matched As String = story.Text.Substring(first, last - first)
-        Dim text As String = String.Concat(Parse(value, "&").Select(Function(part) If(part = "^&", matched, part)))
+        Dim text As String = String.Concat(Parse(value, ""))
         newText.Append(text)
         newFormats.AddRange(Enumerable.Repeat(newFormat, text.Length))
     End Sub
 
     ''' <summary>
     ''' Splits a find or replacement text into characters, keeping the special ones named in
-    ''' specials as "^x" entries; ^^, ^p and ^t become a caret, a paragraph mark and a tab.
+    ''' specials as "^x" entries; ^^ becomes a caret.
     ''' </summary>
     Private Shared Function Parse(ByVal text As String, ByVal specials As String) As List(Of String)
         Dim parts As New List(Of String)
         Dim i As Integer = 0
         While i < text.Length
             Dim part As String = text(i)
-            If text(i) = "^"c AndAlso i + 1 < text.Length AndAlso (specials & "^pt").IndexOf(text(i + 1)) >= 0 Then
+            If text(i) = "^"c AndAlso i + 1 < text.Length AndAlso (specials & "^").IndexOf(text(i + 1)) >= 0 Then
                 i += 1
-                part = If(text(i) = "^"c, "^", If(text(i) = "p"c, vbCr, If(text(i) = "t"c, vbTab, "^" & text(i))))
+                part = If(text(i) = "^"c, "^", "^" & text(i))
             End If
             parts.Add(part)
             i += 1
@@ -460,8 +458,6 @@ Public Class WordFind
             Dim ok As Boolean
             Select Case _pattern(k)
                 Case "^?" : ok = Not WordStory.IsMark(c)
-                Case "^#" : ok = Char.IsDigit(c)
-                Case "^$" : ok = Char.IsLetter(c)
                 Case Else
                     Dim wanted As Char = _pattern(k)(0)
                     ok = c = wanted OrElse (Not MatchCase AndAlso Char.ToLowerInvariant(c) = Char.ToLowerInvariant(wanted))
