@@ -22,15 +22,19 @@ Partial Public Class MainForm
         Next
     End Sub
 
+    Dim _sortOrder As SortOrder
+
     ''' <summary>
-    ''' Sorts the file list by the clicked column, ascending first and descending when the same
-    ''' column is clicked again.
+    ''' Sorts the rows in the file list by the clicked column, ascending first and descending when
+    ''' the same column is clicked again. The list keeps no sorter, so rows added later go to the
+    ''' end, where AddListRow fills in their cells.
     ''' </summary>
     Private Sub SortByColumn(ByVal sender As Object, ByVal e As ColumnClickEventArgs) Handles FileList.ColumnClick
         Dim order As SortOrder = SortOrder.Ascending
-        If _sortColumn Is FileList.Columns(e.Column) AndAlso FileList.Sorting = SortOrder.Ascending Then order = SortOrder.Descending
+        If _sortColumn Is FileList.Columns(e.Column) AndAlso _sortOrder = SortOrder.Ascending Then order = SortOrder.Descending
         _sortColumn = FileList.Columns(e.Column)
-        FileList.Sorting = order
+        _sortOrder = order
         FileList.ListViewItemSorter = New ListViewItemComparer(e.Column, order)
+        FileList.ListViewItemSorter = Nothing
     End Sub
 End Class

@@ -220,7 +220,7 @@ Namespace Global.Resources
         Public Shared ReadOnly Property GetString601 As String = "SidebarPanel"
         Public Shared ReadOnly Property GetString602 As String = "FooterPanel"
         Public Shared ReadOnly Property GetString603 As String = "Label3"
-        Public Shared ReadOnly Property GetString604 As String = "Converts legacy Devanagari text to Unicode"
+        Public Shared ReadOnly Property GetString604 As String = "Project page"
         Public Shared ReadOnly Property GetString605 As String = "Button1"
         Public Shared ReadOnly Property GetString606 As String = "Close"
         Public Shared ReadOnly Property GetString607 As String = "Button2"

@@ -161,6 +161,24 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
+    Public Sub RowsAddedAfterASortGoToTheEndWithTheirOwnCellsAndConvert()
+        Ui.Run(Sub()
+                   Dim form As MainForm = Prepare(), folder As String = ListTests.NewFolder()
+                   For Each name As String In {"a.docx", "b.docx", "c.docx", "d.docx"}
+                       WriteDocx(Path.Combine(folder, name), "", "", "", Source, "Hkkjr")
+                   Next
+                   ListTests.AddFiles(form, folder, "b.docx", "a.docx")
+                   ListTests.Raise(form.FileList, "OnColumnClick", New ColumnClickEventArgs(0))
+                   Convert(form, folder, "d.docx", "c.docx")
+                   Assert.Equal({"a.docx", "b.docx", "d.docx", "c.docx"}, ListTests.Names(form))
+                   For Each item As ListViewItem In form.FileList.Items
+                       Assert.Equal(Path.Combine(folder, item.Text), item.SubItems(1).Text)
+                       Assert.Equal(Color.RoyalBlue, item.ForeColor)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StopAsksAndEndsTheRunAfterTheCurrentFile()
         Ui.Run(Sub()
                    Dim form As MainForm = Prepare(), folder As String = ListTests.NewFolder()

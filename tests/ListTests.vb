@@ -35,7 +35,7 @@ Public Class ListTests
         End Using
     End Sub
 
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+    Friend Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {args})
     End Sub
 
@@ -236,8 +236,6 @@ Public Class ListTests
                    Assert.Equal({"b.docx", "a.docx", "c.docx"}, Names(form))
                    Raise(form.FileList, "OnColumnClick", New ColumnClickEventArgs(2))
                    Assert.Equal({"c.docx", "a.docx", "b.docx"}, Names(form))
-                   form.FileList.ListViewItemSorter = Nothing
-                   form.FileList.Sorting = SortOrder.None
                End Sub)
     End Sub
 
