@@ -230,7 +230,7 @@ Class ListViewItemComparer
             If IsNumeric(textX) And IsNumeric(textY) Then
                 ' Comparing as numbers puts "9" before "10", where String.Compare would put "10"
                 ' first.
-                Return Val(textX).CompareTo(Val(textY))
+                Return CDbl(textX).CompareTo(CDbl(textY))
             ElseIf IsDate(textX) And IsDate(textY) Then
                 ' IsDate and Date.Parse both follow the current culture, so the date order depends
                 ' on the system's date format.
@@ -244,7 +244,7 @@ Class ListViewItemComparer
             If IsNumeric(textX) And IsNumeric(textY) Then
                 ' Descending swaps the arguments rather than negating the result, so equal values
                 ' still return 0.
-                Return Val(textY).CompareTo(Val(textX))
+                Return CDbl(textY).CompareTo(CDbl(textX))
             ElseIf IsDate(textX) And IsDate(textY) Then
                 Return Date.Parse(textY).CompareTo(Date.Parse(textX))
             Else

@@ -159,7 +159,7 @@ Partial Public Class MainForm
             Dim fileExtension As String = Mid(Path.GetExtension(file), 1, 3).ToLower
 
             Select Case fileExtension
-                Case StringTable.GetString378() Or StringTable.GetString379()
+                Case StringTable.GetString378(), StringTable.GetString379()
                     _includeFolders = True
                     AddListRow(FileList, 0, actualFileName, file)
             End Select

@@ -30,9 +30,10 @@ Partial Public Class MainForm
 			settings = Nothing
 		End If
 		Dim documents As Object = CallByName(_comObject, StringTable.GetString438(), CallType.Get)
-		' Opening and the reads up to the Try are outside the handler, so a failure here goes to
-		' the caller and the Finally below does not close anything.
+		' Only opening is outside the handler, so a failed open goes to the caller; once the file
+		' is open, a failure is shown in its row and the Finally below closes the document.
 		NewLateBinding.LateCall(documents, Nothing, StringTable.GetString439(), New Object() {_currentPath, False}, New String() {StringTable.GetString440(), StringTable.GetString441()}, Nothing, Nothing, True)
+		Try
 
 		Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), StringTable.GetString442())
 		' The same setting made at creation is checked again after opening and put back to False
@@ -50,7 +51,6 @@ Partial Public Class MainForm
 
 		' List columns used here: 2 holds the character count, 3 the status text, 4 the path of
 		' the copy.
-		Try
 
 			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(2), CStr(_totalChars))
 			If TargetFolderCheckBox.Checked = False Then

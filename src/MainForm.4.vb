@@ -135,7 +135,8 @@ Partial Public Class MainForm
 
         On Error Resume Next
 
-        While 5 > 3
+        ' As in WriteRows, a failed call ends the loop.
+        While Err.Number = 0
             With ObjMath.Find
                 .Text = Search
                 .Forward = True
@@ -177,9 +178,9 @@ Partial Public Class MainForm
 
         On Error Resume Next
 
-        ' The loop ends only when a search finds nothing. Each pass replaces one match, so
-        ' replacement text that itself matches Search keeps the loop running.
-        While 5 > 3
+        ' The loop ends when a search finds nothing or a call fails. Each pass replaces one match,
+        ' so replacement text that itself matches Search keeps the loop running.
+        While Err.Number = 0
             With ObjMath.Find
                 .Text = Search
                 .Forward = True

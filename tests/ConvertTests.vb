@@ -157,6 +157,9 @@ Public Class ConvertTests
                    Assert.DoesNotMatch("^$|^" & StringTable.GetString402() & "|^" & StringTable.GetString408(), Row(form, 0)(3))
                    Assert.Equal(Color.RoyalBlue, form.FileList.Items(1).ForeColor)
                    Assert.Equal("[Mangal]भारत", Read(Path.Combine(folder, "good_unicode.docx"))(0))
+                   ' A Word that stops answering fails every call: the reordering search ends instead of looping.
+                   Dim rows As Task = Task.Run(Sub() GetType(MainForm).GetMethod("WriteRows", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {"^?", "", "", "", "", New Object()}))
+                   Assert.True(rows.Wait(10000), "the search did not end")
                End Sub)
     End Sub
 

@@ -43,11 +43,13 @@ Public Class ListTests
     Public Sub AddFilesListsEachFileButWordLockFilesAndShowsTheCount()
         Ui.Run(Sub()
                    Dim form As MainForm = EmptyWindow()
-                   Dim folder As String = NewFolder("a.docx", "b.doc", "~$a.docx")
-                   AddFiles(form, folder, "a.docx", "~$a.docx", "b.doc")
-                   Assert.Equal({"a.docx", "b.doc"}, Names(form))
+                   Dim folder As String = NewFolder("a.docx", "b.doc", "~$a.docx", "c.txt")
+                   AddFiles(form, folder, "a.docx", "~$a.docx", "b.doc", "c.txt")
+                   Assert.Equal({"a.docx", "b.doc", "c.txt"}, Names(form))
                    Assert.Equal(Path.Combine(folder, "a.docx"), form.FileList.Items(0).SubItems(1).Text)
-                   Assert.Equal("2", form.StatusLabel.Text)
+                   ' Word files take the Word icon, other files the plain one.
+                   Assert.Equal({0, 0, 3}, form.FileList.Items.Cast(Of ListViewItem)().Select(Function(i) i.ImageIndex))
+                   Assert.Equal("3", form.StatusLabel.Text)
                    Assert.False(form.NavigationPanel.Visible)
                End Sub)
     End Sub

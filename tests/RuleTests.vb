@@ -15,6 +15,7 @@ Public Class RuleTests
         Dim down As New ListViewItemComparer(1, SortOrder.Descending)
         Assert.True(up.Compare(Row("9"), Row("10")) < 0)
         Assert.True(down.Compare(Row("9"), Row("10")) > 0)
+        Assert.True(up.Compare(Row("900"), Row("1,500")) < 0)
         Assert.True(up.Compare(Row("2026-01-02"), Row("2025-12-31")) > 0)
         Assert.True(down.Compare(Row("2026-01-02"), Row("2025-12-31")) < 0)
         Assert.True(up.Compare(Row("apple"), Row("banana")) < 0)
