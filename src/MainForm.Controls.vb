@@ -7,7 +7,7 @@ Partial Public Class MainForm
     Friend WithEvents TitleLabel As Label
     Friend WithEvents FontPanel As Panel
     Friend WithEvents TargetPanel As Panel
-    Friend WithEvents OverwriteCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents TimestampFolderCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents SameFolderCheckBox As System.Windows.Forms.CheckBox
     ''' <summary>
     ''' Shadows hides the inherited Form.CancelButton property, so through a MainForm reference this
@@ -29,13 +29,13 @@ Partial Public Class MainForm
     Friend WithEvents SavedPathHeader As System.Windows.Forms.ColumnHeader
     Friend WithEvents AddFontButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents MaintainFormattingCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents ClearEmailsButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AddFolderToolButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TypingErrorCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents MainSplitContainer As System.Windows.Forms.SplitContainer
     Friend WithEvents FontList As System.Windows.Forms.ListBox
     Friend WithEvents ThirdSeparator As ToolStripSeparator
     Friend WithEvents HeaderPanel As Panel
-    Friend WithEvents FirstButton As ToolStripButton
+    Friend WithEvents WindowColourToolButton As ToolStripButton
     ''' <summary>
     ''' These Private WithEvents fields are visible only inside MainForm, unlike the Friend fields
     ''' above, which other code in the assembly can reach.

@@ -84,7 +84,7 @@ Partial Public Class MainForm
 			NewLateBinding.LateCall(document, Nothing, StringTable.GetString448(), New Object() {_currentPath, False}, New String() {StringTable.GetString440(), StringTable.GetString441()}, Nothing, Nothing, True)
 
 			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), StringTable.GetString449())
-			If IncludeSubfoldersCheck.Checked = True Then LoadItems(document)
+			If AddDocumentFontsCheck.Checked = True Then LoadItems(document)
 			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), StringTable.GetString450())
 
 			If CallByName(CallByName(document, StringTable.GetString451(), CallType.Get), StringTable.GetString384(), CallType.Get) >= 1 Then

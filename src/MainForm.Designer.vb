@@ -10,16 +10,16 @@ Partial Class MainForm
         Me.StatusLabel1 = New ToolStripStatusLabel()
         Me.ProgressBar1 = New ToolStripProgressBar()
         Me.StatusLabel2 = New ToolStripStatusLabel()
-        Me.MenuItem1 = New ToolStripMenuItem()
-        Me.MenuItem2 = New ToolStripMenuItem()
-        Me.MenuItem3 = New ToolStripMenuItem()
+        Me.AboutItem = New ToolStripMenuItem()
+        Me.RegisterItem = New ToolStripMenuItem()
+        Me.HelpItem = New ToolStripMenuItem()
         Me.Label1 = New Label()
-        Me.Label2 = New Label()
+        Me.ExitLabel = New Label()
         Me.OpenFileDialog1 = New OpenFileDialog()
         Me.FolderBrowserDialog1 = New FolderBrowserDialog()
         Me.StatusStrip1 = New StatusStrip()
-        Me.ProgressLabel = New ToolStripStatusLabel()
-        Me.StatusLabel = New ToolStripStatusLabel()
+        Me.FileCountCaption = New ToolStripStatusLabel()
+        Me.FileCountLabel = New ToolStripStatusLabel()
         Me.SwatchPanel = New Panel()
         Me.HuePanel = New Panel()
         Me.SaturationPanel = New Panel()
@@ -33,17 +33,17 @@ Partial Class MainForm
         Me.PreviewLabel = New Label()
         Me.AlphaRadio = New RadioButton()
         Me.TintRadio = New RadioButton()
-        Me.Panel1 = New Panel()
+        Me.InformationPanel = New Panel()
         Me.ToolbarPanel = New Panel()
         Me.StatusPanel = New Panel()
         Me.SidebarPanel = New Panel()
         Me.FooterPanel = New Panel()
-        Me.Label3 = New Label()
+        Me.ProjectPageLabel = New Label()
         Me.StatusDividerPanel = New Panel()
-        Me.Button1 = New Button()
-        Me.Button2 = New Button()
+        Me.CloseInformationButton = New Button()
+        Me.DocumentationButton = New Button()
         Me.Panel2 = New Panel()
-        Me.Label4 = New Label()
+        Me.InformationTitleLabel = New Label()
         Me.Panel3 = New Panel()
         Me.Label5 = New Label()
         Me.Panel4 = New Panel()
@@ -64,9 +64,9 @@ Partial Class MainForm
         Me.Label17 = New Label()
         Me.Label18 = New Label()
         Me.Panel8 = New Panel()
-        Me.BackgroundWorker1 = New BackgroundWorker()
-        Me.BackgroundWorker2 = New BackgroundWorker()
-        Me.TableLayoutPanel1 = New TableLayoutPanel()
+        Me.AddFilesWorker = New BackgroundWorker()
+        Me.ConvertWorker = New BackgroundWorker()
+        Me.WindowLayout = New TableLayoutPanel()
         Me.DetailSplitter = New SplitContainer()
         Me.ButtonLayout = New TableLayoutPanel()
         Me.HeaderLabel = New Label()
@@ -74,51 +74,51 @@ Partial Class MainForm
         Me.LayoutPanel = New TableLayoutPanel()
         Me.FileList = New ListView()
         Me.FileNameColumn = New ColumnHeader()
-        Me.FileTypeColumn = New ColumnHeader()
-        Me.SizeColumn = New ColumnHeader()
-        Me.DateColumn = New ColumnHeader()
+        Me.FilePathColumn = New ColumnHeader()
+        Me.WordCountColumn = New ColumnHeader()
+        Me.StatusColumn = New ColumnHeader()
         Me.SavedPathHeader = New ColumnHeader()
         Me.LeftPanel = New Panel()
-        Me.FilterLayout = New TableLayoutPanel()
-        Me.FilterCancelButton = New Button()
-        Me.FilterOkButton = New Button()
-        Me.HelpButton = New Button()
-        Me.ResetButton = New Button()
-        Me.RightPanel = New Panel()
+        Me.FileButtonLayout = New TableLayoutPanel()
+        Me.ClearListButton = New Button()
+        Me.RemoveSelectedButton = New Button()
+        Me.SelectFilesButton = New Button()
+        Me.ConvertFilesButton = New Button()
+        Me.BusyPanel = New Panel()
         Me.RightDividerPanel = New Panel()
-        Me.BrowseButton = New Button()
+        Me.StopConvertButton = New Button()
         Me.RightTopBorderPanel = New Panel()
         Me.DetailsPanel = New Panel()
         Me.ContentPanel = New Panel()
         Me.ListPanel = New Panel()
         Me.PathLabel = New Label()
-        Me.CountLabel = New Label()
-        Me.SizeLabel = New Label()
+        Me.WaitLabel = New Label()
+        Me.ActivityLabel = New Label()
         Me.SideLayoutPanel = New TableLayoutPanel()
-        Me.MainLayout = New TableLayoutPanel()
+        Me.OptionsLayout = New TableLayoutPanel()
         Me.TypingErrorCheckBox = New CheckBox()
         Me.MaintainFormattingCheckBox = New CheckBox()
-        Me.IncludeSubfoldersCheck = New CheckBox()
-        Me.OptionOneCheck = New CheckBox()
-        Me.OptionTwoCheck = New CheckBox()
-        Me.HintLabel = New Label()
-        Me.FooterLabel = New Label()
-        Me.FooterLayout = New TableLayoutPanel()
-        Me.FooterApplyButton = New Button()
+        Me.AddDocumentFontsCheck = New CheckBox()
+        Me.OpenConvertPanelCheck = New CheckBox()
+        Me.ShowFolderOptionsCheck = New CheckBox()
+        Me.OptionsLabel = New Label()
+        Me.SourceFontsLabel = New Label()
+        Me.SourceFontsLayout = New TableLayoutPanel()
+        Me.InformationButton = New Button()
         Me.MainSplitContainer = New SplitContainer()
         Me.FontList = New ListBox()
         Me.HeaderPanel = New Panel()
         Me.MainToolStrip = New ToolStrip()
-        Me.OpenButton = New ToolStripButton()
-        Me.SaveButton = New ToolStripButton()
+        Me.AddFilesToolButton = New ToolStripButton()
+        Me.RemoveToolButton = New ToolStripButton()
         Me.FirstSeparator2 = New ToolStripSeparator()
-        Me.ExportButton = New ToolStripButton()
-        Me.ClearEmailsButton = New ToolStripButton()
+        Me.ClearListToolButton = New ToolStripButton()
+        Me.AddFolderToolButton = New ToolStripButton()
         Me.SecondSeparator2 = New ToolStripSeparator()
-        Me.RefreshButton = New ToolStripButton()
-        Me.FirstButton = New ToolStripButton()
+        Me.HomepageToolButton = New ToolStripButton()
+        Me.WindowColourToolButton = New ToolStripButton()
         Me.SecondSeparator = New ToolStripSeparator()
-        Me.CloseButton = New ToolStripButton()
+        Me.ConvertToolButton = New ToolStripButton()
         Me.FontLabel = New ToolStripLabel()
         Me.FontNameCombo = New ToolStripComboBox()
         Me.FirstSeparator = New ToolStripSeparator()
@@ -126,28 +126,28 @@ Partial Class MainForm
         Me.TargetFontLabel = New ToolStripLabel()
         Me.TargetFontCombo = New ToolStripComboBox()
         Me.ThirdSeparator = New ToolStripSeparator()
-        Me.Panel9 = New Panel()
-        Me.ColorGroup = New GroupBox()
-        Me.FormatCombo = New ComboBox()
-        Me.ShowAlphaCheck = New CheckBox()
-        Me.ApplyButton = New Button()
-        Me.RgbRadio = New RadioButton()
-        Me.HsvRadio = New RadioButton()
+        Me.FolderOptionsPanel = New Panel()
+        Me.PatternGroup = New GroupBox()
+        Me.PatternCombo = New ComboBox()
+        Me.PatternCheck = New CheckBox()
+        Me.ChooseOtherFolderButton = New Button()
+        Me.ThisFolderOnlyRadio = New RadioButton()
+        Me.SubfoldersRadio = New RadioButton()
         Me.PreviewPanel = New Panel()
-        Me.Label21 = New Label()
-        Me.Label20 = New Label()
-        Me.ShowHintsCheck = New CheckBox()
-        Me.CheckBox1 = New CheckBox()
+        Me.SelectedFolderLabel = New Label()
+        Me.SelectedFolderCaption = New Label()
+        Me.AllWordFilesCheck = New CheckBox()
+        Me.WordDocumentsCheck = New CheckBox()
         Me.Panel10 = New Panel()
         Me.Panel11 = New Panel()
         Me.Panel12 = New Panel()
         Me.Panel13 = New Panel()
         Me.Panel14 = New Panel()
         Me.Panel15 = New Panel()
-        Me.Button3 = New Button()
-        Me.Button4 = New Button()
+        Me.CancelFolderButton = New Button()
+        Me.AddFolderFilesButton = New Button()
         Me.Panel16 = New Panel()
-        Me.Label19 = New Label()
+        Me.FolderOptionsTitle = New Label()
         Me.NameColumn = New ColumnHeader()
         Me.ValueColumn = New ColumnHeader()
         Me.RedColumn = New ColumnHeader()
@@ -177,34 +177,34 @@ Partial Class MainForm
         Me.ExtraColumn = New ColumnHeader()
         Me.PaletteDialog = New ColorDialog()
         Me.SaveDialog = New SaveFileDialog()
-        Me.NavigationPanel = New Panel()
+        Me.ConvertPanel = New Panel()
         Me.TreePanel = New Panel()
         Me.SearchPanel = New Panel()
         Me.SettingsPanel2 = New Panel()
         Me.GroupPanel = New Panel()
         Me.InfoPanel = New Panel()
-        Me.InfoLabel = New Label()
-        Me.FilterTextBox = New TextBox()
+        Me.SuffixExampleLabel = New Label()
+        Me.NameSuffixText = New TextBox()
         Me.SuffixLabel = New Label()
         Me.SettingsPanel = New Panel()
         Me.TitleLabel = New Label()
         Me.FontPanel = New Panel()
         Me.TargetPanel = New Panel()
-        Me.OverwriteCheckBox = New CheckBox()
+        Me.TimestampFolderCheckBox = New CheckBox()
         Me.SameFolderCheckBox = New CheckBox()
-        Me.CancelButton2 = New Button()
+        Me.CancelConvertButton = New Button()
         Me.TargetFolderButton = New Button()
         Me.ProcessButton = New Button()
         Me.TargetFolderText = New TextBox()
         Me.TargetFolderCheckBox = New CheckBox()
-        Me.SplitButton1 = New ToolStripSplitButton()
+        Me.SettingsSplitButton = New ToolStripSplitButton()
         Me.OtpPanel = New Panel()
         Me.FirstLabel = New Label()
         Me.SecondLabel = New Label()
         Me.StatusStrip1.SuspendLayout()
         Me.SwatchPanel.SuspendLayout()
-        Me.Panel1.SuspendLayout()
-        Me.TableLayoutPanel1.SuspendLayout()
+        Me.InformationPanel.SuspendLayout()
+        Me.WindowLayout.SuspendLayout()
         CType(Me.DetailSplitter, ISupportInitialize).BeginInit()
         Me.DetailSplitter.Panel1.SuspendLayout()
         Me.DetailSplitter.Panel2.SuspendLayout()
@@ -216,19 +216,19 @@ Partial Class MainForm
         Me.MainSplitter.SuspendLayout()
         Me.LayoutPanel.SuspendLayout()
         Me.LeftPanel.SuspendLayout()
-        Me.FilterLayout.SuspendLayout()
-        Me.RightPanel.SuspendLayout()
+        Me.FileButtonLayout.SuspendLayout()
+        Me.BusyPanel.SuspendLayout()
         Me.SideLayoutPanel.SuspendLayout()
-        Me.MainLayout.SuspendLayout()
-        Me.FooterLayout.SuspendLayout()
+        Me.OptionsLayout.SuspendLayout()
+        Me.SourceFontsLayout.SuspendLayout()
         CType(Me.MainSplitContainer, ISupportInitialize).BeginInit()
         Me.MainSplitContainer.Panel1.SuspendLayout()
         Me.MainSplitContainer.SuspendLayout()
         Me.HeaderPanel.SuspendLayout()
         Me.MainToolStrip.SuspendLayout()
-        Me.Panel9.SuspendLayout()
-        Me.ColorGroup.SuspendLayout()
-        Me.NavigationPanel.SuspendLayout()
+        Me.FolderOptionsPanel.SuspendLayout()
+        Me.PatternGroup.SuspendLayout()
+        Me.ConvertPanel.SuspendLayout()
         Me.OtpPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -254,23 +254,23 @@ Partial Class MainForm
         Me.StatusLabel2.Size = New Size(81, 17)
         Me.StatusLabel2.Text = StringTable.GetString565()
         '
-        'MenuItem1
+        'AboutItem
         '
-        Me.MenuItem1.Name = StringTable.GetString566()
-        Me.MenuItem1.Size = New Size(152, 22)
-        Me.MenuItem1.Text = StringTable.GetString567()
+        Me.AboutItem.Name = StringTable.GetString566()
+        Me.AboutItem.Size = New Size(152, 22)
+        Me.AboutItem.Text = StringTable.GetString567()
         '
-        'MenuItem2
+        'RegisterItem
         '
-        Me.MenuItem2.Name = StringTable.GetString568()
-        Me.MenuItem2.Size = New Size(152, 22)
-        Me.MenuItem2.Text = StringTable.GetString51()
+        Me.RegisterItem.Name = StringTable.GetString568()
+        Me.RegisterItem.Size = New Size(152, 22)
+        Me.RegisterItem.Text = StringTable.GetString51()
         '
-        'MenuItem3
+        'HelpItem
         '
-        Me.MenuItem3.Name = StringTable.GetString569()
-        Me.MenuItem3.Size = New Size(152, 22)
-        Me.MenuItem3.Text = StringTable.GetString570()
+        Me.HelpItem.Name = StringTable.GetString569()
+        Me.HelpItem.Size = New Size(152, 22)
+        Me.HelpItem.Text = StringTable.GetString570()
         '
         'Label1
         '
@@ -282,15 +282,15 @@ Partial Class MainForm
         Me.Label1.Size = New Size(37, 24)
         Me.Label1.TabIndex = 19
         '
-        'Label2
+        'ExitLabel
         '
-        Me.Label2.BackColor = Color.Transparent
-        Me.Label2.Cursor = Cursors.Hand
-        Me.Label2.Location = New Point(1368, 13)
-        Me.Label2.Margin = New Padding(4, 0, 4, 0)
-        Me.Label2.Name = StringTable.GetString572()
-        Me.Label2.Size = New Size(37, 24)
-        Me.Label2.TabIndex = 18
+        Me.ExitLabel.BackColor = Color.Transparent
+        Me.ExitLabel.Cursor = Cursors.Hand
+        Me.ExitLabel.Location = New Point(1368, 13)
+        Me.ExitLabel.Margin = New Padding(4, 0, 4, 0)
+        Me.ExitLabel.Name = StringTable.GetString572()
+        Me.ExitLabel.Size = New Size(37, 24)
+        Me.ExitLabel.TabIndex = 18
         '
         'OpenFileDialog1
         '
@@ -305,7 +305,7 @@ Partial Class MainForm
         '
         Me.StatusStrip1.BackColor = Color.Transparent
         Me.StatusStrip1.Dock = DockStyle.Fill
-        Me.StatusStrip1.Items.AddRange(New ToolStripItem() {Me.ProgressLabel, Me.StatusLabel})
+        Me.StatusStrip1.Items.AddRange(New ToolStripItem() {Me.FileCountCaption, Me.FileCountLabel})
         Me.StatusStrip1.Location = New Point(0, 625)
         Me.StatusStrip1.Name = StringTable.GetString574()
         Me.StatusStrip1.Padding = New Padding(1, 0, 19, 0)
@@ -315,23 +315,23 @@ Partial Class MainForm
         Me.StatusStrip1.TabIndex = 77
         Me.StatusStrip1.Text = StringTable.GetString574()
         '
-        'ProgressLabel
+        'FileCountCaption
         '
-        Me.ProgressLabel.AutoSize = False
-        Me.ProgressLabel.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.ProgressLabel.Name = StringTable.GetString576()
-        Me.ProgressLabel.Size = New Size(60, 15)
-        Me.ProgressLabel.Text = StringTable.GetString577()
-        Me.ProgressLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.FileCountCaption.AutoSize = False
+        Me.FileCountCaption.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.FileCountCaption.Name = StringTable.GetString576()
+        Me.FileCountCaption.Size = New Size(60, 15)
+        Me.FileCountCaption.Text = StringTable.GetString577()
+        Me.FileCountCaption.TextAlign = ContentAlignment.MiddleLeft
         '
-        'StatusLabel
+        'FileCountLabel
         '
-        Me.StatusLabel.AutoSize = False
-        Me.StatusLabel.BorderSides = ToolStripStatusLabelBorderSides.Right
-        Me.StatusLabel.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.StatusLabel.Name = StringTable.GetString578()
-        Me.StatusLabel.Size = New Size(75, 15)
-        Me.StatusLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.FileCountLabel.AutoSize = False
+        Me.FileCountLabel.BorderSides = ToolStripStatusLabelBorderSides.Right
+        Me.FileCountLabel.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.FileCountLabel.Name = StringTable.GetString578()
+        Me.FileCountLabel.Size = New Size(75, 15)
+        Me.FileCountLabel.TextAlign = ContentAlignment.MiddleLeft
         '
         'SwatchPanel
         '
@@ -484,25 +484,25 @@ Partial Class MainForm
         Me.TintRadio.Text = StringTable.GetString597()
         Me.TintRadio.UseVisualStyleBackColor = True
         '
-        'Panel1
+        'InformationPanel
         '
-        Me.Panel1.BackColor = Color.WhiteSmoke
-        Me.Panel1.BorderStyle = BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.ToolbarPanel)
-        Me.Panel1.Controls.Add(Me.StatusPanel)
-        Me.Panel1.Controls.Add(Me.SidebarPanel)
-        Me.Panel1.Controls.Add(Me.FooterPanel)
-        Me.Panel1.Controls.Add(Me.Label3)
-        Me.Panel1.Controls.Add(Me.StatusDividerPanel)
-        Me.Panel1.Controls.Add(Me.Button1)
-        Me.Panel1.Controls.Add(Me.Button2)
-        Me.Panel1.Controls.Add(Me.Panel2)
-        Me.Panel1.Controls.Add(Me.Label4)
-        Me.Panel1.Location = New Point(106, 234)
-        Me.Panel1.Name = StringTable.GetString598()
-        Me.Panel1.Size = New Size(281, 135)
-        Me.Panel1.TabIndex = 108
-        Me.Panel1.Visible = False
+        Me.InformationPanel.BackColor = Color.WhiteSmoke
+        Me.InformationPanel.BorderStyle = BorderStyle.FixedSingle
+        Me.InformationPanel.Controls.Add(Me.ToolbarPanel)
+        Me.InformationPanel.Controls.Add(Me.StatusPanel)
+        Me.InformationPanel.Controls.Add(Me.SidebarPanel)
+        Me.InformationPanel.Controls.Add(Me.FooterPanel)
+        Me.InformationPanel.Controls.Add(Me.ProjectPageLabel)
+        Me.InformationPanel.Controls.Add(Me.StatusDividerPanel)
+        Me.InformationPanel.Controls.Add(Me.CloseInformationButton)
+        Me.InformationPanel.Controls.Add(Me.DocumentationButton)
+        Me.InformationPanel.Controls.Add(Me.Panel2)
+        Me.InformationPanel.Controls.Add(Me.InformationTitleLabel)
+        Me.InformationPanel.Location = New Point(106, 234)
+        Me.InformationPanel.Name = StringTable.GetString598()
+        Me.InformationPanel.Size = New Size(281, 135)
+        Me.InformationPanel.TabIndex = 108
+        Me.InformationPanel.Visible = False
         '
         'ToolbarPanel
         '
@@ -544,16 +544,16 @@ Partial Class MainForm
         Me.FooterPanel.Size = New Size(3, 133)
         Me.FooterPanel.TabIndex = 67
         '
-        'Label3
+        'ProjectPageLabel
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Font = New Font(StringTable.GetString583(), 11.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.ForeColor = Color.Indigo
-        Me.Label3.Location = New Point(49, 52)
-        Me.Label3.Name = StringTable.GetString603()
-        Me.Label3.Size = New Size(153, 20)
-        Me.Label3.TabIndex = 32
-        Me.Label3.Text = StringTable.GetString604()
+        Me.ProjectPageLabel.AutoSize = True
+        Me.ProjectPageLabel.Font = New Font(StringTable.GetString583(), 11.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.ProjectPageLabel.ForeColor = Color.Indigo
+        Me.ProjectPageLabel.Location = New Point(49, 52)
+        Me.ProjectPageLabel.Name = StringTable.GetString603()
+        Me.ProjectPageLabel.Size = New Size(153, 20)
+        Me.ProjectPageLabel.TabIndex = 32
+        Me.ProjectPageLabel.Text = StringTable.GetString604()
         '
         'StatusDividerPanel
         '
@@ -564,27 +564,27 @@ Partial Class MainForm
         Me.StatusDividerPanel.Size = New Size(252, 1)
         Me.StatusDividerPanel.TabIndex = 31
         '
-        'Button1
+        'CloseInformationButton
         '
-        Me.Button1.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = Color.Maroon
-        Me.Button1.Location = New Point(145, 95)
-        Me.Button1.Name = StringTable.GetString605()
-        Me.Button1.Size = New Size(50, 22)
-        Me.Button1.TabIndex = 30
-        Me.Button1.Text = StringTable.GetString606()
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.CloseInformationButton.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.CloseInformationButton.ForeColor = Color.Maroon
+        Me.CloseInformationButton.Location = New Point(145, 95)
+        Me.CloseInformationButton.Name = StringTable.GetString605()
+        Me.CloseInformationButton.Size = New Size(50, 22)
+        Me.CloseInformationButton.TabIndex = 30
+        Me.CloseInformationButton.Text = StringTable.GetString606()
+        Me.CloseInformationButton.UseVisualStyleBackColor = True
         '
-        'Button2
+        'DocumentationButton
         '
-        Me.Button2.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.ForeColor = Color.Maroon
-        Me.Button2.Location = New Point(82, 95)
-        Me.Button2.Name = StringTable.GetString607()
-        Me.Button2.Size = New Size(61, 22)
-        Me.Button2.TabIndex = 29
-        Me.Button2.Text = StringTable.GetString608()
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.DocumentationButton.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.DocumentationButton.ForeColor = Color.Maroon
+        Me.DocumentationButton.Location = New Point(82, 95)
+        Me.DocumentationButton.Name = StringTable.GetString607()
+        Me.DocumentationButton.Size = New Size(61, 22)
+        Me.DocumentationButton.TabIndex = 29
+        Me.DocumentationButton.Text = StringTable.GetString608()
+        Me.DocumentationButton.UseVisualStyleBackColor = True
         '
         'Panel2
         '
@@ -595,18 +595,18 @@ Partial Class MainForm
         Me.Panel2.Size = New Size(254, 1)
         Me.Panel2.TabIndex = 5
         '
-        'Label4
+        'InformationTitleLabel
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.Font = New Font(StringTable.GetString583(), 15.75!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.ForeColor = Color.Maroon
-        Me.Label4.Image = CType(ImageResources.ReportImage, Image)
-        Me.Label4.ImageAlign = ContentAlignment.MiddleLeft
-        Me.Label4.Location = New Point(14, 6)
-        Me.Label4.Name = StringTable.GetString610()
-        Me.Label4.Size = New Size(194, 27)
-        Me.Label4.TabIndex = 4
-        Me.Label4.Text = StringTable.GetString611()
+        Me.InformationTitleLabel.AutoSize = True
+        Me.InformationTitleLabel.Font = New Font(StringTable.GetString583(), 15.75!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.InformationTitleLabel.ForeColor = Color.Maroon
+        Me.InformationTitleLabel.Image = CType(ImageResources.ReportImage, Image)
+        Me.InformationTitleLabel.ImageAlign = ContentAlignment.MiddleLeft
+        Me.InformationTitleLabel.Location = New Point(14, 6)
+        Me.InformationTitleLabel.Name = StringTable.GetString610()
+        Me.InformationTitleLabel.Size = New Size(194, 27)
+        Me.InformationTitleLabel.TabIndex = 4
+        Me.InformationTitleLabel.Text = StringTable.GetString611()
         '
         'Panel3
         '
@@ -819,24 +819,24 @@ Partial Class MainForm
         Me.Panel8.Size = New Size(270, 1)
         Me.Panel8.TabIndex = 13
         '
-        'TableLayoutPanel1
+        'WindowLayout
         '
-        Me.TableLayoutPanel1.ColumnCount = 1
-        Me.TableLayoutPanel1.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel1.Controls.Add(Me.StatusStrip1, 0, 2)
-        Me.TableLayoutPanel1.Controls.Add(Me.DetailSplitter, 0, 1)
-        Me.TableLayoutPanel1.Controls.Add(Me.HeaderPanel, 0, 0)
-        Me.TableLayoutPanel1.Dock = DockStyle.Fill
-        Me.TableLayoutPanel1.GrowStyle = TableLayoutPanelGrowStyle.FixedSize
-        Me.TableLayoutPanel1.Location = New Point(0, 0)
-        Me.TableLayoutPanel1.Name = StringTable.GetString640()
-        Me.TableLayoutPanel1.RowCount = 3
-        Me.TableLayoutPanel1.RowStyles.Add(New RowStyle(SizeType.Absolute, 31.0!))
-        Me.TableLayoutPanel1.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel1.RowStyles.Add(New RowStyle(SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel1.RowStyles.Add(New RowStyle(SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel1.Size = New Size(1012, 645)
-        Me.TableLayoutPanel1.TabIndex = 109
+        Me.WindowLayout.ColumnCount = 1
+        Me.WindowLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.WindowLayout.Controls.Add(Me.StatusStrip1, 0, 2)
+        Me.WindowLayout.Controls.Add(Me.DetailSplitter, 0, 1)
+        Me.WindowLayout.Controls.Add(Me.HeaderPanel, 0, 0)
+        Me.WindowLayout.Dock = DockStyle.Fill
+        Me.WindowLayout.GrowStyle = TableLayoutPanelGrowStyle.FixedSize
+        Me.WindowLayout.Location = New Point(0, 0)
+        Me.WindowLayout.Name = StringTable.GetString640()
+        Me.WindowLayout.RowCount = 3
+        Me.WindowLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, 31.0!))
+        Me.WindowLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
+        Me.WindowLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, 20.0!))
+        Me.WindowLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, 20.0!))
+        Me.WindowLayout.Size = New Size(1012, 645)
+        Me.WindowLayout.TabIndex = 109
         '
         'DetailSplitter
         '
@@ -923,7 +923,7 @@ Partial Class MainForm
         '
         'FileList
         '
-        Me.FileList.Columns.AddRange(New ColumnHeader() {Me.FileNameColumn, Me.FileTypeColumn, Me.SizeColumn, Me.DateColumn, Me.SavedPathHeader})
+        Me.FileList.Columns.AddRange(New ColumnHeader() {Me.FileNameColumn, Me.FilePathColumn, Me.WordCountColumn, Me.StatusColumn, Me.SavedPathHeader})
         Me.FileList.Dock = DockStyle.Fill
         Me.FileList.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Me.FileList.FullRowSelect = True
@@ -941,20 +941,20 @@ Partial Class MainForm
         Me.FileNameColumn.Text = StringTable.GetString648()
         Me.FileNameColumn.Width = 225
         '
-        'FileTypeColumn
+        'FilePathColumn
         '
-        Me.FileTypeColumn.Text = StringTable.GetString649()
-        Me.FileTypeColumn.Width = 0
+        Me.FilePathColumn.Text = StringTable.GetString649()
+        Me.FilePathColumn.Width = 0
         '
-        'SizeColumn
+        'WordCountColumn
         '
-        Me.SizeColumn.Text = StringTable.GetString650()
-        Me.SizeColumn.Width = 98
+        Me.WordCountColumn.Text = StringTable.GetString650()
+        Me.WordCountColumn.Width = 98
         '
-        'DateColumn
+        'StatusColumn
         '
-        Me.DateColumn.Text = StringTable.GetString651()
-        Me.DateColumn.Width = 201
+        Me.StatusColumn.Text = StringTable.GetString651()
+        Me.StatusColumn.Width = 201
         '
         'SavedPathHeader
         '
@@ -963,119 +963,119 @@ Partial Class MainForm
         '
         'LeftPanel
         '
-        Me.LeftPanel.Controls.Add(Me.FilterLayout)
-        Me.LeftPanel.Controls.Add(Me.RightPanel)
+        Me.LeftPanel.Controls.Add(Me.FileButtonLayout)
+        Me.LeftPanel.Controls.Add(Me.BusyPanel)
         Me.LeftPanel.Dock = DockStyle.Fill
         Me.LeftPanel.Location = New Point(0, 0)
         Me.LeftPanel.Name = StringTable.GetString653()
         Me.LeftPanel.Size = New Size(652, 44)
         Me.LeftPanel.TabIndex = 0
         '
-        'FilterLayout
+        'FileButtonLayout
         '
-        Me.FilterLayout.ColumnCount = 4
-        Me.FilterLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 22.33607!))
-        Me.FilterLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 23.56557!))
-        Me.FilterLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 22.04409!))
-        Me.FilterLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 32.26453!))
-        Me.FilterLayout.Controls.Add(Me.FilterCancelButton, 0, 0)
-        Me.FilterLayout.Controls.Add(Me.FilterOkButton, 0, 0)
-        Me.FilterLayout.Controls.Add(Me.HelpButton, 0, 0)
-        Me.FilterLayout.Controls.Add(Me.ResetButton, 3, 0)
-        Me.FilterLayout.Dock = DockStyle.Fill
-        Me.FilterLayout.Location = New Point(0, 0)
-        Me.FilterLayout.Name = StringTable.GetString1()
-        Me.FilterLayout.RowCount = 1
-        Me.FilterLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
-        Me.FilterLayout.Size = New Size(652, 44)
-        Me.FilterLayout.TabIndex = 111
+        Me.FileButtonLayout.ColumnCount = 4
+        Me.FileButtonLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 22.33607!))
+        Me.FileButtonLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 23.56557!))
+        Me.FileButtonLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 22.04409!))
+        Me.FileButtonLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 32.26453!))
+        Me.FileButtonLayout.Controls.Add(Me.ClearListButton, 0, 0)
+        Me.FileButtonLayout.Controls.Add(Me.RemoveSelectedButton, 0, 0)
+        Me.FileButtonLayout.Controls.Add(Me.SelectFilesButton, 0, 0)
+        Me.FileButtonLayout.Controls.Add(Me.ConvertFilesButton, 3, 0)
+        Me.FileButtonLayout.Dock = DockStyle.Fill
+        Me.FileButtonLayout.Location = New Point(0, 0)
+        Me.FileButtonLayout.Name = StringTable.GetString1()
+        Me.FileButtonLayout.RowCount = 1
+        Me.FileButtonLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
+        Me.FileButtonLayout.Size = New Size(652, 44)
+        Me.FileButtonLayout.TabIndex = 111
         '
-        'FilterCancelButton
+        'ClearListButton
         '
-        Me.FilterCancelButton.Dock = DockStyle.Fill
-        Me.FilterCancelButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.FilterCancelButton.ForeColor = Color.Indigo
-        Me.FilterCancelButton.Image = CType(ImageResources.ToolImage, Image)
-        Me.FilterCancelButton.Location = New Point(301, 3)
-        Me.FilterCancelButton.Name = StringTable.GetString654()
-        Me.FilterCancelButton.Size = New Size(137, 38)
-        Me.FilterCancelButton.TabIndex = 14
-        Me.FilterCancelButton.Text = StringTable.GetString655()
-        Me.FilterCancelButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        Me.FilterCancelButton.UseVisualStyleBackColor = True
+        Me.ClearListButton.Dock = DockStyle.Fill
+        Me.ClearListButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearListButton.ForeColor = Color.Indigo
+        Me.ClearListButton.Image = CType(ImageResources.ToolImage, Image)
+        Me.ClearListButton.Location = New Point(301, 3)
+        Me.ClearListButton.Name = StringTable.GetString654()
+        Me.ClearListButton.Size = New Size(137, 38)
+        Me.ClearListButton.TabIndex = 14
+        Me.ClearListButton.Text = StringTable.GetString655()
+        Me.ClearListButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        Me.ClearListButton.UseVisualStyleBackColor = True
         '
-        'FilterOkButton
+        'RemoveSelectedButton
         '
-        Me.FilterOkButton.BackColor = SystemColors.Control
-        Me.FilterOkButton.Dock = DockStyle.Fill
-        Me.FilterOkButton.FlatAppearance.BorderColor = Color.Silver
-        Me.FilterOkButton.FlatAppearance.MouseOverBackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.FilterOkButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.FilterOkButton.ForeColor = Color.Indigo
-        Me.FilterOkButton.Image = CType(ImageResources.DeleteImage, Image)
-        Me.FilterOkButton.Location = New Point(148, 3)
-        Me.FilterOkButton.Name = StringTable.GetString656()
-        Me.FilterOkButton.Size = New Size(147, 38)
-        Me.FilterOkButton.TabIndex = 11
-        Me.FilterOkButton.Text = StringTable.GetString657()
-        Me.FilterOkButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        Me.FilterOkButton.UseVisualStyleBackColor = True
+        Me.RemoveSelectedButton.BackColor = SystemColors.Control
+        Me.RemoveSelectedButton.Dock = DockStyle.Fill
+        Me.RemoveSelectedButton.FlatAppearance.BorderColor = Color.Silver
+        Me.RemoveSelectedButton.FlatAppearance.MouseOverBackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.RemoveSelectedButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.RemoveSelectedButton.ForeColor = Color.Indigo
+        Me.RemoveSelectedButton.Image = CType(ImageResources.DeleteImage, Image)
+        Me.RemoveSelectedButton.Location = New Point(148, 3)
+        Me.RemoveSelectedButton.Name = StringTable.GetString656()
+        Me.RemoveSelectedButton.Size = New Size(147, 38)
+        Me.RemoveSelectedButton.TabIndex = 11
+        Me.RemoveSelectedButton.Text = StringTable.GetString657()
+        Me.RemoveSelectedButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        Me.RemoveSelectedButton.UseVisualStyleBackColor = True
         '
-        'HelpButton
+        'SelectFilesButton
         '
-        Me.HelpButton.AutoEllipsis = True
-        Me.HelpButton.BackColor = SystemColors.Control
-        Me.HelpButton.BackgroundImageLayout = ImageLayout.Center
-        Me.HelpButton.Dock = DockStyle.Fill
-        Me.HelpButton.FlatAppearance.BorderColor = Color.Silver
-        Me.HelpButton.FlatAppearance.MouseOverBackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.HelpButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.ForeColor = Color.Indigo
-        Me.HelpButton.Image = CType(resources.GetObject(StringTable.GetString658()), Image)
-        Me.HelpButton.Location = New Point(3, 3)
-        Me.HelpButton.Name = StringTable.GetString659()
-        Me.HelpButton.Size = New Size(139, 38)
-        Me.HelpButton.TabIndex = 10
-        Me.HelpButton.Tag = StringTable.GetString34()
-        Me.HelpButton.Text = StringTable.GetString660()
-        Me.HelpButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        Me.HelpButton.UseMnemonic = False
-        Me.HelpButton.UseVisualStyleBackColor = True
+        Me.SelectFilesButton.AutoEllipsis = True
+        Me.SelectFilesButton.BackColor = SystemColors.Control
+        Me.SelectFilesButton.BackgroundImageLayout = ImageLayout.Center
+        Me.SelectFilesButton.Dock = DockStyle.Fill
+        Me.SelectFilesButton.FlatAppearance.BorderColor = Color.Silver
+        Me.SelectFilesButton.FlatAppearance.MouseOverBackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.SelectFilesButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.SelectFilesButton.ForeColor = Color.Indigo
+        Me.SelectFilesButton.Image = CType(resources.GetObject(StringTable.GetString658()), Image)
+        Me.SelectFilesButton.Location = New Point(3, 3)
+        Me.SelectFilesButton.Name = StringTable.GetString659()
+        Me.SelectFilesButton.Size = New Size(139, 38)
+        Me.SelectFilesButton.TabIndex = 10
+        Me.SelectFilesButton.Tag = StringTable.GetString34()
+        Me.SelectFilesButton.Text = StringTable.GetString660()
+        Me.SelectFilesButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        Me.SelectFilesButton.UseMnemonic = False
+        Me.SelectFilesButton.UseVisualStyleBackColor = True
         '
-        'ResetButton
+        'ConvertFilesButton
         '
-        Me.ResetButton.Dock = DockStyle.Fill
-        Me.ResetButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.ResetButton.ForeColor = Color.Indigo
-        Me.ResetButton.Image = CType(ImageResources.AddImage, Image)
-        Me.ResetButton.ImageAlign = ContentAlignment.MiddleRight
-        Me.ResetButton.Location = New Point(444, 3)
-        Me.ResetButton.Name = StringTable.GetString661()
-        Me.ResetButton.Size = New Size(205, 38)
-        Me.ResetButton.TabIndex = 13
-        Me.ResetButton.Text = StringTable.GetString662()
-        Me.ResetButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        Me.ResetButton.UseVisualStyleBackColor = True
+        Me.ConvertFilesButton.Dock = DockStyle.Fill
+        Me.ConvertFilesButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.ConvertFilesButton.ForeColor = Color.Indigo
+        Me.ConvertFilesButton.Image = CType(ImageResources.AddImage, Image)
+        Me.ConvertFilesButton.ImageAlign = ContentAlignment.MiddleRight
+        Me.ConvertFilesButton.Location = New Point(444, 3)
+        Me.ConvertFilesButton.Name = StringTable.GetString661()
+        Me.ConvertFilesButton.Size = New Size(205, 38)
+        Me.ConvertFilesButton.TabIndex = 13
+        Me.ConvertFilesButton.Text = StringTable.GetString662()
+        Me.ConvertFilesButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        Me.ConvertFilesButton.UseVisualStyleBackColor = True
         '
-        'RightPanel
+        'BusyPanel
         '
-        Me.RightPanel.BackColor = Color.White
-        Me.RightPanel.Controls.Add(Me.RightDividerPanel)
-        Me.RightPanel.Controls.Add(Me.BrowseButton)
-        Me.RightPanel.Controls.Add(Me.RightTopBorderPanel)
-        Me.RightPanel.Controls.Add(Me.DetailsPanel)
-        Me.RightPanel.Controls.Add(Me.ContentPanel)
-        Me.RightPanel.Controls.Add(Me.ListPanel)
-        Me.RightPanel.Controls.Add(Me.PathLabel)
-        Me.RightPanel.Controls.Add(Me.CountLabel)
-        Me.RightPanel.Controls.Add(Me.SizeLabel)
-        Me.RightPanel.Dock = DockStyle.Fill
-        Me.RightPanel.Location = New Point(0, 0)
-        Me.RightPanel.Margin = New Padding(4, 3, 4, 3)
-        Me.RightPanel.Name = StringTable.GetString663()
-        Me.RightPanel.Size = New Size(652, 44)
-        Me.RightPanel.TabIndex = 112
-        Me.RightPanel.Visible = False
+        Me.BusyPanel.BackColor = Color.White
+        Me.BusyPanel.Controls.Add(Me.RightDividerPanel)
+        Me.BusyPanel.Controls.Add(Me.StopConvertButton)
+        Me.BusyPanel.Controls.Add(Me.RightTopBorderPanel)
+        Me.BusyPanel.Controls.Add(Me.DetailsPanel)
+        Me.BusyPanel.Controls.Add(Me.ContentPanel)
+        Me.BusyPanel.Controls.Add(Me.ListPanel)
+        Me.BusyPanel.Controls.Add(Me.PathLabel)
+        Me.BusyPanel.Controls.Add(Me.WaitLabel)
+        Me.BusyPanel.Controls.Add(Me.ActivityLabel)
+        Me.BusyPanel.Dock = DockStyle.Fill
+        Me.BusyPanel.Location = New Point(0, 0)
+        Me.BusyPanel.Margin = New Padding(4, 3, 4, 3)
+        Me.BusyPanel.Name = StringTable.GetString663()
+        Me.BusyPanel.Size = New Size(652, 44)
+        Me.BusyPanel.TabIndex = 112
+        Me.BusyPanel.Visible = False
         '
         'RightDividerPanel
         '
@@ -1086,17 +1086,17 @@ Partial Class MainForm
         Me.RightDividerPanel.Size = New Size(1, 32)
         Me.RightDividerPanel.TabIndex = 72
         '
-        'BrowseButton
+        'StopConvertButton
         '
-        Me.BrowseButton.Font = New Font(StringTable.GetString9(), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.BrowseButton.ForeColor = Color.DarkRed
-        Me.BrowseButton.Location = New Point(120, 5)
-        Me.BrowseButton.Margin = New Padding(4, 3, 4, 3)
-        Me.BrowseButton.Name = StringTable.GetString665()
-        Me.BrowseButton.Size = New Size(87, 33)
-        Me.BrowseButton.TabIndex = 13
-        Me.BrowseButton.Text = StringTable.GetString666()
-        Me.BrowseButton.UseVisualStyleBackColor = True
+        Me.StopConvertButton.Font = New Font(StringTable.GetString9(), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.StopConvertButton.ForeColor = Color.DarkRed
+        Me.StopConvertButton.Location = New Point(120, 5)
+        Me.StopConvertButton.Margin = New Padding(4, 3, 4, 3)
+        Me.StopConvertButton.Name = StringTable.GetString665()
+        Me.StopConvertButton.Size = New Size(87, 33)
+        Me.StopConvertButton.TabIndex = 13
+        Me.StopConvertButton.Text = StringTable.GetString666()
+        Me.StopConvertButton.UseVisualStyleBackColor = True
         '
         'RightTopBorderPanel
         '
@@ -1150,41 +1150,41 @@ Partial Class MainForm
         Me.PathLabel.Size = New Size(115, 16)
         Me.PathLabel.TabIndex = 23
         '
-        'CountLabel
+        'WaitLabel
         '
-        Me.CountLabel.BackColor = Color.Transparent
-        Me.CountLabel.Font = New Font(StringTable.GetString575(), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.CountLabel.ForeColor = Color.IndianRed
-        Me.CountLabel.ImageAlign = ContentAlignment.MiddleRight
-        Me.CountLabel.Location = New Point(4, 3)
-        Me.CountLabel.Margin = New Padding(4, 0, 4, 0)
-        Me.CountLabel.Name = StringTable.GetString672()
-        Me.CountLabel.Size = New Size(133, 16)
-        Me.CountLabel.TabIndex = 23
-        Me.CountLabel.Text = StringTable.GetString673()
+        Me.WaitLabel.BackColor = Color.Transparent
+        Me.WaitLabel.Font = New Font(StringTable.GetString575(), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.WaitLabel.ForeColor = Color.IndianRed
+        Me.WaitLabel.ImageAlign = ContentAlignment.MiddleRight
+        Me.WaitLabel.Location = New Point(4, 3)
+        Me.WaitLabel.Margin = New Padding(4, 0, 4, 0)
+        Me.WaitLabel.Name = StringTable.GetString672()
+        Me.WaitLabel.Size = New Size(133, 16)
+        Me.WaitLabel.TabIndex = 23
+        Me.WaitLabel.Text = StringTable.GetString673()
         '
-        'SizeLabel
+        'ActivityLabel
         '
-        Me.SizeLabel.AutoSize = True
-        Me.SizeLabel.BackColor = Color.Transparent
-        Me.SizeLabel.Font = New Font(StringTable.GetString575(), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.SizeLabel.ForeColor = Color.IndianRed
-        Me.SizeLabel.ImageAlign = ContentAlignment.MiddleRight
-        Me.SizeLabel.Location = New Point(237, 10)
-        Me.SizeLabel.Margin = New Padding(4, 0, 4, 0)
-        Me.SizeLabel.Name = StringTable.GetString674()
-        Me.SizeLabel.Size = New Size(84, 14)
-        Me.SizeLabel.TabIndex = 23
-        Me.SizeLabel.Text = StringTable.GetString403()
+        Me.ActivityLabel.AutoSize = True
+        Me.ActivityLabel.BackColor = Color.Transparent
+        Me.ActivityLabel.Font = New Font(StringTable.GetString575(), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.ActivityLabel.ForeColor = Color.IndianRed
+        Me.ActivityLabel.ImageAlign = ContentAlignment.MiddleRight
+        Me.ActivityLabel.Location = New Point(237, 10)
+        Me.ActivityLabel.Margin = New Padding(4, 0, 4, 0)
+        Me.ActivityLabel.Name = StringTable.GetString674()
+        Me.ActivityLabel.Size = New Size(84, 14)
+        Me.ActivityLabel.TabIndex = 23
+        Me.ActivityLabel.Text = StringTable.GetString403()
         '
         'SideLayoutPanel
         '
         Me.SideLayoutPanel.ColumnCount = 1
         Me.SideLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.SideLayoutPanel.Controls.Add(Me.MainLayout, 0, 3)
-        Me.SideLayoutPanel.Controls.Add(Me.HintLabel, 0, 2)
-        Me.SideLayoutPanel.Controls.Add(Me.FooterLabel, 0, 0)
-        Me.SideLayoutPanel.Controls.Add(Me.FooterLayout, 0, 4)
+        Me.SideLayoutPanel.Controls.Add(Me.OptionsLayout, 0, 3)
+        Me.SideLayoutPanel.Controls.Add(Me.OptionsLabel, 0, 2)
+        Me.SideLayoutPanel.Controls.Add(Me.SourceFontsLabel, 0, 0)
+        Me.SideLayoutPanel.Controls.Add(Me.SourceFontsLayout, 0, 4)
         Me.SideLayoutPanel.Controls.Add(Me.MainSplitContainer, 0, 1)
         Me.SideLayoutPanel.Dock = DockStyle.Fill
         Me.SideLayoutPanel.Location = New Point(0, 0)
@@ -1199,26 +1199,26 @@ Partial Class MainForm
         Me.SideLayoutPanel.Size = New Size(344, 588)
         Me.SideLayoutPanel.TabIndex = 110
         '
-        'MainLayout
+        'OptionsLayout
         '
-        Me.MainLayout.ColumnCount = 1
-        Me.MainLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.MainLayout.Controls.Add(Me.TypingErrorCheckBox, 0, 4)
-        Me.MainLayout.Controls.Add(Me.MaintainFormattingCheckBox, 0, 3)
-        Me.MainLayout.Controls.Add(Me.IncludeSubfoldersCheck, 0, 2)
-        Me.MainLayout.Controls.Add(Me.OptionOneCheck, 0, 0)
-        Me.MainLayout.Controls.Add(Me.OptionTwoCheck, 0, 1)
-        Me.MainLayout.Dock = DockStyle.Fill
-        Me.MainLayout.Location = New Point(3, 311)
-        Me.MainLayout.Name = StringTable.GetString676()
-        Me.MainLayout.RowCount = 5
-        Me.MainLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
-        Me.MainLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
-        Me.MainLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
-        Me.MainLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
-        Me.MainLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
-        Me.MainLayout.Size = New Size(338, 230)
-        Me.MainLayout.TabIndex = 18
+        Me.OptionsLayout.ColumnCount = 1
+        Me.OptionsLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.OptionsLayout.Controls.Add(Me.TypingErrorCheckBox, 0, 4)
+        Me.OptionsLayout.Controls.Add(Me.MaintainFormattingCheckBox, 0, 3)
+        Me.OptionsLayout.Controls.Add(Me.AddDocumentFontsCheck, 0, 2)
+        Me.OptionsLayout.Controls.Add(Me.OpenConvertPanelCheck, 0, 0)
+        Me.OptionsLayout.Controls.Add(Me.ShowFolderOptionsCheck, 0, 1)
+        Me.OptionsLayout.Dock = DockStyle.Fill
+        Me.OptionsLayout.Location = New Point(3, 311)
+        Me.OptionsLayout.Name = StringTable.GetString676()
+        Me.OptionsLayout.RowCount = 5
+        Me.OptionsLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
+        Me.OptionsLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
+        Me.OptionsLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
+        Me.OptionsLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
+        Me.OptionsLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 20.0!))
+        Me.OptionsLayout.Size = New Size(338, 230)
+        Me.OptionsLayout.TabIndex = 18
         '
         'TypingErrorCheckBox
         '
@@ -1248,111 +1248,111 @@ Partial Class MainForm
         Me.MaintainFormattingCheckBox.UseMnemonic = False
         Me.MaintainFormattingCheckBox.UseVisualStyleBackColor = True
         '
-        'IncludeSubfoldersCheck
+        'AddDocumentFontsCheck
         '
-        Me.IncludeSubfoldersCheck.Checked = True
-        Me.IncludeSubfoldersCheck.CheckState = CheckState.Checked
-        Me.IncludeSubfoldersCheck.Dock = DockStyle.Fill
-        Me.IncludeSubfoldersCheck.ForeColor = Color.Maroon
-        Me.IncludeSubfoldersCheck.Location = New Point(3, 95)
-        Me.IncludeSubfoldersCheck.Name = StringTable.GetString681()
-        Me.IncludeSubfoldersCheck.Size = New Size(332, 40)
-        Me.IncludeSubfoldersCheck.TabIndex = 17
-        Me.IncludeSubfoldersCheck.Text = StringTable.GetString682()
-        Me.IncludeSubfoldersCheck.UseMnemonic = False
-        Me.IncludeSubfoldersCheck.UseVisualStyleBackColor = True
+        Me.AddDocumentFontsCheck.Checked = True
+        Me.AddDocumentFontsCheck.CheckState = CheckState.Checked
+        Me.AddDocumentFontsCheck.Dock = DockStyle.Fill
+        Me.AddDocumentFontsCheck.ForeColor = Color.Maroon
+        Me.AddDocumentFontsCheck.Location = New Point(3, 95)
+        Me.AddDocumentFontsCheck.Name = StringTable.GetString681()
+        Me.AddDocumentFontsCheck.Size = New Size(332, 40)
+        Me.AddDocumentFontsCheck.TabIndex = 17
+        Me.AddDocumentFontsCheck.Text = StringTable.GetString682()
+        Me.AddDocumentFontsCheck.UseMnemonic = False
+        Me.AddDocumentFontsCheck.UseVisualStyleBackColor = True
         '
-        'OptionOneCheck
+        'OpenConvertPanelCheck
         '
-        Me.OptionOneCheck.AutoSize = True
-        Me.OptionOneCheck.Dock = DockStyle.Fill
-        Me.OptionOneCheck.ForeColor = Color.Maroon
-        Me.OptionOneCheck.Location = New Point(3, 3)
-        Me.OptionOneCheck.Name = StringTable.GetString683()
-        Me.OptionOneCheck.Size = New Size(332, 40)
-        Me.OptionOneCheck.TabIndex = 16
-        Me.OptionOneCheck.Text = StringTable.GetString684()
-        Me.OptionOneCheck.UseVisualStyleBackColor = True
+        Me.OpenConvertPanelCheck.AutoSize = True
+        Me.OpenConvertPanelCheck.Dock = DockStyle.Fill
+        Me.OpenConvertPanelCheck.ForeColor = Color.Maroon
+        Me.OpenConvertPanelCheck.Location = New Point(3, 3)
+        Me.OpenConvertPanelCheck.Name = StringTable.GetString683()
+        Me.OpenConvertPanelCheck.Size = New Size(332, 40)
+        Me.OpenConvertPanelCheck.TabIndex = 16
+        Me.OpenConvertPanelCheck.Text = StringTable.GetString684()
+        Me.OpenConvertPanelCheck.UseVisualStyleBackColor = True
         '
-        'OptionTwoCheck
+        'ShowFolderOptionsCheck
         '
-        Me.OptionTwoCheck.Checked = True
-        Me.OptionTwoCheck.CheckState = CheckState.Checked
-        Me.OptionTwoCheck.Dock = DockStyle.Fill
-        Me.OptionTwoCheck.ForeColor = Color.Maroon
-        Me.OptionTwoCheck.Location = New Point(3, 49)
-        Me.OptionTwoCheck.Name = StringTable.GetString685()
-        Me.OptionTwoCheck.Size = New Size(332, 40)
-        Me.OptionTwoCheck.TabIndex = 15
-        Me.OptionTwoCheck.Text = StringTable.GetString686()
-        Me.OptionTwoCheck.UseMnemonic = False
-        Me.OptionTwoCheck.UseVisualStyleBackColor = True
+        Me.ShowFolderOptionsCheck.Checked = True
+        Me.ShowFolderOptionsCheck.CheckState = CheckState.Checked
+        Me.ShowFolderOptionsCheck.Dock = DockStyle.Fill
+        Me.ShowFolderOptionsCheck.ForeColor = Color.Maroon
+        Me.ShowFolderOptionsCheck.Location = New Point(3, 49)
+        Me.ShowFolderOptionsCheck.Name = StringTable.GetString685()
+        Me.ShowFolderOptionsCheck.Size = New Size(332, 40)
+        Me.ShowFolderOptionsCheck.TabIndex = 15
+        Me.ShowFolderOptionsCheck.Text = StringTable.GetString686()
+        Me.ShowFolderOptionsCheck.UseMnemonic = False
+        Me.ShowFolderOptionsCheck.UseVisualStyleBackColor = True
         '
-        'HintLabel
+        'OptionsLabel
         '
-        Me.HintLabel.BackColor = Color.Transparent
-        Me.HintLabel.Dock = DockStyle.Fill
-        Me.HintLabel.Font = New Font(StringTable.GetString583(), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.HintLabel.ForeColor = Color.Firebrick
-        Me.HintLabel.Image = CType(ImageResources.ReplaceImage, Image)
-        Me.HintLabel.ImageAlign = ContentAlignment.MiddleLeft
-        Me.HintLabel.Location = New Point(4, 275)
-        Me.HintLabel.Margin = New Padding(4, 0, 4, 0)
-        Me.HintLabel.Name = StringTable.GetString687()
-        Me.HintLabel.Size = New Size(336, 33)
-        Me.HintLabel.TabIndex = 113
-        Me.HintLabel.Text = StringTable.GetString688()
-        Me.HintLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.OptionsLabel.BackColor = Color.Transparent
+        Me.OptionsLabel.Dock = DockStyle.Fill
+        Me.OptionsLabel.Font = New Font(StringTable.GetString583(), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.OptionsLabel.ForeColor = Color.Firebrick
+        Me.OptionsLabel.Image = CType(ImageResources.ReplaceImage, Image)
+        Me.OptionsLabel.ImageAlign = ContentAlignment.MiddleLeft
+        Me.OptionsLabel.Location = New Point(4, 275)
+        Me.OptionsLabel.Margin = New Padding(4, 0, 4, 0)
+        Me.OptionsLabel.Name = StringTable.GetString687()
+        Me.OptionsLabel.Size = New Size(336, 33)
+        Me.OptionsLabel.TabIndex = 113
+        Me.OptionsLabel.Text = StringTable.GetString688()
+        Me.OptionsLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'FooterLabel
+        'SourceFontsLabel
         '
-        Me.FooterLabel.BackColor = Color.Transparent
-        Me.FooterLabel.Dock = DockStyle.Fill
-        Me.FooterLabel.Font = New Font(StringTable.GetString583(), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.FooterLabel.ForeColor = Color.Firebrick
-        Me.FooterLabel.Image = CType(ImageResources.OutputImage, Image)
-        Me.FooterLabel.ImageAlign = ContentAlignment.MiddleLeft
-        Me.FooterLabel.Location = New Point(4, 0)
-        Me.FooterLabel.Margin = New Padding(4, 0, 4, 0)
-        Me.FooterLabel.Name = StringTable.GetString689()
-        Me.FooterLabel.Size = New Size(336, 32)
-        Me.FooterLabel.TabIndex = 111
-        Me.FooterLabel.Text = StringTable.GetString690()
-        Me.FooterLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.SourceFontsLabel.BackColor = Color.Transparent
+        Me.SourceFontsLabel.Dock = DockStyle.Fill
+        Me.SourceFontsLabel.Font = New Font(StringTable.GetString583(), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.SourceFontsLabel.ForeColor = Color.Firebrick
+        Me.SourceFontsLabel.Image = CType(ImageResources.OutputImage, Image)
+        Me.SourceFontsLabel.ImageAlign = ContentAlignment.MiddleLeft
+        Me.SourceFontsLabel.Location = New Point(4, 0)
+        Me.SourceFontsLabel.Margin = New Padding(4, 0, 4, 0)
+        Me.SourceFontsLabel.Name = StringTable.GetString689()
+        Me.SourceFontsLabel.Size = New Size(336, 32)
+        Me.SourceFontsLabel.TabIndex = 111
+        Me.SourceFontsLabel.Text = StringTable.GetString690()
+        Me.SourceFontsLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'FooterLayout
+        'SourceFontsLayout
         '
-        Me.FooterLayout.ColumnCount = 1
-        Me.FooterLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.FooterLayout.Controls.Add(Me.FooterApplyButton, 0, 0)
-        Me.FooterLayout.Dock = DockStyle.Fill
-        Me.FooterLayout.Location = New Point(3, 547)
-        Me.FooterLayout.Name = StringTable.GetString691()
-        Me.FooterLayout.RowCount = 1
-        Me.FooterLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
-        Me.FooterLayout.Size = New Size(338, 38)
-        Me.FooterLayout.TabIndex = 117
+        Me.SourceFontsLayout.ColumnCount = 1
+        Me.SourceFontsLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.SourceFontsLayout.Controls.Add(Me.InformationButton, 0, 0)
+        Me.SourceFontsLayout.Dock = DockStyle.Fill
+        Me.SourceFontsLayout.Location = New Point(3, 547)
+        Me.SourceFontsLayout.Name = StringTable.GetString691()
+        Me.SourceFontsLayout.RowCount = 1
+        Me.SourceFontsLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
+        Me.SourceFontsLayout.Size = New Size(338, 38)
+        Me.SourceFontsLayout.TabIndex = 117
         '
-        'FooterApplyButton
+        'InformationButton
         '
-        Me.FooterApplyButton.AutoEllipsis = True
-        Me.FooterApplyButton.BackColor = SystemColors.Control
-        Me.FooterApplyButton.BackgroundImageLayout = ImageLayout.Center
-        Me.FooterApplyButton.Dock = DockStyle.Fill
-        Me.FooterApplyButton.FlatAppearance.BorderColor = Color.Silver
-        Me.FooterApplyButton.FlatAppearance.MouseOverBackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.FooterApplyButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.FooterApplyButton.ForeColor = Color.Black
-        Me.FooterApplyButton.Image = CType(ImageResources.ReportImage, Image)
-        Me.FooterApplyButton.Location = New Point(3, 3)
-        Me.FooterApplyButton.Name = StringTable.GetString692()
-        Me.FooterApplyButton.Size = New Size(332, 32)
-        Me.FooterApplyButton.TabIndex = 114
-        Me.FooterApplyButton.Tag = StringTable.GetString34()
-        Me.FooterApplyButton.Text = StringTable.GetString693()
-        Me.FooterApplyButton.TextImageRelation = TextImageRelation.ImageBeforeText
-        Me.FooterApplyButton.UseMnemonic = False
-        Me.FooterApplyButton.UseVisualStyleBackColor = True
+        Me.InformationButton.AutoEllipsis = True
+        Me.InformationButton.BackColor = SystemColors.Control
+        Me.InformationButton.BackgroundImageLayout = ImageLayout.Center
+        Me.InformationButton.Dock = DockStyle.Fill
+        Me.InformationButton.FlatAppearance.BorderColor = Color.Silver
+        Me.InformationButton.FlatAppearance.MouseOverBackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.InformationButton.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.InformationButton.ForeColor = Color.Black
+        Me.InformationButton.Image = CType(ImageResources.ReportImage, Image)
+        Me.InformationButton.Location = New Point(3, 3)
+        Me.InformationButton.Name = StringTable.GetString692()
+        Me.InformationButton.Size = New Size(332, 32)
+        Me.InformationButton.TabIndex = 114
+        Me.InformationButton.Tag = StringTable.GetString34()
+        Me.InformationButton.Text = StringTable.GetString693()
+        Me.InformationButton.TextImageRelation = TextImageRelation.ImageBeforeText
+        Me.InformationButton.UseMnemonic = False
+        Me.InformationButton.UseVisualStyleBackColor = True
         '
         'MainSplitContainer
         '
@@ -1391,7 +1391,7 @@ Partial Class MainForm
         'MainToolStrip
         '
         Me.MainToolStrip.BackColor = Color.Transparent
-        Me.MainToolStrip.Items.AddRange(New ToolStripItem() {Me.OpenButton, Me.SaveButton, Me.FirstSeparator2, Me.ExportButton, Me.ClearEmailsButton, Me.SecondSeparator2, Me.RefreshButton, Me.FirstButton, Me.SecondSeparator, Me.CloseButton, Me.FontLabel, Me.FontNameCombo, Me.FirstSeparator, Me.AddFontButton, Me.TargetFontLabel, Me.TargetFontCombo, Me.ThirdSeparator})
+        Me.MainToolStrip.Items.AddRange(New ToolStripItem() {Me.AddFilesToolButton, Me.RemoveToolButton, Me.FirstSeparator2, Me.ClearListToolButton, Me.AddFolderToolButton, Me.SecondSeparator2, Me.HomepageToolButton, Me.WindowColourToolButton, Me.SecondSeparator, Me.ConvertToolButton, Me.FontLabel, Me.FontNameCombo, Me.FirstSeparator, Me.AddFontButton, Me.TargetFontLabel, Me.TargetFontCombo, Me.ThirdSeparator})
         Me.MainToolStrip.Location = New Point(0, 0)
         Me.MainToolStrip.Name = StringTable.GetString697()
         Me.MainToolStrip.RenderMode = ToolStripRenderMode.Professional
@@ -1399,89 +1399,89 @@ Partial Class MainForm
         Me.MainToolStrip.TabIndex = 113
         Me.MainToolStrip.Text = StringTable.GetString697()
         '
-        'OpenButton
+        'AddFilesToolButton
         '
-        Me.OpenButton.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Me.OpenButton.Image = CType(ImageResources.NewImage, Image)
-        Me.OpenButton.ImageTransparentColor = Color.Magenta
-        Me.OpenButton.Name = StringTable.GetString698()
-        Me.OpenButton.Size = New Size(23, 22)
-        Me.OpenButton.Text = StringTable.GetString699()
-        Me.OpenButton.ToolTipText = StringTable.GetString660()
+        Me.AddFilesToolButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Me.AddFilesToolButton.Image = CType(ImageResources.NewImage, Image)
+        Me.AddFilesToolButton.ImageTransparentColor = Color.Magenta
+        Me.AddFilesToolButton.Name = StringTable.GetString698()
+        Me.AddFilesToolButton.Size = New Size(23, 22)
+        Me.AddFilesToolButton.Text = StringTable.GetString699()
+        Me.AddFilesToolButton.ToolTipText = StringTable.GetString660()
         '
-        'SaveButton
+        'RemoveToolButton
         '
-        Me.SaveButton.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Me.SaveButton.Image = CType(ImageResources.DeleteImage, Image)
-        Me.SaveButton.ImageTransparentColor = Color.Magenta
-        Me.SaveButton.Name = StringTable.GetString700()
-        Me.SaveButton.Size = New Size(23, 22)
-        Me.SaveButton.Text = StringTable.GetString701()
-        Me.SaveButton.ToolTipText = StringTable.GetString702()
+        Me.RemoveToolButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Me.RemoveToolButton.Image = CType(ImageResources.DeleteImage, Image)
+        Me.RemoveToolButton.ImageTransparentColor = Color.Magenta
+        Me.RemoveToolButton.Name = StringTable.GetString700()
+        Me.RemoveToolButton.Size = New Size(23, 22)
+        Me.RemoveToolButton.Text = StringTable.GetString701()
+        Me.RemoveToolButton.ToolTipText = StringTable.GetString702()
         '
         'FirstSeparator2
         '
         Me.FirstSeparator2.Name = StringTable.GetString703()
         Me.FirstSeparator2.Size = New Size(6, 25)
         '
-        'ExportButton
+        'ClearListToolButton
         '
-        Me.ExportButton.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Me.ExportButton.Image = CType(ImageResources.OpenImage, Image)
-        Me.ExportButton.ImageTransparentColor = Color.Magenta
-        Me.ExportButton.Name = StringTable.GetString704()
-        Me.ExportButton.Size = New Size(23, 22)
-        Me.ExportButton.Text = StringTable.GetString705()
-        Me.ExportButton.ToolTipText = StringTable.GetString706()
+        Me.ClearListToolButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Me.ClearListToolButton.Image = CType(ImageResources.OpenImage, Image)
+        Me.ClearListToolButton.ImageTransparentColor = Color.Magenta
+        Me.ClearListToolButton.Name = StringTable.GetString704()
+        Me.ClearListToolButton.Size = New Size(23, 22)
+        Me.ClearListToolButton.Text = StringTable.GetString705()
+        Me.ClearListToolButton.ToolTipText = StringTable.GetString706()
         '
-        'ClearEmailsButton
+        'AddFolderToolButton
         '
-        Me.ClearEmailsButton.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Me.ClearEmailsButton.Image = CType(ImageResources.FolderImage, Image)
-        Me.ClearEmailsButton.ImageTransparentColor = Color.Magenta
-        Me.ClearEmailsButton.Name = StringTable.GetString707()
-        Me.ClearEmailsButton.Size = New Size(23, 22)
-        Me.ClearEmailsButton.Text = StringTable.GetString708()
-        Me.ClearEmailsButton.ToolTipText = StringTable.GetString709()
+        Me.AddFolderToolButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Me.AddFolderToolButton.Image = CType(ImageResources.FolderImage, Image)
+        Me.AddFolderToolButton.ImageTransparentColor = Color.Magenta
+        Me.AddFolderToolButton.Name = StringTable.GetString707()
+        Me.AddFolderToolButton.Size = New Size(23, 22)
+        Me.AddFolderToolButton.Text = StringTable.GetString708()
+        Me.AddFolderToolButton.ToolTipText = StringTable.GetString709()
         '
         'SecondSeparator2
         '
         Me.SecondSeparator2.Name = StringTable.GetString710()
         Me.SecondSeparator2.Size = New Size(6, 25)
         '
-        'RefreshButton
+        'HomepageToolButton
         '
-        Me.RefreshButton.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Me.RefreshButton.Image = CType(ImageResources.HomeImage, Image)
-        Me.RefreshButton.ImageTransparentColor = Color.Magenta
-        Me.RefreshButton.Name = StringTable.GetString711()
-        Me.RefreshButton.Size = New Size(23, 22)
-        Me.RefreshButton.Text = StringTable.GetString712()
-        Me.RefreshButton.ToolTipText = StringTable.GetString713()
+        Me.HomepageToolButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Me.HomepageToolButton.Image = CType(ImageResources.HomeImage, Image)
+        Me.HomepageToolButton.ImageTransparentColor = Color.Magenta
+        Me.HomepageToolButton.Name = StringTable.GetString711()
+        Me.HomepageToolButton.Size = New Size(23, 22)
+        Me.HomepageToolButton.Text = StringTable.GetString712()
+        Me.HomepageToolButton.ToolTipText = StringTable.GetString713()
         '
-        'FirstButton
+        'WindowColourToolButton
         '
-        Me.FirstButton.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Me.FirstButton.Image = CType(ImageResources.ModuleImage, Image)
-        Me.FirstButton.ImageTransparentColor = Color.Magenta
-        Me.FirstButton.Name = StringTable.GetString714()
-        Me.FirstButton.Size = New Size(23, 22)
-        Me.FirstButton.Text = StringTable.GetString33()
+        Me.WindowColourToolButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Me.WindowColourToolButton.Image = CType(ImageResources.ModuleImage, Image)
+        Me.WindowColourToolButton.ImageTransparentColor = Color.Magenta
+        Me.WindowColourToolButton.Name = StringTable.GetString714()
+        Me.WindowColourToolButton.Size = New Size(23, 22)
+        Me.WindowColourToolButton.Text = StringTable.GetString33()
         '
         'SecondSeparator
         '
         Me.SecondSeparator.Name = StringTable.GetString715()
         Me.SecondSeparator.Size = New Size(6, 25)
         '
-        'CloseButton
+        'ConvertToolButton
         '
-        Me.CloseButton.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Me.CloseButton.Image = CType(ImageResources.AddImage, Image)
-        Me.CloseButton.ImageTransparentColor = Color.Magenta
-        Me.CloseButton.Name = StringTable.GetString716()
-        Me.CloseButton.Size = New Size(23, 22)
-        Me.CloseButton.Text = StringTable.GetString717()
-        Me.CloseButton.ToolTipText = StringTable.GetString718()
+        Me.ConvertToolButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Me.ConvertToolButton.Image = CType(ImageResources.AddImage, Image)
+        Me.ConvertToolButton.ImageTransparentColor = Color.Magenta
+        Me.ConvertToolButton.Name = StringTable.GetString716()
+        Me.ConvertToolButton.Size = New Size(23, 22)
+        Me.ConvertToolButton.Text = StringTable.GetString717()
+        Me.ConvertToolButton.ToolTipText = StringTable.GetString718()
         '
         'FontLabel
         '
@@ -1531,107 +1531,107 @@ Partial Class MainForm
         Me.ThirdSeparator.Name = StringTable.GetString732()
         Me.ThirdSeparator.Size = New Size(6, 25)
         '
-        'Panel9
+        'FolderOptionsPanel
         '
-        Me.Panel9.BackColor = Color.WhiteSmoke
-        Me.Panel9.BorderStyle = BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.ColorGroup)
-        Me.Panel9.Controls.Add(Me.ApplyButton)
-        Me.Panel9.Controls.Add(Me.RgbRadio)
-        Me.Panel9.Controls.Add(Me.HsvRadio)
-        Me.Panel9.Controls.Add(Me.PreviewPanel)
-        Me.Panel9.Controls.Add(Me.Label21)
-        Me.Panel9.Controls.Add(Me.Label20)
-        Me.Panel9.Controls.Add(Me.ShowHintsCheck)
-        Me.Panel9.Controls.Add(Me.CheckBox1)
-        Me.Panel9.Controls.Add(Me.Panel10)
-        Me.Panel9.Controls.Add(Me.Panel11)
-        Me.Panel9.Controls.Add(Me.Panel12)
-        Me.Panel9.Controls.Add(Me.Panel13)
-        Me.Panel9.Controls.Add(Me.Panel14)
-        Me.Panel9.Controls.Add(Me.Panel15)
-        Me.Panel9.Controls.Add(Me.Button3)
-        Me.Panel9.Controls.Add(Me.Button4)
-        Me.Panel9.Controls.Add(Me.Panel16)
-        Me.Panel9.Controls.Add(Me.Label19)
-        Me.Panel9.Location = New Point(225, 181)
-        Me.Panel9.Name = StringTable.GetString733()
-        Me.Panel9.Size = New Size(361, 289)
-        Me.Panel9.TabIndex = 111
-        Me.Panel9.Visible = False
+        Me.FolderOptionsPanel.BackColor = Color.WhiteSmoke
+        Me.FolderOptionsPanel.BorderStyle = BorderStyle.FixedSingle
+        Me.FolderOptionsPanel.Controls.Add(Me.PatternGroup)
+        Me.FolderOptionsPanel.Controls.Add(Me.ChooseOtherFolderButton)
+        Me.FolderOptionsPanel.Controls.Add(Me.ThisFolderOnlyRadio)
+        Me.FolderOptionsPanel.Controls.Add(Me.SubfoldersRadio)
+        Me.FolderOptionsPanel.Controls.Add(Me.PreviewPanel)
+        Me.FolderOptionsPanel.Controls.Add(Me.SelectedFolderLabel)
+        Me.FolderOptionsPanel.Controls.Add(Me.SelectedFolderCaption)
+        Me.FolderOptionsPanel.Controls.Add(Me.AllWordFilesCheck)
+        Me.FolderOptionsPanel.Controls.Add(Me.WordDocumentsCheck)
+        Me.FolderOptionsPanel.Controls.Add(Me.Panel10)
+        Me.FolderOptionsPanel.Controls.Add(Me.Panel11)
+        Me.FolderOptionsPanel.Controls.Add(Me.Panel12)
+        Me.FolderOptionsPanel.Controls.Add(Me.Panel13)
+        Me.FolderOptionsPanel.Controls.Add(Me.Panel14)
+        Me.FolderOptionsPanel.Controls.Add(Me.Panel15)
+        Me.FolderOptionsPanel.Controls.Add(Me.CancelFolderButton)
+        Me.FolderOptionsPanel.Controls.Add(Me.AddFolderFilesButton)
+        Me.FolderOptionsPanel.Controls.Add(Me.Panel16)
+        Me.FolderOptionsPanel.Controls.Add(Me.FolderOptionsTitle)
+        Me.FolderOptionsPanel.Location = New Point(225, 181)
+        Me.FolderOptionsPanel.Name = StringTable.GetString733()
+        Me.FolderOptionsPanel.Size = New Size(361, 289)
+        Me.FolderOptionsPanel.TabIndex = 111
+        Me.FolderOptionsPanel.Visible = False
         '
-        'ColorGroup
+        'PatternGroup
         '
-        Me.ColorGroup.Controls.Add(Me.FormatCombo)
-        Me.ColorGroup.Controls.Add(Me.ShowAlphaCheck)
-        Me.ColorGroup.Font = New Font(StringTable.GetString583(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.ColorGroup.ForeColor = Color.Maroon
-        Me.ColorGroup.Location = New Point(11, 160)
-        Me.ColorGroup.Name = StringTable.GetString734()
-        Me.ColorGroup.Size = New Size(154, 59)
-        Me.ColorGroup.TabIndex = 84
-        Me.ColorGroup.TabStop = False
+        Me.PatternGroup.Controls.Add(Me.PatternCombo)
+        Me.PatternGroup.Controls.Add(Me.PatternCheck)
+        Me.PatternGroup.Font = New Font(StringTable.GetString583(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.PatternGroup.ForeColor = Color.Maroon
+        Me.PatternGroup.Location = New Point(11, 160)
+        Me.PatternGroup.Name = StringTable.GetString734()
+        Me.PatternGroup.Size = New Size(154, 59)
+        Me.PatternGroup.TabIndex = 84
+        Me.PatternGroup.TabStop = False
         '
-        'FormatCombo
+        'PatternCombo
         '
-        Me.FormatCombo.DropDownStyle = ComboBoxStyle.DropDownList
-        Me.FormatCombo.Enabled = False
-        Me.FormatCombo.FormattingEnabled = True
-        Me.FormatCombo.Items.AddRange(New Object() {StringTable.GetString735(), StringTable.GetString736(), StringTable.GetString737(), StringTable.GetString738()})
-        Me.FormatCombo.Location = New Point(35, 23)
-        Me.FormatCombo.Margin = New Padding(4, 3, 4, 3)
-        Me.FormatCombo.Name = StringTable.GetString739()
-        Me.FormatCombo.Size = New Size(97, 24)
-        Me.FormatCombo.TabIndex = 2
+        Me.PatternCombo.DropDownStyle = ComboBoxStyle.DropDownList
+        Me.PatternCombo.Enabled = False
+        Me.PatternCombo.FormattingEnabled = True
+        Me.PatternCombo.Items.AddRange(New Object() {StringTable.GetString735(), StringTable.GetString736(), StringTable.GetString737(), StringTable.GetString738()})
+        Me.PatternCombo.Location = New Point(35, 23)
+        Me.PatternCombo.Margin = New Padding(4, 3, 4, 3)
+        Me.PatternCombo.Name = StringTable.GetString739()
+        Me.PatternCombo.Size = New Size(97, 24)
+        Me.PatternCombo.TabIndex = 2
         '
-        'ShowAlphaCheck
+        'PatternCheck
         '
-        Me.ShowAlphaCheck.Font = New Font(StringTable.GetString583(), 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.ShowAlphaCheck.ForeColor = Color.Indigo
-        Me.ShowAlphaCheck.Location = New Point(6, -2)
-        Me.ShowAlphaCheck.Margin = New Padding(4, 3, 4, 3)
-        Me.ShowAlphaCheck.Name = StringTable.GetString740()
-        Me.ShowAlphaCheck.Size = New Size(100, 20)
-        Me.ShowAlphaCheck.TabIndex = 80
-        Me.ShowAlphaCheck.Text = StringTable.GetString741()
-        Me.ShowAlphaCheck.UseVisualStyleBackColor = True
+        Me.PatternCheck.Font = New Font(StringTable.GetString583(), 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.PatternCheck.ForeColor = Color.Indigo
+        Me.PatternCheck.Location = New Point(6, -2)
+        Me.PatternCheck.Margin = New Padding(4, 3, 4, 3)
+        Me.PatternCheck.Name = StringTable.GetString740()
+        Me.PatternCheck.Size = New Size(100, 20)
+        Me.PatternCheck.TabIndex = 80
+        Me.PatternCheck.Text = StringTable.GetString741()
+        Me.PatternCheck.UseVisualStyleBackColor = True
         '
-        'ApplyButton
+        'ChooseOtherFolderButton
         '
-        Me.ApplyButton.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.ApplyButton.ForeColor = Color.Maroon
-        Me.ApplyButton.Location = New Point(183, 39)
-        Me.ApplyButton.Name = StringTable.GetString742()
-        Me.ApplyButton.Size = New Size(167, 22)
-        Me.ApplyButton.TabIndex = 83
-        Me.ApplyButton.Text = StringTable.GetString743()
-        Me.ApplyButton.UseVisualStyleBackColor = True
+        Me.ChooseOtherFolderButton.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.ChooseOtherFolderButton.ForeColor = Color.Maroon
+        Me.ChooseOtherFolderButton.Location = New Point(183, 39)
+        Me.ChooseOtherFolderButton.Name = StringTable.GetString742()
+        Me.ChooseOtherFolderButton.Size = New Size(167, 22)
+        Me.ChooseOtherFolderButton.TabIndex = 83
+        Me.ChooseOtherFolderButton.Text = StringTable.GetString743()
+        Me.ChooseOtherFolderButton.UseVisualStyleBackColor = True
         '
-        'RgbRadio
+        'ThisFolderOnlyRadio
         '
-        Me.RgbRadio.AutoSize = True
-        Me.RgbRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.RgbRadio.ForeColor = Color.Indigo
-        Me.RgbRadio.Location = New Point(159, 230)
-        Me.RgbRadio.Name = StringTable.GetString744()
-        Me.RgbRadio.Size = New Size(150, 22)
-        Me.RgbRadio.TabIndex = 82
-        Me.RgbRadio.Text = StringTable.GetString745()
-        Me.RgbRadio.UseVisualStyleBackColor = True
+        Me.ThisFolderOnlyRadio.AutoSize = True
+        Me.ThisFolderOnlyRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.ThisFolderOnlyRadio.ForeColor = Color.Indigo
+        Me.ThisFolderOnlyRadio.Location = New Point(159, 230)
+        Me.ThisFolderOnlyRadio.Name = StringTable.GetString744()
+        Me.ThisFolderOnlyRadio.Size = New Size(150, 22)
+        Me.ThisFolderOnlyRadio.TabIndex = 82
+        Me.ThisFolderOnlyRadio.Text = StringTable.GetString745()
+        Me.ThisFolderOnlyRadio.UseVisualStyleBackColor = True
         '
-        'HsvRadio
+        'SubfoldersRadio
         '
-        Me.HsvRadio.AutoSize = True
-        Me.HsvRadio.Checked = True
-        Me.HsvRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.HsvRadio.ForeColor = Color.Indigo
-        Me.HsvRadio.Location = New Point(18, 230)
-        Me.HsvRadio.Name = StringTable.GetString746()
-        Me.HsvRadio.Size = New Size(133, 22)
-        Me.HsvRadio.TabIndex = 82
-        Me.HsvRadio.TabStop = True
-        Me.HsvRadio.Text = StringTable.GetString747()
-        Me.HsvRadio.UseVisualStyleBackColor = True
+        Me.SubfoldersRadio.AutoSize = True
+        Me.SubfoldersRadio.Checked = True
+        Me.SubfoldersRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.SubfoldersRadio.ForeColor = Color.Indigo
+        Me.SubfoldersRadio.Location = New Point(18, 230)
+        Me.SubfoldersRadio.Name = StringTable.GetString746()
+        Me.SubfoldersRadio.Size = New Size(133, 22)
+        Me.SubfoldersRadio.TabIndex = 82
+        Me.SubfoldersRadio.TabStop = True
+        Me.SubfoldersRadio.Text = StringTable.GetString747()
+        Me.SubfoldersRadio.UseVisualStyleBackColor = True
         '
         'PreviewPanel
         '
@@ -1642,54 +1642,54 @@ Partial Class MainForm
         Me.PreviewPanel.Size = New Size(335, 1)
         Me.PreviewPanel.TabIndex = 81
         '
-        'Label21
+        'SelectedFolderLabel
         '
-        Me.Label21.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.Label21.ForeColor = Color.Maroon
-        Me.Label21.Location = New Point(15, 64)
-        Me.Label21.Margin = New Padding(4, 0, 4, 0)
-        Me.Label21.Name = StringTable.GetString749()
-        Me.Label21.Size = New Size(335, 31)
-        Me.Label21.TabIndex = 80
-        Me.Label21.Text = StringTable.GetString273()
+        Me.SelectedFolderLabel.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.SelectedFolderLabel.ForeColor = Color.Maroon
+        Me.SelectedFolderLabel.Location = New Point(15, 64)
+        Me.SelectedFolderLabel.Margin = New Padding(4, 0, 4, 0)
+        Me.SelectedFolderLabel.Name = StringTable.GetString749()
+        Me.SelectedFolderLabel.Size = New Size(335, 31)
+        Me.SelectedFolderLabel.TabIndex = 80
+        Me.SelectedFolderLabel.Text = StringTable.GetString273()
         '
-        'Label20
+        'SelectedFolderCaption
         '
-        Me.Label20.AutoSize = True
-        Me.Label20.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.Label20.ForeColor = Color.Maroon
-        Me.Label20.Location = New Point(15, 42)
-        Me.Label20.Margin = New Padding(4, 0, 4, 0)
-        Me.Label20.Name = StringTable.GetString750()
-        Me.Label20.Size = New Size(146, 13)
-        Me.Label20.TabIndex = 80
-        Me.Label20.Text = StringTable.GetString751()
+        Me.SelectedFolderCaption.AutoSize = True
+        Me.SelectedFolderCaption.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.SelectedFolderCaption.ForeColor = Color.Maroon
+        Me.SelectedFolderCaption.Location = New Point(15, 42)
+        Me.SelectedFolderCaption.Margin = New Padding(4, 0, 4, 0)
+        Me.SelectedFolderCaption.Name = StringTable.GetString750()
+        Me.SelectedFolderCaption.Size = New Size(146, 13)
+        Me.SelectedFolderCaption.TabIndex = 80
+        Me.SelectedFolderCaption.Text = StringTable.GetString751()
         '
-        'ShowHintsCheck
+        'AllWordFilesCheck
         '
-        Me.ShowHintsCheck.Checked = True
-        Me.ShowHintsCheck.CheckState = CheckState.Checked
-        Me.ShowHintsCheck.Font = New Font(StringTable.GetString583(), 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.ShowHintsCheck.ForeColor = Color.Indigo
-        Me.ShowHintsCheck.Location = New Point(16, 102)
-        Me.ShowHintsCheck.Margin = New Padding(4, 3, 4, 3)
-        Me.ShowHintsCheck.Name = StringTable.GetString752()
-        Me.ShowHintsCheck.Size = New Size(135, 22)
-        Me.ShowHintsCheck.TabIndex = 79
-        Me.ShowHintsCheck.Text = StringTable.GetString753()
-        Me.ShowHintsCheck.UseVisualStyleBackColor = True
+        Me.AllWordFilesCheck.Checked = True
+        Me.AllWordFilesCheck.CheckState = CheckState.Checked
+        Me.AllWordFilesCheck.Font = New Font(StringTable.GetString583(), 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.AllWordFilesCheck.ForeColor = Color.Indigo
+        Me.AllWordFilesCheck.Location = New Point(16, 102)
+        Me.AllWordFilesCheck.Margin = New Padding(4, 3, 4, 3)
+        Me.AllWordFilesCheck.Name = StringTable.GetString752()
+        Me.AllWordFilesCheck.Size = New Size(135, 22)
+        Me.AllWordFilesCheck.TabIndex = 79
+        Me.AllWordFilesCheck.Text = StringTable.GetString753()
+        Me.AllWordFilesCheck.UseVisualStyleBackColor = True
         '
-        'CheckBox1
+        'WordDocumentsCheck
         '
-        Me.CheckBox1.Font = New Font(StringTable.GetString583(), 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox1.ForeColor = Color.Indigo
-        Me.CheckBox1.Location = New Point(16, 127)
-        Me.CheckBox1.Margin = New Padding(4, 3, 4, 3)
-        Me.CheckBox1.Name = StringTable.GetString754()
-        Me.CheckBox1.Size = New Size(220, 22)
-        Me.CheckBox1.TabIndex = 79
-        Me.CheckBox1.Text = StringTable.GetString755()
-        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.WordDocumentsCheck.Font = New Font(StringTable.GetString583(), 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.WordDocumentsCheck.ForeColor = Color.Indigo
+        Me.WordDocumentsCheck.Location = New Point(16, 127)
+        Me.WordDocumentsCheck.Margin = New Padding(4, 3, 4, 3)
+        Me.WordDocumentsCheck.Name = StringTable.GetString754()
+        Me.WordDocumentsCheck.Size = New Size(220, 22)
+        Me.WordDocumentsCheck.TabIndex = 79
+        Me.WordDocumentsCheck.Text = StringTable.GetString755()
+        Me.WordDocumentsCheck.UseVisualStyleBackColor = True
         '
         'Panel10
         '
@@ -1749,27 +1749,27 @@ Partial Class MainForm
         Me.Panel15.Size = New Size(335, 1)
         Me.Panel15.TabIndex = 31
         '
-        'Button3
+        'CancelFolderButton
         '
-        Me.Button3.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.ForeColor = Color.Maroon
-        Me.Button3.Location = New Point(176, 259)
-        Me.Button3.Name = StringTable.GetString762()
-        Me.Button3.Size = New Size(107, 22)
-        Me.Button3.TabIndex = 30
-        Me.Button3.Text = StringTable.GetString588()
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.CancelFolderButton.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.CancelFolderButton.ForeColor = Color.Maroon
+        Me.CancelFolderButton.Location = New Point(176, 259)
+        Me.CancelFolderButton.Name = StringTable.GetString762()
+        Me.CancelFolderButton.Size = New Size(107, 22)
+        Me.CancelFolderButton.TabIndex = 30
+        Me.CancelFolderButton.Text = StringTable.GetString588()
+        Me.CancelFolderButton.UseVisualStyleBackColor = True
         '
-        'Button4
+        'AddFolderFilesButton
         '
-        Me.Button4.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.ForeColor = Color.Maroon
-        Me.Button4.Location = New Point(70, 259)
-        Me.Button4.Name = StringTable.GetString763()
-        Me.Button4.Size = New Size(100, 22)
-        Me.Button4.TabIndex = 29
-        Me.Button4.Text = StringTable.GetString764()
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.AddFolderFilesButton.Font = New Font(StringTable.GetString575(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.AddFolderFilesButton.ForeColor = Color.Maroon
+        Me.AddFolderFilesButton.Location = New Point(70, 259)
+        Me.AddFolderFilesButton.Name = StringTable.GetString763()
+        Me.AddFolderFilesButton.Size = New Size(100, 22)
+        Me.AddFolderFilesButton.TabIndex = 29
+        Me.AddFolderFilesButton.Text = StringTable.GetString764()
+        Me.AddFolderFilesButton.UseVisualStyleBackColor = True
         '
         'Panel16
         '
@@ -1780,17 +1780,17 @@ Partial Class MainForm
         Me.Panel16.Size = New Size(335, 1)
         Me.Panel16.TabIndex = 5
         '
-        'Label19
+        'FolderOptionsTitle
         '
-        Me.Label19.AutoSize = True
-        Me.Label19.Font = New Font(StringTable.GetString583(), 15.75!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.Label19.ForeColor = Color.Maroon
-        Me.Label19.Location = New Point(11, 7)
-        Me.Label19.Name = StringTable.GetString766()
-        Me.Label19.Size = New Size(203, 27)
-        Me.Label19.TabIndex = 4
-        Me.Label19.Text = StringTable.GetString767()
-        Me.Label19.UseMnemonic = False
+        Me.FolderOptionsTitle.AutoSize = True
+        Me.FolderOptionsTitle.Font = New Font(StringTable.GetString583(), 15.75!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.FolderOptionsTitle.ForeColor = Color.Maroon
+        Me.FolderOptionsTitle.Location = New Point(11, 7)
+        Me.FolderOptionsTitle.Name = StringTable.GetString766()
+        Me.FolderOptionsTitle.Size = New Size(203, 27)
+        Me.FolderOptionsTitle.TabIndex = 4
+        Me.FolderOptionsTitle.Text = StringTable.GetString767()
+        Me.FolderOptionsTitle.UseMnemonic = False
         '
         'NameColumn
         '
@@ -1958,33 +1958,33 @@ Partial Class MainForm
         '
         Me.PaletteDialog.FullOpen = True
         '
-        'NavigationPanel
+        'ConvertPanel
         '
-        Me.NavigationPanel.BackColor = Color.WhiteSmoke
-        Me.NavigationPanel.Controls.Add(Me.TreePanel)
-        Me.NavigationPanel.Controls.Add(Me.SearchPanel)
-        Me.NavigationPanel.Controls.Add(Me.SettingsPanel2)
-        Me.NavigationPanel.Controls.Add(Me.GroupPanel)
-        Me.NavigationPanel.Controls.Add(Me.InfoPanel)
-        Me.NavigationPanel.Controls.Add(Me.InfoLabel)
-        Me.NavigationPanel.Controls.Add(Me.FilterTextBox)
-        Me.NavigationPanel.Controls.Add(Me.SuffixLabel)
-        Me.NavigationPanel.Controls.Add(Me.SettingsPanel)
-        Me.NavigationPanel.Controls.Add(Me.TitleLabel)
-        Me.NavigationPanel.Controls.Add(Me.FontPanel)
-        Me.NavigationPanel.Controls.Add(Me.TargetPanel)
-        Me.NavigationPanel.Controls.Add(Me.OverwriteCheckBox)
-        Me.NavigationPanel.Controls.Add(Me.SameFolderCheckBox)
-        Me.NavigationPanel.Controls.Add(Me.CancelButton2)
-        Me.NavigationPanel.Controls.Add(Me.TargetFolderButton)
-        Me.NavigationPanel.Controls.Add(Me.ProcessButton)
-        Me.NavigationPanel.Controls.Add(Me.TargetFolderText)
-        Me.NavigationPanel.Controls.Add(Me.TargetFolderCheckBox)
-        Me.NavigationPanel.Location = New Point(73, 181)
-        Me.NavigationPanel.Name = StringTable.GetString774()
-        Me.NavigationPanel.Size = New Size(377, 240)
-        Me.NavigationPanel.TabIndex = 112
-        Me.NavigationPanel.Visible = False
+        Me.ConvertPanel.BackColor = Color.WhiteSmoke
+        Me.ConvertPanel.Controls.Add(Me.TreePanel)
+        Me.ConvertPanel.Controls.Add(Me.SearchPanel)
+        Me.ConvertPanel.Controls.Add(Me.SettingsPanel2)
+        Me.ConvertPanel.Controls.Add(Me.GroupPanel)
+        Me.ConvertPanel.Controls.Add(Me.InfoPanel)
+        Me.ConvertPanel.Controls.Add(Me.SuffixExampleLabel)
+        Me.ConvertPanel.Controls.Add(Me.NameSuffixText)
+        Me.ConvertPanel.Controls.Add(Me.SuffixLabel)
+        Me.ConvertPanel.Controls.Add(Me.SettingsPanel)
+        Me.ConvertPanel.Controls.Add(Me.TitleLabel)
+        Me.ConvertPanel.Controls.Add(Me.FontPanel)
+        Me.ConvertPanel.Controls.Add(Me.TargetPanel)
+        Me.ConvertPanel.Controls.Add(Me.TimestampFolderCheckBox)
+        Me.ConvertPanel.Controls.Add(Me.SameFolderCheckBox)
+        Me.ConvertPanel.Controls.Add(Me.CancelConvertButton)
+        Me.ConvertPanel.Controls.Add(Me.TargetFolderButton)
+        Me.ConvertPanel.Controls.Add(Me.ProcessButton)
+        Me.ConvertPanel.Controls.Add(Me.TargetFolderText)
+        Me.ConvertPanel.Controls.Add(Me.TargetFolderCheckBox)
+        Me.ConvertPanel.Location = New Point(73, 181)
+        Me.ConvertPanel.Name = StringTable.GetString774()
+        Me.ConvertPanel.Size = New Size(377, 240)
+        Me.ConvertPanel.TabIndex = 112
+        Me.ConvertPanel.Visible = False
         '
         'TreePanel
         '
@@ -2030,23 +2030,23 @@ Partial Class MainForm
         Me.InfoPanel.Size = New Size(3, 240)
         Me.InfoPanel.TabIndex = 65
         '
-        'InfoLabel
+        'SuffixExampleLabel
         '
-        Me.InfoLabel.Font = New Font(StringTable.GetString9(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.InfoLabel.ForeColor = Color.DarkBlue
-        Me.InfoLabel.Location = New Point(264, 158)
-        Me.InfoLabel.Name = StringTable.GetString29()
-        Me.InfoLabel.Size = New Size(91, 25)
-        Me.InfoLabel.TabIndex = 27
-        Me.InfoLabel.Text = StringTable.GetString780()
+        Me.SuffixExampleLabel.Font = New Font(StringTable.GetString9(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.SuffixExampleLabel.ForeColor = Color.DarkBlue
+        Me.SuffixExampleLabel.Location = New Point(264, 158)
+        Me.SuffixExampleLabel.Name = StringTable.GetString29()
+        Me.SuffixExampleLabel.Size = New Size(91, 25)
+        Me.SuffixExampleLabel.TabIndex = 27
+        Me.SuffixExampleLabel.Text = StringTable.GetString780()
         '
-        'FilterTextBox
+        'NameSuffixText
         '
-        Me.FilterTextBox.Location = New Point(169, 159)
-        Me.FilterTextBox.Name = StringTable.GetString781()
-        Me.FilterTextBox.Size = New Size(90, 21)
-        Me.FilterTextBox.TabIndex = 26
-        Me.FilterTextBox.Text = StringTable.GetString553()
+        Me.NameSuffixText.Location = New Point(169, 159)
+        Me.NameSuffixText.Name = StringTable.GetString781()
+        Me.NameSuffixText.Size = New Size(90, 21)
+        Me.NameSuffixText.TabIndex = 26
+        Me.NameSuffixText.Text = StringTable.GetString553()
         '
         'SuffixLabel
         '
@@ -2095,19 +2095,19 @@ Partial Class MainForm
         Me.TargetPanel.Size = New Size(380, 1)
         Me.TargetPanel.TabIndex = 21
         '
-        'OverwriteCheckBox
+        'TimestampFolderCheckBox
         '
-        Me.OverwriteCheckBox.AutoSize = True
-        Me.OverwriteCheckBox.Checked = True
-        Me.OverwriteCheckBox.CheckState = CheckState.Checked
-        Me.OverwriteCheckBox.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.OverwriteCheckBox.ForeColor = Color.DarkBlue
-        Me.OverwriteCheckBox.Location = New Point(47, 83)
-        Me.OverwriteCheckBox.Name = StringTable.GetString788()
-        Me.OverwriteCheckBox.Size = New Size(305, 30)
-        Me.OverwriteCheckBox.TabIndex = 19
-        Me.OverwriteCheckBox.Text = StringTable.GetString789()
-        Me.OverwriteCheckBox.UseVisualStyleBackColor = True
+        Me.TimestampFolderCheckBox.AutoSize = True
+        Me.TimestampFolderCheckBox.Checked = True
+        Me.TimestampFolderCheckBox.CheckState = CheckState.Checked
+        Me.TimestampFolderCheckBox.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.TimestampFolderCheckBox.ForeColor = Color.DarkBlue
+        Me.TimestampFolderCheckBox.Location = New Point(47, 83)
+        Me.TimestampFolderCheckBox.Name = StringTable.GetString788()
+        Me.TimestampFolderCheckBox.Size = New Size(305, 30)
+        Me.TimestampFolderCheckBox.TabIndex = 19
+        Me.TimestampFolderCheckBox.Text = StringTable.GetString789()
+        Me.TimestampFolderCheckBox.UseVisualStyleBackColor = True
         '
         'SameFolderCheckBox
         '
@@ -2123,17 +2123,17 @@ Partial Class MainForm
         Me.SameFolderCheckBox.Text = StringTable.GetString791()
         Me.SameFolderCheckBox.UseVisualStyleBackColor = True
         '
-        'CancelButton2
+        'CancelConvertButton
         '
-        Me.CancelButton2.BackColor = Color.Transparent
-        Me.CancelButton2.Font = New Font(StringTable.GetString583(), 12.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton2.ForeColor = Color.SlateBlue
-        Me.CancelButton2.Location = New Point(207, 192)
-        Me.CancelButton2.Name = StringTable.GetString792()
-        Me.CancelButton2.Size = New Size(146, 31)
-        Me.CancelButton2.TabIndex = 13
-        Me.CancelButton2.Text = StringTable.GetString588()
-        Me.CancelButton2.UseVisualStyleBackColor = False
+        Me.CancelConvertButton.BackColor = Color.Transparent
+        Me.CancelConvertButton.Font = New Font(StringTable.GetString583(), 12.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.CancelConvertButton.ForeColor = Color.SlateBlue
+        Me.CancelConvertButton.Location = New Point(207, 192)
+        Me.CancelConvertButton.Name = StringTable.GetString792()
+        Me.CancelConvertButton.Size = New Size(146, 31)
+        Me.CancelConvertButton.TabIndex = 13
+        Me.CancelConvertButton.Text = StringTable.GetString588()
+        Me.CancelConvertButton.UseVisualStyleBackColor = False
         '
         'TargetFolderButton
         '
@@ -2179,15 +2179,15 @@ Partial Class MainForm
         Me.TargetFolderCheckBox.Text = StringTable.GetString798()
         Me.TargetFolderCheckBox.UseVisualStyleBackColor = True
         '
-        'SplitButton1
+        'SettingsSplitButton
         '
-        Me.SplitButton1.AutoSize = False
-        Me.SplitButton1.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Me.SplitButton1.Image = CType(resources.GetObject(StringTable.GetString799()), Image)
-        Me.SplitButton1.ImageTransparentColor = Color.Magenta
-        Me.SplitButton1.Name = StringTable.GetString800()
-        Me.SplitButton1.Size = New Size(48, 24)
-        Me.SplitButton1.Text = StringTable.GetString800()
+        Me.SettingsSplitButton.AutoSize = False
+        Me.SettingsSplitButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Me.SettingsSplitButton.Image = CType(resources.GetObject(StringTable.GetString799()), Image)
+        Me.SettingsSplitButton.ImageTransparentColor = Color.Magenta
+        Me.SettingsSplitButton.Name = StringTable.GetString800()
+        Me.SettingsSplitButton.Size = New Size(48, 24)
+        Me.SettingsSplitButton.Text = StringTable.GetString800()
         '
         'OtpPanel
         '
@@ -2234,13 +2234,13 @@ Partial Class MainForm
         Me.BackgroundImageLayout = ImageLayout.None
         Me.ClientSize = New Size(1012, 645)
         Me.Controls.Add(Me.OtpPanel)
-        Me.Controls.Add(Me.Panel9)
-        Me.Controls.Add(Me.NavigationPanel)
+        Me.Controls.Add(Me.FolderOptionsPanel)
+        Me.Controls.Add(Me.ConvertPanel)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.ExitLabel)
         Me.Controls.Add(Me.SwatchPanel)
-        Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.InformationPanel)
+        Me.Controls.Add(Me.WindowLayout)
         Me.DoubleBuffered = True
         Me.Font = New Font(StringTable.GetString9(), 8.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject(StringTable.GetString804()), Icon)
@@ -2253,10 +2253,10 @@ Partial Class MainForm
         Me.StatusStrip1.PerformLayout()
         Me.SwatchPanel.ResumeLayout(False)
         Me.SwatchPanel.PerformLayout()
-        Me.Panel1.ResumeLayout(False)
-        Me.Panel1.PerformLayout()
-        Me.TableLayoutPanel1.ResumeLayout(False)
-        Me.TableLayoutPanel1.PerformLayout()
+        Me.InformationPanel.ResumeLayout(False)
+        Me.InformationPanel.PerformLayout()
+        Me.WindowLayout.ResumeLayout(False)
+        Me.WindowLayout.PerformLayout()
         Me.DetailSplitter.Panel1.ResumeLayout(False)
         Me.DetailSplitter.Panel2.ResumeLayout(False)
         CType(Me.DetailSplitter, ISupportInitialize).EndInit()
@@ -2268,13 +2268,13 @@ Partial Class MainForm
         Me.MainSplitter.ResumeLayout(False)
         Me.LayoutPanel.ResumeLayout(False)
         Me.LeftPanel.ResumeLayout(False)
-        Me.FilterLayout.ResumeLayout(False)
-        Me.RightPanel.ResumeLayout(False)
-        Me.RightPanel.PerformLayout()
+        Me.FileButtonLayout.ResumeLayout(False)
+        Me.BusyPanel.ResumeLayout(False)
+        Me.BusyPanel.PerformLayout()
         Me.SideLayoutPanel.ResumeLayout(False)
-        Me.MainLayout.ResumeLayout(False)
-        Me.MainLayout.PerformLayout()
-        Me.FooterLayout.ResumeLayout(False)
+        Me.OptionsLayout.ResumeLayout(False)
+        Me.OptionsLayout.PerformLayout()
+        Me.SourceFontsLayout.ResumeLayout(False)
         Me.MainSplitContainer.Panel1.ResumeLayout(False)
         CType(Me.MainSplitContainer, ISupportInitialize).EndInit()
         Me.MainSplitContainer.ResumeLayout(False)
@@ -2282,11 +2282,11 @@ Partial Class MainForm
         Me.HeaderPanel.PerformLayout()
         Me.MainToolStrip.ResumeLayout(False)
         Me.MainToolStrip.PerformLayout()
-        Me.Panel9.ResumeLayout(False)
-        Me.Panel9.PerformLayout()
-        Me.ColorGroup.ResumeLayout(False)
-        Me.NavigationPanel.ResumeLayout(False)
-        Me.NavigationPanel.PerformLayout()
+        Me.FolderOptionsPanel.ResumeLayout(False)
+        Me.FolderOptionsPanel.PerformLayout()
+        Me.PatternGroup.ResumeLayout(False)
+        Me.ConvertPanel.ResumeLayout(False)
+        Me.ConvertPanel.PerformLayout()
         Me.OtpPanel.ResumeLayout(False)
         Me.OtpPanel.PerformLayout()
         Me.ResumeLayout(False)
@@ -2296,16 +2296,16 @@ Partial Class MainForm
     Friend WithEvents StatusLabel1 As ToolStripStatusLabel
     Friend WithEvents ProgressBar1 As ToolStripProgressBar
     Friend WithEvents StatusLabel2 As ToolStripStatusLabel
-    Friend WithEvents MenuItem1 As ToolStripMenuItem
-    Friend WithEvents MenuItem2 As ToolStripMenuItem
-    Friend WithEvents MenuItem3 As ToolStripMenuItem
+    Friend WithEvents AboutItem As ToolStripMenuItem
+    Friend WithEvents RegisterItem As ToolStripMenuItem
+    Friend WithEvents HelpItem As ToolStripMenuItem
     Friend WithEvents Label1 As Label
-    Friend WithEvents Label2 As Label
+    Friend WithEvents ExitLabel As Label
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
     Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
     Friend WithEvents StatusStrip1 As StatusStrip
-    Friend WithEvents ProgressLabel As ToolStripStatusLabel
-    Friend StatusLabel As ToolStripStatusLabel
+    Friend WithEvents FileCountCaption As ToolStripStatusLabel
+    Friend FileCountLabel As ToolStripStatusLabel
     Friend WithEvents SwatchPanel As Panel
     Friend WithEvents HuePanel As Panel
     Friend WithEvents SaturationPanel As Panel
@@ -2318,17 +2318,17 @@ Partial Class MainForm
     Friend WithEvents PreviewLabel As Label
     Friend WithEvents AlphaRadio As RadioButton
     Friend WithEvents TintRadio As RadioButton
-    Friend WithEvents Panel1 As Panel
+    Friend WithEvents InformationPanel As Panel
     Friend WithEvents ToolbarPanel As Panel
     Friend StatusPanel As Panel
     Friend WithEvents SidebarPanel As Panel
     Friend WithEvents FooterPanel As Panel
-    Friend WithEvents Label3 As Label
+    Friend WithEvents ProjectPageLabel As Label
     Friend WithEvents StatusDividerPanel As Panel
-    Friend WithEvents Button1 As Button
-    Friend WithEvents Button2 As Button
+    Friend WithEvents CloseInformationButton As Button
+    Friend WithEvents DocumentationButton As Button
     Friend WithEvents Panel2 As Panel
-    Friend WithEvents Label4 As Label
+    Friend WithEvents InformationTitleLabel As Label
     Friend WithEvents Panel3 As Panel
     Friend WithEvents Label5 As Label
     Friend WithEvents Panel4 As Panel
@@ -2349,73 +2349,73 @@ Partial Class MainForm
     Friend WithEvents Label17 As Label
     Friend WithEvents Label18 As Label
     Friend WithEvents Panel8 As Panel
-    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
-    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
-    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents AddFilesWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ConvertWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents WindowLayout As TableLayoutPanel
     Friend WithEvents DetailSplitter As SplitContainer
     Friend ButtonLayout As TableLayoutPanel
     Friend WithEvents HeaderLabel As Label
     Friend MainSplitter As SplitContainer
     Friend WithEvents FileList As ListView
     Friend FileNameColumn As ColumnHeader
-    Friend WithEvents FileTypeColumn As ColumnHeader
-    Friend WithEvents SizeColumn As ColumnHeader
-    Friend DateColumn As ColumnHeader
+    Friend WithEvents FilePathColumn As ColumnHeader
+    Friend WithEvents WordCountColumn As ColumnHeader
+    Friend StatusColumn As ColumnHeader
     Friend WithEvents LeftPanel As Panel
-    Friend WithEvents FilterLayout As TableLayoutPanel
-    Friend WithEvents FilterCancelButton As Button
-    Friend WithEvents FilterOkButton As Button
-    Friend Shadows WithEvents HelpButton As Button
-    Friend WithEvents ResetButton As Button
-    Friend WithEvents RightPanel As Panel
+    Friend WithEvents FileButtonLayout As TableLayoutPanel
+    Friend WithEvents ClearListButton As Button
+    Friend WithEvents RemoveSelectedButton As Button
+    Friend WithEvents SelectFilesButton As Button
+    Friend WithEvents ConvertFilesButton As Button
+    Friend WithEvents BusyPanel As Panel
     Friend WithEvents RightDividerPanel As Panel
-    Friend WithEvents BrowseButton As Button
+    Friend WithEvents StopConvertButton As Button
     Friend WithEvents RightTopBorderPanel As Panel
     Friend WithEvents DetailsPanel As Panel
     Friend WithEvents ContentPanel As Panel
     Friend ListPanel As Panel
     Friend PathLabel As Label
-    Friend WithEvents CountLabel As Label
-    Friend SizeLabel As Label
+    Friend WithEvents WaitLabel As Label
+    Friend ActivityLabel As Label
     Friend WithEvents SideLayoutPanel As TableLayoutPanel
-    Friend MainLayout As TableLayoutPanel
-    Friend WithEvents IncludeSubfoldersCheck As CheckBox
-    Friend WithEvents OptionOneCheck As CheckBox
-    Friend WithEvents OptionTwoCheck As CheckBox
-    Friend WithEvents HintLabel As Label
-    Friend WithEvents FooterLabel As Label
-    Friend WithEvents FooterLayout As TableLayoutPanel
-    Friend WithEvents FooterApplyButton As Button
+    Friend OptionsLayout As TableLayoutPanel
+    Friend WithEvents AddDocumentFontsCheck As CheckBox
+    Friend WithEvents OpenConvertPanelCheck As CheckBox
+    Friend WithEvents ShowFolderOptionsCheck As CheckBox
+    Friend WithEvents OptionsLabel As Label
+    Friend WithEvents SourceFontsLabel As Label
+    Friend WithEvents SourceFontsLayout As TableLayoutPanel
+    Friend WithEvents InformationButton As Button
     Friend WithEvents MainToolStrip As ToolStrip
-    Friend WithEvents OpenButton As ToolStripButton
-    Friend WithEvents SaveButton As ToolStripButton
+    Friend WithEvents AddFilesToolButton As ToolStripButton
+    Friend WithEvents RemoveToolButton As ToolStripButton
     Friend FirstSeparator2 As ToolStripSeparator
-    Friend WithEvents ExportButton As ToolStripButton
+    Friend WithEvents ClearListToolButton As ToolStripButton
     Friend SecondSeparator2 As ToolStripSeparator
-    Friend WithEvents RefreshButton As ToolStripButton
-    Friend WithEvents CloseButton As ToolStripButton
-    Friend WithEvents Panel9 As Panel
-    Friend WithEvents ColorGroup As GroupBox
-    Friend WithEvents FormatCombo As ComboBox
-    Friend WithEvents ShowAlphaCheck As CheckBox
-    Friend WithEvents ApplyButton As Button
-    Friend WithEvents RgbRadio As RadioButton
-    Friend WithEvents HsvRadio As RadioButton
+    Friend WithEvents HomepageToolButton As ToolStripButton
+    Friend WithEvents ConvertToolButton As ToolStripButton
+    Friend WithEvents FolderOptionsPanel As Panel
+    Friend WithEvents PatternGroup As GroupBox
+    Friend WithEvents PatternCombo As ComboBox
+    Friend WithEvents PatternCheck As CheckBox
+    Friend WithEvents ChooseOtherFolderButton As Button
+    Friend WithEvents ThisFolderOnlyRadio As RadioButton
+    Friend WithEvents SubfoldersRadio As RadioButton
     Friend WithEvents PreviewPanel As Panel
-    Friend WithEvents Label21 As Label
-    Friend WithEvents Label20 As Label
-    Friend WithEvents ShowHintsCheck As CheckBox
-    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents SelectedFolderLabel As Label
+    Friend WithEvents SelectedFolderCaption As Label
+    Friend WithEvents AllWordFilesCheck As CheckBox
+    Friend WithEvents WordDocumentsCheck As CheckBox
     Friend WithEvents Panel10 As Panel
     Friend WithEvents Panel11 As Panel
     Friend WithEvents Panel12 As Panel
     Friend WithEvents Panel13 As Panel
     Friend WithEvents Panel14 As Panel
     Friend WithEvents Panel15 As Panel
-    Friend WithEvents Button3 As Button
-    Friend WithEvents Button4 As Button
+    Friend WithEvents CancelFolderButton As Button
+    Friend WithEvents AddFolderFilesButton As Button
     Friend WithEvents Panel16 As Panel
-    Friend WithEvents Label19 As Label
+    Friend WithEvents FolderOptionsTitle As Label
     Friend NameColumn As ColumnHeader
     Friend WithEvents ValueColumn As ColumnHeader
     Friend WithEvents RedColumn As ColumnHeader
@@ -2445,15 +2445,15 @@ Partial Class MainForm
     Friend WithEvents ExtraColumn As ColumnHeader
     Friend WithEvents PaletteDialog As ColorDialog
     Friend WithEvents SaveDialog As SaveFileDialog
-    Friend WithEvents NavigationPanel As Panel
+    Friend WithEvents ConvertPanel As Panel
     Friend WithEvents TreePanel As Panel
     Friend WithEvents SearchPanel As Panel
     Friend WithEvents SettingsPanel2 As Panel
     Friend WithEvents GroupPanel As Panel
     Friend InfoPanel As Panel
-    Friend WithEvents InfoLabel As Label
-    Friend WithEvents FilterTextBox As TextBox
-    Friend WithEvents CancelButton2 As Button
-    Friend WithEvents SplitButton1 As ToolStripSplitButton
+    Friend WithEvents SuffixExampleLabel As Label
+    Friend WithEvents NameSuffixText As TextBox
+    Friend WithEvents CancelConvertButton As Button
+    Friend WithEvents SettingsSplitButton As ToolStripSplitButton
 
 End Class

@@ -26,8 +26,8 @@ Partial Public Class MainForm
 
     Public Sub New()
         InitializeComponent()
-        SplitButton1.DropDownItems.AddRange(New ToolStripItem() {MenuItem1, MenuItem2, MenuItem3})
-        MainToolStrip.Items.Add(SplitButton1)
+        SettingsSplitButton.DropDownItems.AddRange(New ToolStripItem() {AboutItem, RegisterItem, HelpItem})
+        MainToolStrip.Items.Add(SettingsSplitButton)
     End Sub
 
     Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -47,30 +47,30 @@ Partial Public Class MainForm
             If answer = MsgBoxResult.Yes Then
                 FileList.Items.Clear()
                 ' After clearing, the count shown is zero.
-                StatusLabel.Text = 0
+                FileCountLabel.Text = 0
             End If
         End If
 
     End Sub
 
-    Private Sub HandleAddFilesClick(sender As System.Object, e As System.EventArgs) Handles HelpButton.Click
+    Private Sub HandleAddFilesClick(sender As System.Object, e As System.EventArgs) Handles SelectFilesButton.Click
         SelectFiles()
-        SizeLabel.Text = StringTable.GetString34()
+        ActivityLabel.Text = StringTable.GetString34()
     End Sub
 
     Private Sub HandleAddFolderClick(sender As System.Object, e As System.EventArgs)
         SelectFolder()
-        SizeLabel.Text = StringTable.GetString34()
+        ActivityLabel.Text = StringTable.GetString34()
     End Sub
 
-    Private Sub HandleAddFilesMenu(sender As System.Object, e As System.EventArgs) Handles OpenButton.Click
+    Private Sub HandleAddFilesMenu(sender As System.Object, e As System.EventArgs) Handles AddFilesToolButton.Click
         SelectFiles()
-        SizeLabel.Text = StringTable.GetString34()
+        ActivityLabel.Text = StringTable.GetString34()
     End Sub
 
-    Private Sub HandleAddFolderMenu(sender As System.Object, e As System.EventArgs) Handles ClearEmailsButton.Click
+    Private Sub HandleAddFolderMenu(sender As System.Object, e As System.EventArgs) Handles AddFolderToolButton.Click
         SelectFolder()
-        SizeLabel.Text = StringTable.GetString34()
+        ActivityLabel.Text = StringTable.GetString34()
     End Sub
 
     ''
@@ -137,7 +137,7 @@ Partial Public Class MainForm
 
             ' The counter starts at the existing row count and rises only for files actually
             ' added. With 10 rows already listed, the first file shows 10 and the second shows 11.
-            SetPropertyThreadSafe(SizeLabel, SizeLabel, String.Concat(StringTable.GetString375(), CStr(deletedFiles), StringTable.GetString376()))
+            SetPropertyThreadSafe(ActivityLabel, ActivityLabel, String.Concat(StringTable.GetString375(), CStr(deletedFiles), StringTable.GetString376()))
             If _confirmed = True Then
                 Exit Sub
             End If
@@ -228,10 +228,10 @@ SkipFileToDelete:
             Return
         End If
 
-        SizeLabel.Text = StringTable.GetString388()
-        RightPanel.BringToFront()
+        ActivityLabel.Text = StringTable.GetString388()
+        BusyPanel.BringToFront()
 
-        RightPanel.Visible = True
+        BusyPanel.Visible = True
         ' Lets the progress panel paint before the long loop starts.
         System.Windows.Forms.Application.DoEvents()
 
@@ -244,12 +244,12 @@ SkipFileToDelete:
             _selectedExtensions = Nothing
         End If
 
-        StatusLabel.Text = FileList.Items.Count
-        RightPanel.Visible = False
+        FileCountLabel.Text = FileList.Items.Count
+        BusyPanel.Visible = False
 
         FileList.EndUpdate()
 
-        If OptionOneCheck.Checked = True Then
+        If OpenConvertPanelCheck.Checked = True Then
             ShowHelpPanel()
         End If
 
@@ -265,37 +265,37 @@ SkipFileToDelete:
         ' value and the method stops.
         FolderBrowserDialog1.SelectedPath = StringTable.GetString34()
         FolderBrowserDialog1.ShowDialog()
-        Label21.Text = FolderBrowserDialog1.SelectedPath
+        SelectedFolderLabel.Text = FolderBrowserDialog1.SelectedPath
 
-        If Label21.Text = StringTable.GetString34() Then
+        If SelectedFolderLabel.Text = StringTable.GetString34() Then
             MsgBox(StringTable.GetString390(), MsgBoxStyle.OkOnly, Nothing)
             Exit Sub
         End If
 
-        If OptionTwoCheck.Checked = True Then
+        If ShowFolderOptionsCheck.Checked = True Then
             ' Centres the options panel. For a height of 800, Top is 400 - 210 = 190.
-            Panel9.Top = Me.Height / 2 - 210
-            Panel9.Left = Me.Width / 2 - 200
-            Panel9.BringToFront()
-            Panel9.Visible = True
+            FolderOptionsPanel.Top = Me.Height / 2 - 210
+            FolderOptionsPanel.Left = Me.Width / 2 - 200
+            FolderOptionsPanel.BringToFront()
+            FolderOptionsPanel.Visible = True
         Else
             ScanFolder()
         End If
 
     End Sub
 
-    Private Sub HandleRefreshClick(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+    Private Sub HandleRefreshClick(sender As System.Object, e As System.EventArgs) Handles AddFolderFilesButton.Click
         ScanFolder()
     End Sub
 
     Private Sub ScanFolder()
 
-        Panel9.Visible = False
+        FolderOptionsPanel.Visible = False
 
-        SizeLabel.Text = StringTable.GetString388()
+        ActivityLabel.Text = StringTable.GetString388()
 
-        RightPanel.BringToFront()
-        RightPanel.Visible = True
+        BusyPanel.BringToFront()
+        BusyPanel.Visible = True
         System.Windows.Forms.Application.DoEvents()
 
         Dim SubFiles As Integer = 0
@@ -303,22 +303,22 @@ SkipFileToDelete:
         _confirmed = False
         Try
 
-            If Directory.Exists(Label21.Text) Then
+            If Directory.Exists(SelectedFolderLabel.Text) Then
                 Dim getFileTypes As String = StringTable.GetString391()
 
-                If CheckBox1.Checked = True Then
+                If WordDocumentsCheck.Checked = True Then
                     getFileTypes = StringTable.GetString391()
                 End If
 
                 ' The format combo overrides the default pattern.
-                If ShowAlphaCheck.Checked = True Then
-                    getFileTypes = FormatCombo.Text
+                If PatternCheck.Checked = True Then
+                    getFileTypes = PatternCombo.Text
                 End If
 
-                If HsvRadio.Checked = False Then
+                If SubfoldersRadio.Checked = False Then
 
 
-                    _selectedExtensions = CustomDirectory.GetFiles(Label21.Text, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), SubFiles)
+                    _selectedExtensions = CustomDirectory.GetFiles(SelectedFolderLabel.Text, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), SubFiles)
 
                     If _selectedExtensions.Length > 0 Then
                         ' The worker runs ProcessSelectedFiles off the UI thread, and that code
@@ -326,11 +326,11 @@ SkipFileToDelete:
                         ' pumping messages with DoEvents while it waits; blocking here would hang
                         ' both threads. _selectedExtensions must not be replaced until the worker
                         ' is no longer busy.
-                        BackgroundWorker1.RunWorkerAsync()
+                        AddFilesWorker.RunWorkerAsync()
 
                         ' wait for the background worker to finish
 
-                        While BackgroundWorker1.IsBusy = True
+                        While AddFilesWorker.IsBusy = True
                             System.Windows.Forms.Application.DoEvents()
 
                         End While
@@ -344,7 +344,7 @@ SkipFileToDelete:
                     Dim iCurrFolder As Integer = 0
                     Dim iTotalFolder As Integer = 0
 
-                    lstFolders.Add(Label21.Text)
+                    lstFolders.Add(SelectedFolderLabel.Text)
 
                     iTotalFolder = 1
                     iCurrFolder = 0
@@ -361,11 +361,11 @@ SkipFileToDelete:
                                 ' Same wait as the non-recursive branch: keep pumping messages
                                 ' until the worker stops, and only then clear or reuse
                                 ' _selectedExtensions.
-                                BackgroundWorker1.RunWorkerAsync()
+                                AddFilesWorker.RunWorkerAsync()
 
                                 ' wait for the background worker to finish
 
-                                While BackgroundWorker1.IsBusy = True
+                                While AddFilesWorker.IsBusy = True
 
                                     System.Windows.Forms.Application.DoEvents()
 
@@ -408,7 +408,7 @@ SkipFileToDelete:
 
             Else
                 MsgBox(StringTable.GetString392(), MsgBoxStyle.OkOnly, Nothing)
-                RightPanel.Visible = False
+                BusyPanel.Visible = False
                 Exit Sub
 
             End If
@@ -417,37 +417,37 @@ SkipFileToDelete:
 
         End Try
 
-        StatusLabel.Text = StringTable.GetString393() & CStr(FileList.Items.Count())
-        RightPanel.Visible = False
+        FileCountLabel.Text = StringTable.GetString393() & CStr(FileList.Items.Count())
+        BusyPanel.Visible = False
 
-        If OptionOneCheck.Checked = True Then
+        If OpenConvertPanelCheck.Checked = True Then
             ShowHelpPanel()
         End If
 
     End Sub
 
-    Private Sub HandleWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+    Private Sub HandleWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles AddFilesWorker.DoWork
         ProcessSelectedFiles()
     End Sub
 
-    Private Sub HandleStartClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterOkButton.Click
-        SizeLabel.Text = StringTable.GetString394()
-        RightPanel.Visible = True
+    Private Sub HandleStartClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSelectedButton.Click
+        ActivityLabel.Text = StringTable.GetString394()
+        BusyPanel.Visible = True
         System.Windows.Forms.Application.DoEvents()
         RemoveSelectedItems()
-        SizeLabel.Text = StringTable.GetString34()
-        RightPanel.Visible = False
+        ActivityLabel.Text = StringTable.GetString34()
+        BusyPanel.Visible = False
     End Sub
 
     Private Sub HandleClearClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ClearAllItems()
     End Sub
 
-    Private Sub HandleRemoveSelectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
+    Private Sub HandleRemoveSelectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveToolButton.Click
         RemoveSelectedItems()
     End Sub
 
-    Private Sub HandleClearListClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterCancelButton.Click
+    Private Sub HandleClearListClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearListButton.Click
         ClearAllItems()
     End Sub
 
@@ -481,7 +481,7 @@ SkipFileToDelete:
                     Next
 
                     ' Shows the number of rows left after removal.
-                    StatusLabel.Text = FileList.Items.Count
+                    FileCountLabel.Text = FileList.Items.Count
                 End If
 
             End If
@@ -508,20 +508,20 @@ SkipFileToDelete:
         End If
 
         ' Refreshed whether or not the user confirmed.
-        StatusLabel.Text = FileList.Items.Count
+        FileCountLabel.Text = FileList.Items.Count
 
 
     End Sub
 
-    Private Sub HandleShowHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click
+    Private Sub HandleShowHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConvertFilesButton.Click
         ShowHelpPanel()
     End Sub
 
     Private Sub ShowHelpPanel()
         On Error Resume Next
 
-        NavigationPanel.BringToFront()
-        NavigationPanel.Visible = True
+        ConvertPanel.BringToFront()
+        ConvertPanel.Visible = True
 
         ProcessButton.Focus()
 
@@ -544,9 +544,9 @@ SkipFileToDelete:
         ' Controls stay disabled for the whole run. The For Each over Items below would fail if
         ' the list changed during the DoEvents calls.
         MainToolStrip.Enabled = False
-        MainLayout.Enabled = False
+        OptionsLayout.Enabled = False
 
-        FilterLayout.Enabled = False
+        FileButtonLayout.Enabled = False
 
         For Each lvi In FileList.Items
 
@@ -563,7 +563,7 @@ SkipFileToDelete:
             _fileExtension = Path.GetExtension(_currentPath).ToLower
             _isRunning = False
             lvi.SubItems(3).Text = StringTable.GetString402()
-            SizeLabel.Text = StringTable.GetString403() & lvi.Text & StringTable.GetString404() & lvi.Index + 1 & StringTable.GetString405() & FileList.Items.Count
+            ActivityLabel.Text = StringTable.GetString403() & lvi.Text & StringTable.GetString404() & lvi.Index + 1 & StringTable.GetString405() & FileList.Items.Count
 
 
             _startTime = Now
@@ -571,9 +571,9 @@ SkipFileToDelete:
 
             ' One worker run per file. DoEvents keeps the window responsive and lets the worker
             ' marshal calls back to the UI thread.
-            BackgroundWorker2.RunWorkerAsync()
+            ConvertWorker.RunWorkerAsync()
 
-            While BackgroundWorker2.IsBusy = True
+            While ConvertWorker.IsBusy = True
                 System.Windows.Forms.Application.DoEvents()
             End While
 
@@ -608,9 +608,9 @@ SkipFileToDelete:
         Next
 
         MainToolStrip.Enabled = True
-        MainLayout.Enabled = True
+        OptionsLayout.Enabled = True
 
-        FilterLayout.Enabled = True
+        FileButtonLayout.Enabled = True
 
         ' Runs once, after every row has been processed or the loop was stopped.
         CloseComObject()

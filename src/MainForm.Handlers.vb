@@ -31,8 +31,8 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub AskConfirmation(sender As Object, e As EventArgs) Handles BrowseButton.Click
-        SizeLabel.Text = Resources.StringTable.GetString546()
+    Private Sub AskConfirmation(sender As Object, e As EventArgs) Handles StopConvertButton.Click
+        ActivityLabel.Text = Resources.StringTable.GetString546()
         Dim dispMessage As MsgBoxResult
         dispMessage = MsgBox(Resources.StringTable.GetString547(), MsgBoxStyle.YesNo, Resources.StringTable.GetString548())
         If dispMessage = MsgBoxResult.Yes Then
@@ -41,43 +41,43 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub HideNoticePanel(sender As Object, e As EventArgs) Handles Button3.Click
-        Panel9.Visible = False
+    Private Sub HideNoticePanel(sender As Object, e As EventArgs) Handles CancelFolderButton.Click
+        FolderOptionsPanel.Visible = False
     End Sub
 
-    Private Sub OnOptionTwoChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
-        ExclusiveCheck(CheckBox1)
+    Private Sub OnOptionTwoChanged(sender As Object, e As EventArgs) Handles WordDocumentsCheck.CheckedChanged
+        ExclusiveCheck(WordDocumentsCheck)
     End Sub
 
     Public Sub ExclusiveCheck(FT As CheckBox)
         ' Only the checked side clears the others. Unchecking then raises their handlers without
         ' further changes, so the chain stops.
         If FT.Checked = True Then
-            ShowHintsCheck.Checked = False
-            ShowAlphaCheck.Checked = False
+            AllWordFilesCheck.Checked = False
+            PatternCheck.Checked = False
         End If
     End Sub
 
-    Private Sub OnOptionOneChanged(sender As Object, e As EventArgs) Handles ShowAlphaCheck.CheckedChanged
-        If ShowAlphaCheck.Checked = True Then
-            ShowHintsCheck.Checked = False
-            CheckBox1.Checked = False
-            ' The format combo is usable only while ShowAlphaCheck is ticked.
-            FormatCombo.Enabled = True
+    Private Sub OnOptionOneChanged(sender As Object, e As EventArgs) Handles PatternCheck.CheckedChanged
+        If PatternCheck.Checked = True Then
+            AllWordFilesCheck.Checked = False
+            WordDocumentsCheck.Checked = False
+            ' The format combo is usable only while PatternCheck is ticked.
+            PatternCombo.Enabled = True
         Else
-            FormatCombo.Enabled = False
+            PatternCombo.Enabled = False
         End If
     End Sub
 
-    Private Sub OnOptionThreeChanged(sender As Object, e As EventArgs) Handles ShowHintsCheck.CheckedChanged
-        If ShowHintsCheck.Checked = True Then
-            ShowAlphaCheck.Checked = False
-            CheckBox1.Checked = False
+    Private Sub OnOptionThreeChanged(sender As Object, e As EventArgs) Handles AllWordFilesCheck.CheckedChanged
+        If AllWordFilesCheck.Checked = True Then
+            PatternCheck.Checked = False
+            WordDocumentsCheck.Checked = False
         End If
     End Sub
 
-    Private Sub OnRefreshClicked(sender As Object, e As EventArgs) Handles ApplyButton.Click
-        Panel9.Visible = False
+    Private Sub OnRefreshClicked(sender As Object, e As EventArgs) Handles ChooseOtherFolderButton.Click
+        FolderOptionsPanel.Visible = False
         SelectFolder()
     End Sub
 
@@ -91,27 +91,27 @@ Partial Public Class MainForm
         FileList.Columns(3).Width = CInt(Width * 0.15)
     End Sub
 
-    Private Sub OnDoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+    Private Sub OnDoWork(sender As Object, e As DoWorkEventArgs) Handles ConvertWorker.DoWork
         RunIfTargetExtension()
     End Sub
 
-    Private Sub OnHelpClicked(sender As Object, e As EventArgs) Handles MenuItem3.Click
+    Private Sub OnHelpClicked(sender As Object, e As EventArgs) Handles HelpItem.Click
         ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
     End Sub
 
-    Private Sub OnAboutClicked(sender As Object, e As EventArgs) Handles MenuItem1.Click
+    Private Sub OnAboutClicked(sender As Object, e As EventArgs) Handles AboutItem.Click
         ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
     End Sub
 
-    Private Sub PickBackColor(sender As Object, e As EventArgs) Handles FirstButton.Click
+    Private Sub PickBackColor(sender As Object, e As EventArgs) Handles WindowColourToolButton.Click
         Dim colorPicker As ColorDialog = PaletteDialog
         ' Presetting the current colour means a cancelled dialog reapplies the existing colour.
         colorPicker.Color = BackColor
         colorPicker.ShowDialog()
         BackColor = colorPicker.Color
-        RightPanel.BackColor = colorPicker.Color
-        Panel1.BackColor = colorPicker.Color
-        Panel9.BackColor = colorPicker.Color
+        BusyPanel.BackColor = colorPicker.Color
+        InformationPanel.BackColor = colorPicker.Color
+        FolderOptionsPanel.BackColor = colorPicker.Color
         SwatchPanel.BackColor = colorPicker.Color
         Core.AppWindows.GetMainWindow().BackColor = colorPicker.Color
         colorPicker = Nothing
@@ -123,15 +123,15 @@ Partial Public Class MainForm
 
     Private Sub OnResetClicked(sender As Object, e As EventArgs)
         SelectFiles()
-        SizeLabel.Text = Resources.StringTable.GetString34()
+        ActivityLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
     Private Sub OnClearClicked(sender As Object, e As EventArgs)
         SelectFolder()
-        SizeLabel.Text = Resources.StringTable.GetString34()
+        ActivityLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
-    Private Sub OnSortClicked(sender As Object, e As EventArgs) Handles ExportButton.Click
+    Private Sub OnSortClicked(sender As Object, e As EventArgs) Handles ClearListToolButton.Click
         ConfirmClearList(FileList, Resources.StringTable.GetString368())
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class MainForm
         Close()
     End Sub
 
-    Private Sub OpenProjectPage(sender As Object, e As EventArgs) Handles Label3.Click
+    Private Sub OpenProjectPage(sender As Object, e As EventArgs) Handles ProjectPageLabel.Click
         Process.Start(AppState.WEBSITE_URL)
     End Sub
 
@@ -162,8 +162,8 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub HideStatusPanel(sender As Object, e As EventArgs) Handles CancelButton2.Click
-        NavigationPanel.Visible = False
+    Private Sub HideStatusPanel(sender As Object, e As EventArgs) Handles CancelConvertButton.Click
+        ConvertPanel.Visible = False
     End Sub
 
     Private Sub StartDownload(sender As Object, e As EventArgs) Handles ProcessButton.Click
@@ -171,7 +171,7 @@ Partial Public Class MainForm
             MsgBox(Resources.StringTable.GetString550(), MsgBoxStyle.OkOnly)
             Exit Sub
         End If
-        If OverwriteCheckBox.Checked Then
+        If TimestampFolderCheckBox.Checked Then
             ' Now is converted to text with the current culture, then the two replacements below
             ' run before the result names the new subfolder.
             _keywordText = Now
@@ -184,7 +184,7 @@ Partial Public Class MainForm
         Else
             _currentFolder = TargetFolderText.Text
         End If
-        If FilterTextBox.Text = Resources.StringTable.GetString34() Then
+        If NameSuffixText.Text = Resources.StringTable.GetString34() Then
             If SameFolderCheckBox.Checked = True Then
                 Dim DISP_RES As MsgBoxResult = MsgBox(Resources.StringTable.GetString551(), MsgBoxStyle.YesNo, Resources.StringTable.GetString552())
                 If DISP_RES = MsgBoxResult.Yes Then
@@ -198,15 +198,15 @@ Partial Public Class MainForm
         Else
             ' A non-empty filter box becomes a prefixed suffix. An empty box clears _queryText,
             ' and if "same folder" is ticked the user must confirm this first.
-            _queryText = Resources.StringTable.GetString342() & FilterTextBox.Text
+            _queryText = Resources.StringTable.GetString342() & NameSuffixText.Text
         End If
-        NavigationPanel.Visible = False
-        RightPanel.Visible = True
+        ConvertPanel.Visible = False
+        BusyPanel.Visible = True
         ' Lets the right panel paint before RunAllItems blocks the UI thread.
         Application.DoEvents()
         RunAllItems()
-        RightPanel.Visible = False
-        SizeLabel.Text = Resources.StringTable.GetString34()
+        BusyPanel.Visible = False
+        ActivityLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
     Private Sub ToggleCustomName(sender As Object, e As EventArgs) Handles TargetFolderCheckBox.CheckedChanged
@@ -214,12 +214,12 @@ Partial Public Class MainForm
             ' The custom-name and same-folder boxes are always set to opposite states. Custom
             ' naming clears and locks the filter box.
             SameFolderCheckBox.Checked = False
-            FilterTextBox.Text = Resources.StringTable.GetString34()
-            FilterTextBox.Enabled = False
+            NameSuffixText.Text = Resources.StringTable.GetString34()
+            NameSuffixText.Enabled = False
         Else
             SameFolderCheckBox.Checked = True
-            FilterTextBox.Text = Resources.StringTable.GetString553()
-            FilterTextBox.Enabled = True
+            NameSuffixText.Text = Resources.StringTable.GetString553()
+            NameSuffixText.Enabled = True
         End If
     End Sub
 
@@ -230,14 +230,14 @@ Partial Public Class MainForm
             ' option meaningless, so both are disabled.
             TargetFolderText.Enabled = False
             TargetFolderButton.Enabled = False
-            OverwriteCheckBox.Checked = False
-            OverwriteCheckBox.Enabled = False
+            TimestampFolderCheckBox.Checked = False
+            TimestampFolderCheckBox.Enabled = False
         Else
             TargetFolderCheckBox.Checked = True
             TargetFolderText.Enabled = True
             TargetFolderButton.Enabled = True
-            OverwriteCheckBox.Checked = True
-            OverwriteCheckBox.Enabled = True
+            TimestampFolderCheckBox.Checked = True
+            TimestampFolderCheckBox.Enabled = True
         End If
     End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class MainForm
         RemoveSelectedItems()
     End Sub
 
-    Private Sub ShowSettings(sender As Object, e As System.EventArgs) Handles SplitButton1.ButtonClick
+    Private Sub ShowSettings(sender As Object, e As System.EventArgs) Handles SettingsSplitButton.ButtonClick
         Core.AppWindows.GetSettingsWindow().ShowDialog()
     End Sub
 
@@ -280,7 +280,7 @@ Partial Public Class MainForm
         ViewHelper.ShowWindow(Core.AppWindows.GetMainWindow())
     End Sub
 
-    Private Sub OnCancelWait(sender As Object, e As EventArgs) Handles MenuItem2.Click
+    Private Sub OnCancelWait(sender As Object, e As EventArgs) Handles RegisterItem.Click
         WaitForLoad()
     End Sub
 

@@ -60,17 +60,17 @@ Public Class ConvertTests
         form.TargetFontCombo.Text = "Mangal"
         form.TypingErrorCheckBox.Checked = True
         form.MaintainFormattingCheckBox.Checked = True
-        form.IncludeSubfoldersCheck.Checked = False
+        form.AddDocumentFontsCheck.Checked = False
         form.TargetFolderCheckBox.Checked = True
         form.SameFolderCheckBox.Checked = True
-        form.FilterTextBox.Text = "unicode"
+        form.NameSuffixText.Text = "unicode"
         Return form
     End Function
 
     ''' <summary>Adds the files through the file dialog, then presses Convert on the convert panel.</summary>
     Private Shared Sub Convert(ByVal form As MainForm, ByVal folder As String, ParamArray files() As String)
         If files.Length > 0 Then ListTests.AddFiles(form, folder, files)
-        form.NavigationPanel.Visible = True
+        form.ConvertPanel.Visible = True
         form.ProcessButton.PerformClick()
     End Sub
 
@@ -85,7 +85,7 @@ Public Class ConvertTests
                        Dim form As MainForm = Prepare(), folder As String = ListTests.NewFolder()
                        form.MaintainFormattingCheckBox.Checked = inPlace
                        ' A second source font: found in the document, or listed beforehand.
-                       form.IncludeSubfoldersCheck.Checked = inPlace
+                       form.AddDocumentFontsCheck.Checked = inPlace
                        If inPlace Then form.FontNameCombo.Items.Add("Kruti Dev 011") Else form.FontList.Items.Add("Kruti Dev 011")
                        WriteDocx(Path.Combine(folder, "a.docx"), "fgUnh", "Hkkjr", "vkidk fLFkj",
                                  Source, "fuf'pr dk;Z /keZ", "Arial", " f Z k 10% ^? ", "Kruti Dev 011", "dhfrZ iwoZ T+kehu")
@@ -133,12 +133,12 @@ Public Class ConvertTests
                    Convert(form, folder, "a.docx")
                    Assert.Equal(folder & "\a_unicode.docx", Row(form, 0)(4))
                    form.TargetFolderCheckBox.Checked = True
-                   form.OverwriteCheckBox.Checked = False
+                   form.TimestampFolderCheckBox.Checked = False
                    form.TargetFolderText.Text = target
                    Convert(form, folder)
                    Assert.Equal(target & "\a_1.docx", Row(form, 0)(4))
                    Assert.Equal("[Mangal]भारत", Read(Path.Combine(target, "a_1.docx"))(0))
-                   form.OverwriteCheckBox.Checked = True
+                   form.TimestampFolderCheckBox.Checked = True
                    Convert(form, folder)
                    Dim stamped As String = Directory.GetDirectories(target).Single()
                    Assert.Equal(target & "\" & Path.GetFileName(stamped) & "\a.docx", Row(form, 0)(4))
@@ -195,7 +195,7 @@ Public Class ConvertTests
                                                 Dim status As String = Row(form, 0)(3)
                                                 If status = "" OrElse status = StringTable.GetString402() OrElse status.StartsWith(StringTable.GetString408()) Then Return
                                                 watcher.Stop()
-                                                form.BrowseButton.PerformClick()
+                                                form.StopConvertButton.PerformClick()
                                             End Sub
                    Using answers As New DialogAnswers(DialogAnswers.Reply(DialogResult.Yes))
                        watcher.Start()

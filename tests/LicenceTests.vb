@@ -29,7 +29,7 @@ Public Class LicenceTests
             ReplyField.SetValue(form, "")
             AppState.REGD_A = ""
             GetType(MainForm).GetMethod("FetchSettingsAsync", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
-            form.MenuItem2.PerformClick()
+            form.RegisterItem.PerformClick()
             Ui.WaitFor(Function() AppState.REGD_A <> "", 1)
             If server IsNot Nothing Then Ui.WaitFor(Function() log.Any(Function(l) l.StartsWith("POST")), 5)
         Finally
@@ -52,7 +52,7 @@ Public Class LicenceTests
                    Dim folder As String = ListTests.NewFolder()
                    Dim files As String() = Enumerable.Range(1, 6).Select(Function(i) Path.Combine(folder, i & ".docx")).ToArray()
                    Using answers As New DialogAnswers(DialogAnswers.Files(form.OpenFileDialog1, files), DialogAnswers.Reply(DialogResult.OK))
-                       form.HelpButton.PerformClick()
+                       form.SelectFilesButton.PerformClick()
                        Assert.Equal({StringTable.GetString374()}, answers.Messages)
                    End Using
                    Assert.Equal(5, form.FileList.Items.Count)

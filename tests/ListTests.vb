@@ -20,8 +20,8 @@ Public Class ListTests
     Friend Shared Function EmptyWindow() As MainForm
         Dim form As MainForm = Ui.Window()
         form.FileList.Items.Clear()
-        form.NavigationPanel.Visible = False
-        form.Panel9.Visible = False
+        form.ConvertPanel.Visible = False
+        form.FolderOptionsPanel.Visible = False
         Return form
     End Function
 
@@ -31,7 +31,7 @@ Public Class ListTests
 
     Friend Shared Sub AddFiles(ByVal form As MainForm, ByVal folder As String, ParamArray files() As String)
         Using New DialogAnswers(DialogAnswers.Files(form.OpenFileDialog1, files.Select(Function(f) Path.Combine(folder, f)).ToArray()))
-            form.HelpButton.PerformClick()
+            form.SelectFilesButton.PerformClick()
         End Using
     End Sub
 
@@ -49,8 +49,8 @@ Public Class ListTests
                    Assert.Equal(Path.Combine(folder, "a.docx"), form.FileList.Items(0).SubItems(1).Text)
                    ' Word files take the Word icon, other files the plain one.
                    Assert.Equal({0, 0, 3}, form.FileList.Items.Cast(Of ListViewItem)().Select(Function(i) i.ImageIndex))
-                   Assert.Equal("3", form.StatusLabel.Text)
-                   Assert.False(form.NavigationPanel.Visible)
+                   Assert.Equal("3", form.FileCountLabel.Text)
+                   Assert.False(form.ConvertPanel.Visible)
                End Sub)
     End Sub
 
@@ -61,12 +61,12 @@ Public Class ListTests
                    Dim folder As String = NewFolder()
                    AddFiles(form, folder, "1.docx", "2.docx", "3.docx", "4.docx")
                    Using answers As New DialogAnswers(DialogAnswers.Files(form.OpenFileDialog1, Path.Combine(folder, "5.docx"), Path.Combine(folder, "6.docx")), DialogAnswers.Reply(DialogResult.OK))
-                       form.HelpButton.PerformClick()
+                       form.SelectFilesButton.PerformClick()
                        Assert.Equal({StringTable.GetString374()}, answers.Messages)
                    End Using
                    Assert.Equal(5, form.FileList.Items.Count)
                    Using answers As New DialogAnswers(DialogAnswers.Files(form.OpenFileDialog1, Path.Combine(folder, "7.docx")), DialogAnswers.Reply(DialogResult.OK))
-                       form.OpenButton.PerformClick()
+                       form.AddFilesToolButton.PerformClick()
                        Assert.Equal({StringTable.GetString373()}, answers.Messages)
                    End Using
                    Assert.Equal(5, form.FileList.Items.Count)
@@ -77,10 +77,10 @@ Public Class ListTests
     Public Sub ConvertPanelOpensAfterAddingFilesWhenThatOptionIsTicked()
         Ui.Run(Sub()
                    Dim form As MainForm = EmptyWindow()
-                   form.OptionOneCheck.Checked = True
+                   form.OpenConvertPanelCheck.Checked = True
                    AddFiles(form, NewFolder("a.docx"), "a.docx")
-                   form.OptionOneCheck.Checked = False
-                   Assert.True(form.NavigationPanel.Visible)
+                   form.OpenConvertPanelCheck.Checked = False
+                   Assert.True(form.ConvertPanel.Visible)
                End Sub)
     End Sub
 
@@ -90,19 +90,19 @@ Public Class ListTests
                    Dim form As MainForm = EmptyWindow()
                    Dim folder As String = NewFolder("a.docx", "notes.txt", "~$a.docx", "sub/b.doc")
                    Using New DialogAnswers(DialogAnswers.Folder(form.FolderBrowserDialog1, folder))
-                       form.ClearEmailsButton.PerformClick()
+                       form.AddFolderToolButton.PerformClick()
                    End Using
-                   Assert.True(form.Panel9.Visible)
-                   Assert.Equal(folder, form.Label21.Text)
-                   form.RgbRadio.Checked = True
-                   form.Button4.PerformClick()
-                   Assert.False(form.Panel9.Visible)
+                   Assert.True(form.FolderOptionsPanel.Visible)
+                   Assert.Equal(folder, form.SelectedFolderLabel.Text)
+                   form.ThisFolderOnlyRadio.Checked = True
+                   form.AddFolderFilesButton.PerformClick()
+                   Assert.False(form.FolderOptionsPanel.Visible)
                    Assert.Equal({"a.docx"}, Names(form))
-                   form.Panel9.Visible = True
-                   form.HsvRadio.Checked = True
-                   form.Button4.PerformClick()
+                   form.FolderOptionsPanel.Visible = True
+                   form.SubfoldersRadio.Checked = True
+                   form.AddFolderFilesButton.PerformClick()
                    Assert.Equal({"a.docx", "b.doc"}, Names(form))
-                   Assert.Equal("2", form.StatusLabel.Text)
+                   Assert.Equal("2", form.FileCountLabel.Text)
                End Sub)
     End Sub
 
@@ -110,12 +110,12 @@ Public Class ListTests
     Public Sub FolderPatternChoiceLimitsTheScan()
         Ui.Run(Sub()
                    Dim form As MainForm = EmptyWindow()
-                   form.Label21.Text = NewFolder("a.docx", "b.doc")
-                   form.Panel9.Visible = True
-                   form.ShowAlphaCheck.Checked = True
-                   form.FormatCombo.SelectedItem = StringTable.GetString736()
-                   form.Button4.PerformClick()
-                   form.ShowHintsCheck.Checked = True
+                   form.SelectedFolderLabel.Text = NewFolder("a.docx", "b.doc")
+                   form.FolderOptionsPanel.Visible = True
+                   form.PatternCheck.Checked = True
+                   form.PatternCombo.SelectedItem = StringTable.GetString736()
+                   form.AddFolderFilesButton.PerformClick()
+                   form.AllWordFilesCheck.Checked = True
                    Assert.Equal({"a.docx"}, Names(form))
                End Sub)
     End Sub
@@ -125,19 +125,19 @@ Public Class ListTests
         Ui.Run(Sub()
                    Dim form As MainForm = EmptyWindow()
                    Using answers As New DialogAnswers(DialogAnswers.Reply(DialogResult.Cancel), DialogAnswers.Reply(DialogResult.OK))
-                       form.ClearEmailsButton.PerformClick()
+                       form.AddFolderToolButton.PerformClick()
                        Assert.Equal({StringTable.GetString390()}, answers.Messages)
                    End Using
-                   Assert.False(form.Panel9.Visible)
+                   Assert.False(form.FolderOptionsPanel.Visible)
                    Dim first As String = NewFolder(), second As String = NewFolder()
                    Using New DialogAnswers(DialogAnswers.Folder(form.FolderBrowserDialog1, first), DialogAnswers.Folder(form.FolderBrowserDialog1, second))
-                       form.ClearEmailsButton.PerformClick()
-                       form.ApplyButton.PerformClick()
+                       form.AddFolderToolButton.PerformClick()
+                       form.ChooseOtherFolderButton.PerformClick()
                    End Using
-                   Assert.Equal(second, form.Label21.Text)
-                   Assert.True(form.Panel9.Visible)
-                   form.Button3.PerformClick()
-                   Assert.False(form.Panel9.Visible)
+                   Assert.Equal(second, form.SelectedFolderLabel.Text)
+                   Assert.True(form.FolderOptionsPanel.Visible)
+                   form.CancelFolderButton.PerformClick()
+                   Assert.False(form.FolderOptionsPanel.Visible)
                End Sub)
     End Sub
 
@@ -146,25 +146,25 @@ Public Class ListTests
         Ui.Run(Sub()
                    Dim form As MainForm = EmptyWindow()
                    Using answers As New DialogAnswers(DialogAnswers.Reply(DialogResult.OK))
-                       form.SaveButton.PerformClick()
+                       form.RemoveToolButton.PerformClick()
                        Assert.Equal({StringTable.GetString395()}, answers.Messages)
                    End Using
                    AddFiles(form, NewFolder("a.docx", "b.docx"), "a.docx", "b.docx")
                    Using answers As New DialogAnswers(DialogAnswers.Reply(DialogResult.OK))
-                       form.SaveButton.PerformClick()
+                       form.RemoveToolButton.PerformClick()
                        Assert.Equal({StringTable.GetString397()}, answers.Messages)
                    End Using
                    form.FileList.Items(0).Selected = True
                    Using New DialogAnswers(DialogAnswers.Reply(DialogResult.No))
-                       form.FilterOkButton.PerformClick()
+                       form.RemoveSelectedButton.PerformClick()
                    End Using
                    Assert.Equal(2, form.FileList.Items.Count)
                    Using answers As New DialogAnswers(DialogAnswers.Reply(DialogResult.Yes))
-                       form.SaveButton.PerformClick()
+                       form.RemoveToolButton.PerformClick()
                        Assert.Equal({StringTable.GetString398()}, answers.Messages)
                    End Using
                    Assert.Equal({"b.docx"}, Names(form))
-                   Assert.Equal("1", form.StatusLabel.Text)
+                   Assert.Equal("1", form.FileCountLabel.Text)
                End Sub)
     End Sub
 
@@ -173,26 +173,26 @@ Public Class ListTests
         Ui.Run(Sub()
                    Dim form As MainForm = EmptyWindow()
                    Using answers As New DialogAnswers(DialogAnswers.Reply(DialogResult.OK), DialogAnswers.Reply(DialogResult.OK))
-                       form.FilterCancelButton.PerformClick()
-                       form.ExportButton.PerformClick()
+                       form.ClearListButton.PerformClick()
+                       form.ClearListToolButton.PerformClick()
                        Assert.Equal({StringTable.GetString401(), StringTable.GetString369()}, answers.Messages)
                    End Using
                    AddFiles(form, NewFolder("a.docx"), "a.docx")
                    Using New DialogAnswers(DialogAnswers.Reply(DialogResult.No), DialogAnswers.Reply(DialogResult.No))
-                       form.FilterCancelButton.PerformClick()
-                       form.ExportButton.PerformClick()
+                       form.ClearListButton.PerformClick()
+                       form.ClearListToolButton.PerformClick()
                    End Using
                    Assert.Equal(1, form.FileList.Items.Count)
                    Using New DialogAnswers(DialogAnswers.Reply(DialogResult.Yes))
-                       form.FilterCancelButton.PerformClick()
+                       form.ClearListButton.PerformClick()
                    End Using
                    Assert.Equal(0, form.FileList.Items.Count)
                    AddFiles(form, NewFolder("a.docx"), "a.docx")
                    Using New DialogAnswers(DialogAnswers.Reply(DialogResult.Yes))
-                       form.ExportButton.PerformClick()
+                       form.ClearListToolButton.PerformClick()
                    End Using
                    Assert.Equal(0, form.FileList.Items.Count)
-                   Assert.Equal("0", form.StatusLabel.Text)
+                   Assert.Equal("0", form.FileCountLabel.Text)
                End Sub)
     End Sub
 

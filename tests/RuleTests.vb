@@ -29,15 +29,15 @@ Public Class RuleTests
     Public Sub FileTypeChoicesExcludeEachOtherAndOnlyThePatternChoiceEnablesTheCombo()
         Ui.Run(Sub()
                    Dim form As MainForm = Ui.Window()
-                   form.ShowAlphaCheck.Checked = True
-                   Assert.True(form.FormatCombo.Enabled)
-                   Assert.False(form.CheckBox1.Checked OrElse form.ShowHintsCheck.Checked)
-                   form.CheckBox1.Checked = True
-                   Assert.False(form.ShowAlphaCheck.Checked OrElse form.ShowHintsCheck.Checked OrElse form.FormatCombo.Enabled)
-                   form.ShowHintsCheck.Checked = True
-                   Assert.False(form.ShowAlphaCheck.Checked OrElse form.CheckBox1.Checked)
-                   form.ShowHintsCheck.Checked = False
-                   Assert.False(form.ShowAlphaCheck.Checked OrElse form.CheckBox1.Checked)
+                   form.PatternCheck.Checked = True
+                   Assert.True(form.PatternCombo.Enabled)
+                   Assert.False(form.WordDocumentsCheck.Checked OrElse form.AllWordFilesCheck.Checked)
+                   form.WordDocumentsCheck.Checked = True
+                   Assert.False(form.PatternCheck.Checked OrElse form.AllWordFilesCheck.Checked OrElse form.PatternCombo.Enabled)
+                   form.AllWordFilesCheck.Checked = True
+                   Assert.False(form.PatternCheck.Checked OrElse form.WordDocumentsCheck.Checked)
+                   form.AllWordFilesCheck.Checked = False
+                   Assert.False(form.PatternCheck.Checked OrElse form.WordDocumentsCheck.Checked)
                End Sub)
     End Sub
 

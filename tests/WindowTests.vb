@@ -12,9 +12,9 @@ Public Class WindowTests
                                                form.PaletteDialog.Color = Color.LightPink
                                                Return DialogResult.OK
                                            End Function)
-                       form.FirstButton.PerformClick()
+                       form.WindowColourToolButton.PerformClick()
                    End Using
-                   Assert.Equal({Color.LightPink, Color.LightPink, Color.LightPink, Color.LightPink}, {form.BackColor, form.RightPanel.BackColor, form.Panel9.BackColor, form.SwatchPanel.BackColor})
+                   Assert.Equal({Color.LightPink, Color.LightPink, Color.LightPink, Color.LightPink}, {form.BackColor, form.BusyPanel.BackColor, form.FolderOptionsPanel.BackColor, form.SwatchPanel.BackColor})
                    form.BackColor = before
                End Sub)
     End Sub
@@ -24,7 +24,7 @@ Public Class WindowTests
         Ui.Run(Sub()
                    Dim form As MainForm = Ui.Window()
                    Dim waitPanel As Control = form.Controls.Find(StringTable.GetString52(), True).Single()
-                   For Each item As ToolStripItem In form.SplitButton1.DropDownItems
+                   For Each item As ToolStripItem In form.SettingsSplitButton.DropDownItems
                        form.Hide()
                        item.PerformClick()
                        Assert.True(form.Visible)
@@ -35,10 +35,10 @@ Public Class WindowTests
                                                shown = f
                                                Return DialogResult.OK
                                            End Function)
-                       form.SplitButton1.PerformButtonClick()
+                       form.SettingsSplitButton.PerformButtonClick()
                    End Using
                    Assert.IsType(Of SettingsForm)(shown)
-                   Assert.Contains(form.SplitButton1, form.MainToolStrip.Items.Cast(Of ToolStripItem)())
+                   Assert.Contains(form.SettingsSplitButton, form.MainToolStrip.Items.Cast(Of ToolStripItem)())
                End Sub)
     End Sub
 
@@ -46,12 +46,12 @@ Public Class WindowTests
     Public Sub InfoPanelOpensOverADisabledWindowAndClosesAgainAsDoesTheSwatchPanel()
         Ui.Run(Sub()
                    Dim form As MainForm = Ui.Window()
-                   form.FooterApplyButton.PerformClick()
-                   Assert.True(form.Panel1.Visible)
-                   Assert.False(form.TableLayoutPanel1.Enabled)
-                   form.Button1.PerformClick()
-                   Assert.False(form.Panel1.Visible)
-                   Assert.True(form.TableLayoutPanel1.Enabled)
+                   form.InformationButton.PerformClick()
+                   Assert.True(form.InformationPanel.Visible)
+                   Assert.False(form.WindowLayout.Enabled)
+                   form.CloseInformationButton.PerformClick()
+                   Assert.False(form.InformationPanel.Visible)
+                   Assert.True(form.WindowLayout.Enabled)
                    form.SwatchPanel.Visible = True
                    form.OkButton.PerformClick()
                    Assert.False(form.SwatchPanel.Visible)
@@ -62,27 +62,27 @@ Public Class WindowTests
     Public Sub ConvertPanelTogglesTargetFolderAgainstSameFolder()
         Ui.Run(Sub()
                    Dim form As MainForm = ListTests.EmptyWindow()
-                   form.CloseButton.PerformClick()
-                   Assert.True(form.NavigationPanel.Visible)
+                   form.ConvertToolButton.PerformClick()
+                   Assert.True(form.ConvertPanel.Visible)
                    form.TargetFolderCheckBox.Checked = True
                    Assert.False(form.SameFolderCheckBox.Checked)
-                   Assert.False(form.FilterTextBox.Enabled)
-                   Assert.Equal("", form.FilterTextBox.Text)
-                   Assert.True(form.TargetFolderButton.Enabled AndAlso form.OverwriteCheckBox.Checked)
+                   Assert.False(form.NameSuffixText.Enabled)
+                   Assert.Equal("", form.NameSuffixText.Text)
+                   Assert.True(form.TargetFolderButton.Enabled AndAlso form.TimestampFolderCheckBox.Checked)
                    Using New DialogAnswers(DialogAnswers.Folder(form.FolderBrowserDialog1, "/tmp"))
                        form.TargetFolderButton.PerformClick()
                    End Using
                    Assert.Equal("/tmp", form.TargetFolderText.Text)
                    form.SameFolderCheckBox.Checked = True
                    Assert.False(form.TargetFolderCheckBox.Checked)
-                   Assert.Equal(StringTable.GetString553(), form.FilterTextBox.Text)
-                   Assert.False(form.TargetFolderText.Enabled OrElse form.TargetFolderButton.Enabled OrElse form.OverwriteCheckBox.Enabled)
+                   Assert.Equal(StringTable.GetString553(), form.NameSuffixText.Text)
+                   Assert.False(form.TargetFolderText.Enabled OrElse form.TargetFolderButton.Enabled OrElse form.TimestampFolderCheckBox.Enabled)
                    Using answers As New DialogAnswers(DialogAnswers.Reply(DialogResult.OK))
                        form.ProcessButton.PerformClick()
                        Assert.Equal({StringTable.GetString550()}, answers.Messages)
                    End Using
-                   form.CancelButton2.PerformClick()
-                   Assert.False(form.NavigationPanel.Visible)
+                   form.CancelConvertButton.PerformClick()
+                   Assert.False(form.ConvertPanel.Visible)
                End Sub)
     End Sub
 

@@ -217,11 +217,11 @@ Partial Public Class MainForm
         End While
     End Sub
 
-    Private Sub OpenPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FooterApplyButton.Click
+    Private Sub OpenPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformationButton.Click
         ShowPanel()
     End Sub
 
-    Private Sub OpenHomepage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
+    Private Sub OpenHomepage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomepageToolButton.Click
         System.Diagnostics.Process.Start(AppState.HomepageUrl)
     End Sub
 
@@ -229,7 +229,7 @@ Partial Public Class MainForm
         System.Diagnostics.Process.Start(AppState.HomepageUrl)
     End Sub
 
-    Private Sub OpenDocumentation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub OpenDocumentation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentationButton.Click
         System.Diagnostics.Process.Start(AppState.HomepageUrl)
     End Sub
 
@@ -238,29 +238,29 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' The main layout stays disabled while Panel1 is shown, and HideInfoPanel re-enables it.
+    ''' The main layout stays disabled while InformationPanel is shown, and HideInfoPanel re-enables it.
     ''' </summary>
     Public Sub ShowPanel()
         On Error Resume Next
-        Me.TableLayoutPanel1.Enabled = False
-        Panel1.BringToFront()
-        Panel1.Visible = True
+        Me.WindowLayout.Enabled = False
+        InformationPanel.BringToFront()
+        InformationPanel.Visible = True
         CloseComObject()
     End Sub
 
-    Private Sub StartOperation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub StartOperation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConvertToolButton.Click
         ShowHelpPanel()
     End Sub
 
     Private Sub ClosePanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click, CancelButton.Click
 
         SwatchPanel.Visible = False
-        TableLayoutPanel1.Enabled = True
+        WindowLayout.Enabled = True
     End Sub
-    Private Sub HideInfoPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub HideInfoPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseInformationButton.Click
 
-        Panel1.Visible = False
-        TableLayoutPanel1.Enabled = True
+        InformationPanel.Visible = False
+        WindowLayout.Enabled = True
     End Sub
 
     Private Sub ConfirmClose(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -274,9 +274,9 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ExitApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+    Private Sub ExitApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitLabel.Click
         Try
-            Me.TableLayoutPanel1.Enabled = True
+            Me.WindowLayout.Enabled = True
             ' Kill ends the process at once, so FormClosing and ConfirmClose do not run and no
             ' close prompt appears.
             System.Diagnostics.Process.GetCurrentProcess.Kill()
