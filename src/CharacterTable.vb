@@ -4,7 +4,7 @@ Public Class CharacterTable
     ''' Shared and writable, so an entry added or removed anywhere changes every later lookup in the
     ''' program.
     ''' </summary>
-    Public Shared BaseMap As Dictionary(Of String, String) = New Dictionary(Of String, String)() From {
+    Public Shared TypingErrorMap As Dictionary(Of String, String) = New Dictionary(Of String, String)() From {
     {Resources.StringTable.GetString68, Resources.StringTable.GetString69},
     {Resources.StringTable.GetString70, Resources.StringTable.GetString71},
     {Resources.StringTable.GetString72, Resources.StringTable.GetString73},
@@ -35,7 +35,7 @@ Public Class CharacterTable
     ''' Keys are added one by one at type initialization, so a repeated key throws and the class
     ''' fails to load on first use; values may repeat, as several keys here share one target.
     ''' </summary>
-    Public Shared ExtendedMap As Dictionary(Of String, String) = New Dictionary(Of String, String)() From {
+    Public Shared UnicodeMap As Dictionary(Of String, String) = New Dictionary(Of String, String)() From {
     {Resources.StringTable.GetString115, Resources.StringTable.GetString116},
     {Resources.StringTable.GetString117, Resources.StringTable.GetString118},
     {Resources.StringTable.GetString119, Resources.StringTable.GetString120},

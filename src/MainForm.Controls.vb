@@ -46,18 +46,18 @@ Partial Public Class MainForm
 
 
     ''' <summary>
-    ''' The second parameter is an Integer despite its conventional name e, so callers pass a
-    ''' number, not event arguments.
+    ''' The second parameter is the row's image index, an Integer, so callers pass a number, not
+    ''' event arguments.
     ''' </summary>
-    Public Delegate Sub AddRowHandler(ByVal sender As Object, ByVal e As Integer, ByVal type As String, ByVal typeName As String)
+    Public Delegate Sub AddRowHandler(ByVal list As Object, ByVal imageIndex As Integer, ByVal fileName As String, ByVal filePath As String)
 
     ''' <summary>
-    ''' Here e is typed as Object, so a handler must cast it before use.
+    ''' Here target is typed as Object, so a handler must cast it before use.
     ''' </summary>
-    Public Delegate Sub ItemProcessHandler(ByVal sender As Object, ByVal e As Object, ByVal status As String)
+    Public Delegate Sub ItemProcessHandler(ByVal control As Object, ByVal target As Object, ByVal value As String)
 
     ''' <summary>
     ''' The ListBox is a parameter, so one handler signature can serve any list on the form.
     ''' </summary>
-    Public Delegate Sub AddListItemHandler(ByVal typ As ListBox, ByVal value As String)
+    Public Delegate Sub AddListItemHandler(ByVal list As ListBox, ByVal item As String)
 End Class

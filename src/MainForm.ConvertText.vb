@@ -5,22 +5,22 @@ Imports Microsoft.VisualBasic.CompilerServices
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub WriteReport(ByVal UnicodeApp As Object)
+    Private Sub ConvertText(ByVal selection As Object)
         ' Any failing Word call is skipped and the next statement runs, so one failed replacement
         ' does not stop the remaining steps.
         On Error Resume Next
-        Dim KrutiDevCount, UnicodeCount As Integer
-        Dim KruitDevArray, UnicodeArray As String
-        UnicodeCount = CharacterTable.ExtendedMap.Count - 1
-        KrutiDevCount = CharacterTable.BaseMap.Count - 1
+        Dim typingErrorLast, unicodeLast As Integer
+        Dim sourceText, unicodeText As String
+        unicodeLast = CharacterTable.UnicodeMap.Count - 1
+        typingErrorLast = CharacterTable.TypingErrorMap.Count - 1
 
-        UnicodeApp.Find.ClearFormatting()
-        UnicodeApp.Find.Replacement.ClearFormatting()
-        Dim Rng As Object = UnicodeApp.Find.Font
+        selection.Find.ClearFormatting()
+        selection.Find.Replacement.ClearFormatting()
+        Dim searchFont As Object = selection.Find.Font
         ' Because Format is set True below, searches match only text in the source document font.
         ' Find.Font applies to the search, not to the replacement.
-        Rng.Name = _documentName
-        Rng = Nothing
+        searchFont.Name = _sourceFontName
+        searchFont = Nothing
 
         Dim d As Integer
         If TypingErrorCheckBox.Checked = True Then
@@ -29,12 +29,12 @@ Partial Public Class MainForm
             ' Entries run in the map's enumeration order, and each replace-all works on the output
             ' of the ones before it, so reordering entries changes the result. The bound is Count
             ' - 1, so an empty map runs no passes.
-            For d = 0 To KrutiDevCount
-                KruitDevArray = CharacterTable.BaseMap.ElementAt(d).Key
-                UnicodeArray = CharacterTable.BaseMap.ElementAt(d).Value
-                With UnicodeApp.Find
-                    .Text = KruitDevArray
-                    .Replacement.Text = UnicodeArray
+            For d = 0 To typingErrorLast
+                sourceText = CharacterTable.TypingErrorMap.ElementAt(d).Key
+                unicodeText = CharacterTable.TypingErrorMap.ElementAt(d).Value
+                With selection.Find
+                    .Text = sourceText
+                    .Replacement.Text = unicodeText
                     .Forward = True
                     .Wrap = 1
                     .Format = True
@@ -49,39 +49,39 @@ Partial Public Class MainForm
 
         ' These calls share the Find object, so they still match only text in the source font. The
         ' replacement formatting is cleared, so replaced text keeps its font.
-        WriteRows(Resources.StringTable.GetString496(), Resources.StringTable.GetString68(), Resources.StringTable.GetString497(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString498(), Resources.StringTable.GetString68(), Resources.StringTable.GetString499(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString500(), Resources.StringTable.GetString68(), Resources.StringTable.GetString499(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString501(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString503(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _loadedText & Resources.StringTable.GetString504())
-        WriteRows(Resources.StringTable.GetString505(), Resources.StringTable.GetString68(), Resources.StringTable.GetString499(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString506(), Resources.StringTable.GetString68(), Resources.StringTable.GetString499(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString507(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString508(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString509(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _loadedText & Resources.StringTable.GetString510())
-        WriteRows(Resources.StringTable.GetString511(), Resources.StringTable.GetString68(), Resources.StringTable.GetString512(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
-        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _loadedText & Resources.StringTable.GetString513())
-        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _loadedText & Resources.StringTable.GetString514())
+        ReplaceEachMatch(Resources.StringTable.GetString496(), Resources.StringTable.GetString68(), Resources.StringTable.GetString497(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString498(), Resources.StringTable.GetString68(), Resources.StringTable.GetString499(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString500(), Resources.StringTable.GetString68(), Resources.StringTable.GetString499(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString501(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString503(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _statusPrefix & Resources.StringTable.GetString504())
+        ReplaceEachMatch(Resources.StringTable.GetString505(), Resources.StringTable.GetString68(), Resources.StringTable.GetString499(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString506(), Resources.StringTable.GetString68(), Resources.StringTable.GetString499(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString507(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString508(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString509(), Resources.StringTable.GetString68(), Resources.StringTable.GetString502(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _statusPrefix & Resources.StringTable.GetString510())
+        ReplaceEachMatch(Resources.StringTable.GetString511(), Resources.StringTable.GetString68(), Resources.StringTable.GetString512(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
+        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _statusPrefix & Resources.StringTable.GetString513())
+        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _statusPrefix & Resources.StringTable.GetString514())
 
-        Dim h As Double = 25
+        Dim progress As Double = 25
         ' From here on, replaced text takes the target font. Earlier passes kept the source font
         ' so that later source-font searches could still match.
-        Dim ReplacementFont As Object = UnicodeApp.Find.Replacement.Font
-        ReplacementFont.Name = _fontName2
+        Dim ReplacementFont As Object = selection.Find.Replacement.Font
+        ReplacementFont.Name = _targetFontName
         ' Two font properties named by the string table are set to 12 through late binding.
         CallByName(ReplacementFont, Resources.StringTable.GetString515(), CallType.Let, 12.0F)
         CallByName(ReplacementFont, Resources.StringTable.GetString516(), CallType.Let, 12.0F)
         ReplacementFont = Nothing
 
         Dim j As Integer
-        For j = 0 To UnicodeCount
-            KruitDevArray = CharacterTable.ExtendedMap.ElementAt(j).Key
-            UnicodeArray = CharacterTable.ExtendedMap.ElementAt(j).Value
-            With UnicodeApp.Find
-                .Text = KruitDevArray
-                .Replacement.Text = UnicodeArray
+        For j = 0 To unicodeLast
+            sourceText = CharacterTable.UnicodeMap.ElementAt(j).Key
+            unicodeText = CharacterTable.UnicodeMap.ElementAt(j).Value
+            With selection.Find
+                .Text = sourceText
+                .Replacement.Text = unicodeText
                 .Forward = True
                 .Wrap = 1
                 .Format = True
@@ -91,8 +91,8 @@ Partial Public Class MainForm
             End With
             ' Progress starts at 25 and rises by 0.5 per entry. Mid keeps the first two
             ' characters, so 37.5 shows as 37.
-            h += 0.5
-            SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _loadedText & Resources.StringTable.GetString517() & Mid(h.ToString(), 1, 2) & Resources.StringTable.GetString276())
+            progress += 0.5
+            SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _statusPrefix & Resources.StringTable.GetString517() & Mid(progress.ToString(), 1, 2) & Resources.StringTable.GetString276())
             ' DoEvents lets the form repaint the status column during this long loop. Other UI
             ' events can also run here.
             Application.DoEvents()
@@ -100,125 +100,125 @@ Partial Public Class MainForm
 
         ' After clearing, the remaining searches match text in any font and leave replacement
         ' formatting untouched.
-        UnicodeApp.Find.ClearFormatting()
-        UnicodeApp.Find.Replacement.ClearFormatting()
+        selection.Find.ClearFormatting()
+        selection.Find.Replacement.ClearFormatting()
 
-        ' This runs only when the typing-error option is checked, like the BaseMap pass above.
+        ' This runs only when the typing-error option is checked, like the TypingErrorMap pass above.
         If TypingErrorCheckBox.Checked = True Then
-            WriteRows(Resources.StringTable.GetString518(), Resources.StringTable.GetString34(), Resources.StringTable.GetString512(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), UnicodeApp)
+            ReplaceEachMatch(Resources.StringTable.GetString518(), Resources.StringTable.GetString34(), Resources.StringTable.GetString512(), Resources.StringTable.GetString34(), Resources.StringTable.GetString34(), selection)
         End If
 
-        WriteRows(Resources.StringTable.GetString519(), Resources.StringTable.GetString34(), Resources.StringTable.GetString520(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString522(), Resources.StringTable.GetString34(), Resources.StringTable.GetString523(), Resources.StringTable.GetString524(), Resources.StringTable.GetString34(), UnicodeApp)
-        WriteRows(Resources.StringTable.GetString525(), Resources.StringTable.GetString34(), Resources.StringTable.GetString523(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), UnicodeApp)
-        ' These steps show h plus 1, 2 and 3 in full, so 20 entries give 36, 37 and 38.
-        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _loadedText & Resources.StringTable.GetString517() & CStr(h + 1) & Resources.StringTable.GetString276())
-        WriteRows(Resources.StringTable.GetString526(), Resources.StringTable.GetString260(), Resources.StringTable.GetString527(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), UnicodeApp)
-        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _loadedText & Resources.StringTable.GetString517() & CStr(h + 2) & Resources.StringTable.GetString276())
-        WriteRows(Resources.StringTable.GetString528(), Resources.StringTable.GetString34(), Resources.StringTable.GetString529(), Resources.StringTable.GetString524(), Resources.StringTable.GetString34(), UnicodeApp)
-        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _loadedText & Resources.StringTable.GetString517() & CStr(h + 3) & Resources.StringTable.GetString276())
-        WriteRows(Resources.StringTable.GetString530(), Resources.StringTable.GetString34(), Resources.StringTable.GetString531(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), UnicodeApp)
+        ReplaceEachMatch(Resources.StringTable.GetString519(), Resources.StringTable.GetString34(), Resources.StringTable.GetString520(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString522(), Resources.StringTable.GetString34(), Resources.StringTable.GetString523(), Resources.StringTable.GetString524(), Resources.StringTable.GetString34(), selection)
+        ReplaceEachMatch(Resources.StringTable.GetString525(), Resources.StringTable.GetString34(), Resources.StringTable.GetString523(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), selection)
+        ' These steps show progress plus 1, 2 and 3 in full, so 20 entries give 36, 37 and 38.
+        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _statusPrefix & Resources.StringTable.GetString517() & CStr(progress + 1) & Resources.StringTable.GetString276())
+        ReplaceEachMatch(Resources.StringTable.GetString526(), Resources.StringTable.GetString260(), Resources.StringTable.GetString527(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), selection)
+        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _statusPrefix & Resources.StringTable.GetString517() & CStr(progress + 2) & Resources.StringTable.GetString276())
+        ReplaceEachMatch(Resources.StringTable.GetString528(), Resources.StringTable.GetString34(), Resources.StringTable.GetString529(), Resources.StringTable.GetString524(), Resources.StringTable.GetString34(), selection)
+        SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), _statusPrefix & Resources.StringTable.GetString517() & CStr(progress + 3) & Resources.StringTable.GetString276())
+        ReplaceEachMatch(Resources.StringTable.GetString530(), Resources.StringTable.GetString34(), Resources.StringTable.GetString531(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), selection)
         SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), Resources.StringTable.GetString532())
-        WriteRowsWithStatus(Resources.StringTable.GetString533(), Resources.StringTable.GetString34(), Resources.StringTable.GetString529(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), UnicodeApp)
+        ReplaceEachMatchWithStatus(Resources.StringTable.GetString533(), Resources.StringTable.GetString34(), Resources.StringTable.GetString529(), Resources.StringTable.GetString521(), Resources.StringTable.GetString34(), selection)
 
     End Sub
     ''' <summary>
-    ''' This is the same search-and-replace loop as WriteRows, but it counts matches and shows the
+    ''' This is the same search-and-replace loop as ReplaceEachMatch, but it counts matches and shows the
     ''' running count in the status column.
     ''' </summary>
-    Private Sub WriteRowsWithStatus(ByVal Search As String, ByVal toCopy As String, ByVal First As String, ByVal second As String, ByVal third As String, ByVal ObjMath As Object)
-        Dim TotTitle_Founded_Times As Double
-        Dim totitle As String = Resources.StringTable.GetString34()
-        Dim Hash_Space_Hash As String = Resources.StringTable.GetString534()
-        _replacer.Language = Resources.StringTable.GetString535()
+    Private Sub ReplaceEachMatchWithStatus(ByVal searchText As String, ByVal prefix As String, ByVal firstExpression As String, ByVal middleText As String, ByVal lastExpression As String, ByVal selection As Object)
+        Dim matchCount As Double
+        Dim matchedText As String = Resources.StringTable.GetString34()
+        Dim marker As String = Resources.StringTable.GetString534()
+        _scriptEngine.Language = Resources.StringTable.GetString535()
 
 
         On Error Resume Next
 
-        ' As in WriteRows, a failed call ends the loop.
+        ' As in ReplaceEachMatch, a failed call ends the loop.
         While Err.Number = 0
-            With ObjMath.Find
-                .Text = Search
+            With selection.Find
+                .Text = searchText
                 .Forward = True
                 .Wrap = 1
                 .Format = True
                 .MatchCase = True
                 .MatchWholeWord = False
                 .Execute()
-                totitle = ObjMath.Text
+                matchedText = selection.Text
                 If .Forward = True Then
-                    NewLateBinding.LateCall(ObjMath, Nothing, Resources.StringTable.GetString474(), New Object() {1}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
+                    NewLateBinding.LateCall(selection, Nothing, Resources.StringTable.GetString474(), New Object() {1}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
                 Else
-                    NewLateBinding.LateCall(ObjMath, Nothing, Resources.StringTable.GetString474(), New Object() {0}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
+                    NewLateBinding.LateCall(selection, Nothing, Resources.StringTable.GetString474(), New Object() {0}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
                 End If
                 If .Found = True Then
-                    TotTitle_Founded_Times += 1
-                    ' The marker handling here matches WriteRows.
-                    First = Replace(First, Hash_Space_Hash, Resources.StringTable.GetString114() & totitle & Resources.StringTable.GetString114())
-                    third = Replace(third, Hash_Space_Hash, Resources.StringTable.GetString114() & totitle & Resources.StringTable.GetString114())
-                    Hash_Space_Hash = Resources.StringTable.GetString114() & totitle & Resources.StringTable.GetString114()
+                    matchCount += 1
+                    ' The marker handling here matches ReplaceEachMatch.
+                    firstExpression = Replace(firstExpression, marker, Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114())
+                    lastExpression = Replace(lastExpression, marker, Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114())
+                    marker = Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114()
 
-                    .Replacement.Text = toCopy & _replacer.Eval(First) & second & _replacer.Eval(third)
+                    .Replacement.Text = prefix & _scriptEngine.Eval(firstExpression) & middleText & _scriptEngine.Eval(lastExpression)
                     .Execute(Replace:=1)
-                    totitle = Resources.StringTable.GetString34()
+                    matchedText = Resources.StringTable.GetString34()
 
-                    SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), Resources.StringTable.GetString532() & TotTitle_Founded_Times)
+                    SetPropertyThreadSafe(FileList, _currentItem.SubItems(3), Resources.StringTable.GetString532() & matchCount)
                 Else : Exit While
                 End If
             End With
         End While
     End Sub
 
-    Private Sub WriteRows(ByVal Search As String, ByVal toCopy As String, ByVal First As String, ByVal second As String, ByVal third As String, ByVal ObjMath As Object)
-        Dim totitle As String = Resources.StringTable.GetString34()
-        Dim Hash_Space_Hash As String = Resources.StringTable.GetString534()
+    Private Sub ReplaceEachMatch(ByVal searchText As String, ByVal prefix As String, ByVal firstExpression As String, ByVal middleText As String, ByVal lastExpression As String, ByVal selection As Object)
+        Dim matchedText As String = Resources.StringTable.GetString34()
+        Dim marker As String = Resources.StringTable.GetString534()
         ' Language is set on every call, before Eval builds the replacement parts.
-        _replacer.Language = Resources.StringTable.GetString535()
+        _scriptEngine.Language = Resources.StringTable.GetString535()
 
 
         On Error Resume Next
 
         ' The loop ends when a search finds nothing or a call fails. Each pass replaces one match,
-        ' so replacement text that itself matches Search keeps the loop running.
+        ' so replacement text that itself matches searchText keeps the loop running.
         While Err.Number = 0
-            With ObjMath.Find
-                .Text = Search
+            With selection.Find
+                .Text = searchText
                 .Forward = True
                 .Wrap = 1
                 .Format = True
                 .MatchCase = True
                 .MatchWholeWord = False
-                ' Without a Replace argument, this only finds the next match and moves ObjMath
+                ' Without a Replace argument, this only finds the next match and moves selection
                 ' onto it, so its Text can be read below.
                 .Execute()
-                totitle = ObjMath.Text
+                matchedText = selection.Text
                 If .Forward = True Then
-                    NewLateBinding.LateCall(ObjMath, Nothing, Resources.StringTable.GetString474(), New Object() {1}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
+                    NewLateBinding.LateCall(selection, Nothing, Resources.StringTable.GetString474(), New Object() {1}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
                 Else
-                    NewLateBinding.LateCall(ObjMath, Nothing, Resources.StringTable.GetString474(), New Object() {0}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
+                    NewLateBinding.LateCall(selection, Nothing, Resources.StringTable.GetString474(), New Object() {0}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
                 End If
                 If .Found = True Then
-                    ' Each match swaps the current marker in First and third for the matched text
+                    ' Each match swaps the current marker in firstExpression and lastExpression for the matched text
                     ' wrapped in GetString114. That wrapped text then becomes the marker, so the
                     ' next match overwrites the previous match's text. The marker starts as
                     ' GetString534.
-                    First = Replace(First, Hash_Space_Hash, Resources.StringTable.GetString114() & totitle & Resources.StringTable.GetString114())
-                    third = Replace(third, Hash_Space_Hash, Resources.StringTable.GetString114() & totitle & Resources.StringTable.GetString114())
-                    Hash_Space_Hash = Resources.StringTable.GetString114() & totitle & Resources.StringTable.GetString114()
+                    firstExpression = Replace(firstExpression, marker, Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114())
+                    lastExpression = Replace(lastExpression, marker, Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114())
+                    marker = Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114()
 
-                    .Replacement.Text = toCopy & _replacer.Eval(First) & second & _replacer.Eval(third)
+                    .Replacement.Text = prefix & _scriptEngine.Eval(firstExpression) & middleText & _scriptEngine.Eval(lastExpression)
                     ' Replace:=1 replaces only the current match, and the loop then searches
                     ' again.
                     .Execute(Replace:=1)
-                    totitle = Resources.StringTable.GetString34()
+                    matchedText = Resources.StringTable.GetString34()
                 Else : Exit While
                 End If
             End With
         End While
     End Sub
 
-    Private Sub OpenPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformationButton.Click
-        ShowPanel()
+    Private Sub OpenInformationPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformationButton.Click
+        ShowInformationPanel()
     End Sub
 
     Private Sub OpenHomepage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomepageToolButton.Click
@@ -234,22 +234,22 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ShowPanelOnClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ShowPanel()
+        ShowInformationPanel()
     End Sub
 
     ''' <summary>
     ''' The main layout stays disabled while InformationPanel is shown, and HideInfoPanel re-enables it.
     ''' </summary>
-    Public Sub ShowPanel()
+    Public Sub ShowInformationPanel()
         On Error Resume Next
         Me.WindowLayout.Enabled = False
         InformationPanel.BringToFront()
         InformationPanel.Visible = True
-        CloseComObject()
+        CloseWord()
     End Sub
 
-    Private Sub StartOperation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConvertToolButton.Click
-        ShowHelpPanel()
+    Private Sub OpenConvertPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConvertToolButton.Click
+        ShowConvertPanel()
     End Sub
 
     Private Sub ClosePanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click, CancelButton.Click

@@ -7,21 +7,21 @@ Partial Public Class MainForm
     Inherits Form
 
     Dim _isRunning As Boolean = False
-    Dim _includeFolders As Boolean = False
-    Dim _includeSubfolders As Boolean = False
+    Dim _isWordFile As Boolean = False
+    Dim _fileFailed As Boolean = False
     ''' <summary>
     ''' Stop flag, cleared at the start of each operation and tested inside the loops.
     ''' </summary>
-    Dim _confirmed As Boolean = False
+    Dim _stopRequested As Boolean = False
     Dim _currentPath As String = StringTable.GetString34()
     Dim _currentExtension As String = StringTable.GetString34()
-    Dim _loadedText As String = StringTable.GetString366()
+    Dim _statusPrefix As String = StringTable.GetString366()
     Dim _pendingValue As String = StringTable.GetString34()
     ''' <summary>
     ''' Created when the form is constructed. If the COM class is not registered, creating the form
     ''' fails.
     ''' </summary>
-    Dim _replacer As ComAutomationHost = CType(CreateObject(StringTable.GetString367()), ComAutomationHost)
+    Dim _scriptEngine As ComAutomationHost = CType(CreateObject(StringTable.GetString367()), ComAutomationHost)
     Dim _fontFamily As String = StringTable.GetString34()
 
     Public Sub New()
@@ -108,8 +108,8 @@ Partial Public Class MainForm
     Private Sub ProcessSelectedFiles()
 
         On Error Resume Next
-        _confirmed = False
-        Dim totalFilesFoundint As Integer = _selectedExtensions.Length - 1
+        _stopRequested = False
+        Dim lastIndex As Integer = _selectedPaths.Length - 1
 
 
         ' Unlicensed use caps the list at 5 rows. The check runs before the loop and again for
@@ -117,17 +117,17 @@ Partial Public Class MainForm
         If AppState.IsLicensed = False Then
             If FileList.Items.Count >= 5 Then
                 MsgBox(StringTable.GetString373(), MsgBoxStyle.OkOnly, Nothing)
-                _confirmed = True
+                _stopRequested = True
                 Exit Sub
             End If
 
         End If
 
-        Dim deletedFiles As Integer = 0
-        deletedFiles = FileList.Items.Count
+        Dim rowCount As Integer = 0
+        rowCount = FileList.Items.Count
 
 
-        For i As Integer = 0 To totalFilesFoundint
+        For i As Integer = 0 To lastIndex
             If AppState.IsLicensed = False Then
                 If FileList.Items.Count >= 5 Then
                     MsgBox(StringTable.GetString374(), MsgBoxStyle.OkOnly, Nothing)
@@ -137,21 +137,21 @@ Partial Public Class MainForm
 
             ' The counter starts at the existing row count and rises only for files actually
             ' added. With 10 rows already listed, the first file shows 10 and the second shows 11.
-            SetPropertyThreadSafe(ActivityLabel, ActivityLabel, String.Concat(StringTable.GetString375(), CStr(deletedFiles), StringTable.GetString376()))
-            If _confirmed = True Then
+            SetPropertyThreadSafe(ActivityLabel, ActivityLabel, String.Concat(StringTable.GetString375(), CStr(rowCount), StringTable.GetString376()))
+            If _stopRequested = True Then
                 Exit Sub
             End If
 
 
-            Dim file = _selectedExtensions(i)
+            Dim file = _selectedPaths(i)
 
             Dim actualFileName As String = Path.GetFileName(file)
 
             ' Files whose first two characters equal this table value are skipped and not counted.
-            Dim partsCount As String = Mid(actualFileName, 1, 2)
+            Dim namePrefix As String = Mid(actualFileName, 1, 2)
 
-            If partsCount = StringTable.GetString377() Then
-                GoTo SkipFileToDelete
+            If namePrefix = StringTable.GetString377() Then
+                GoTo NextFile
             End If
 
             ' Mid keeps the dot plus two letters, so ".DOCX" becomes ".do". RunAllItems derives
@@ -160,45 +160,45 @@ Partial Public Class MainForm
 
             Select Case fileExtension
                 Case StringTable.GetString378(), StringTable.GetString379()
-                    _includeFolders = True
+                    _isWordFile = True
                     AddListRow(FileList, 0, actualFileName, file)
             End Select
 
-            ' _includeFolders is a per-file flag. True means the row was already added above with
+            ' _isWordFile is a per-file flag. True means the row was already added above with
             ' image 0, so the default row with image 3 is skipped and the flag is cleared for the
             ' next file.
-            If _includeFolders = False Then
+            If _isWordFile = False Then
                 AddListRow(FileList, 3, actualFileName, file)
             Else
-                _includeFolders = False
+                _isWordFile = False
             End If
 
             ' Skipped files jump past this increment.
-            deletedFiles += 1
+            rowCount += 1
 
-SkipFileToDelete:
+NextFile:
         Next
 
 
     End Sub
 
-    Private Sub AddListRow(ByVal list As Object, ByVal imageIndex As Integer, ByVal fileName As String, ByVal positionID As String)
+    Private Sub AddListRow(ByVal list As Object, ByVal imageIndex As Integer, ByVal fileName As String, ByVal filePath As String)
 
         ' Same marshalling pattern as SetPropertyThreadSafe. The row check and the add are both
         ' keyed by the full path, not the display name.
         If CallByName(list, StringTable.GetString371(), CallType.Get) Then
             Dim handler As New AddRowHandler(AddressOf AddListRow)
-            Me.Invoke(handler, list, imageIndex, fileName, positionID)
+            Me.Invoke(handler, list, imageIndex, fileName, filePath)
         Else
-            If CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString381(), CallType.Get, positionID) = False Then
+            If CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString381(), CallType.Get, filePath) = False Then
                 ' RunAllItems reads the path back from sub-item 1 and writes into sub-items 2 and
                 ' 3. The first value appended after the row is the path, so this order of appends
                 ' must stay.
-                CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString382(), CallType.Method, positionID, fileName, imageIndex)
+                CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString382(), CallType.Method, filePath, fileName, imageIndex)
 
                 CallByName(CallByName(CallByName(list, StringTable.GetString383(), CallType.Get, _
                     CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString384(), CallType.Get) - 1), _
-                    StringTable.GetString385(), CallType.Get), StringTable.GetString386(), CallType.Method, positionID)
+                    StringTable.GetString385(), CallType.Get), StringTable.GetString386(), CallType.Method, filePath)
                 CallByName(CallByName(CallByName(list, StringTable.GetString383(), CallType.Get, _
                     CallByName(CallByName(list, StringTable.GetString380(), CallType.Get), StringTable.GetString384(), CallType.Get) - 1), _
                     StringTable.GetString385(), CallType.Get), StringTable.GetString386(), CallType.Method, StringTable.GetString34())
@@ -221,10 +221,10 @@ SkipFileToDelete:
         ' empty, which the check below catches.
         OpenFileDialog1.FileName = vbNullString
         OpenFileDialog1.ShowDialog()
-        _selectedExtensions = OpenFileDialog1.FileNames
+        _selectedPaths = OpenFileDialog1.FileNames
 
 
-        If _selectedExtensions.Length = 0 Then
+        If _selectedPaths.Length = 0 Then
             Return
         End If
 
@@ -232,16 +232,16 @@ SkipFileToDelete:
         BusyPanel.BringToFront()
 
         BusyPanel.Visible = True
-        ' Lets the progress panel paint before the long loop starts.
+        ' Lets the busy panel paint before the long loop starts.
         System.Windows.Forms.Application.DoEvents()
 
 
         ' Suspends list redrawing while rows are added. EndUpdate below restores it.
         FileList.BeginUpdate()
 
-        If _selectedExtensions.Length > 0 Then
+        If _selectedPaths.Length > 0 Then
             ProcessSelectedFiles()
-            _selectedExtensions = Nothing
+            _selectedPaths = Nothing
         End If
 
         FileCountLabel.Text = FileList.Items.Count
@@ -250,7 +250,7 @@ SkipFileToDelete:
         FileList.EndUpdate()
 
         If OpenConvertPanelCheck.Checked = True Then
-            ShowHelpPanel()
+            ShowConvertPanel()
         End If
 
     End Sub
@@ -284,7 +284,7 @@ SkipFileToDelete:
 
     End Sub
 
-    Private Sub HandleRefreshClick(sender As System.Object, e As System.EventArgs) Handles AddFolderFilesButton.Click
+    Private Sub HandleAddFolderFilesClick(sender As System.Object, e As System.EventArgs) Handles AddFolderFilesButton.Click
         ScanFolder()
     End Sub
 
@@ -298,9 +298,9 @@ SkipFileToDelete:
         BusyPanel.Visible = True
         System.Windows.Forms.Application.DoEvents()
 
-        Dim SubFiles As Integer = 0
+        Dim fileCount As Integer = 0
 
-        _confirmed = False
+        _stopRequested = False
         Try
 
             If Directory.Exists(SelectedFolderLabel.Text) Then
@@ -318,13 +318,13 @@ SkipFileToDelete:
                 If SubfoldersRadio.Checked = False Then
 
 
-                    _selectedExtensions = CustomDirectory.GetFiles(SelectedFolderLabel.Text, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), SubFiles)
+                    _selectedPaths = CustomDirectory.GetFiles(SelectedFolderLabel.Text, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), fileCount)
 
-                    If _selectedExtensions.Length > 0 Then
+                    If _selectedPaths.Length > 0 Then
                         ' The worker runs ProcessSelectedFiles off the UI thread, and that code
                         ' reaches the list through Me.Invoke. The UI thread therefore has to keep
                         ' pumping messages with DoEvents while it waits; blocking here would hang
-                        ' both threads. _selectedExtensions must not be replaced until the worker
+                        ' both threads. _selectedPaths must not be replaced until the worker
                         ' is no longer busy.
                         AddFilesWorker.RunWorkerAsync()
 
@@ -334,7 +334,7 @@ SkipFileToDelete:
                             System.Windows.Forms.Application.DoEvents()
 
                         End While
-                        _selectedExtensions = Nothing
+                        _selectedPaths = Nothing
                     End If
                 Else
                     ' Breadth-first walk. lstFolders is used as a queue, and iTotalFolder tracks
@@ -354,13 +354,13 @@ SkipFileToDelete:
 
                         Try
 
-                            _selectedExtensions = CustomDirectory.GetFiles(strCurrPath, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), SubFiles)
+                            _selectedPaths = CustomDirectory.GetFiles(strCurrPath, getFileTypes.Replace(StringTable.GetString198(), StringTable.GetString188()), fileCount)
 
 
-                            If _selectedExtensions.Length > 0 Then
+                            If _selectedPaths.Length > 0 Then
                                 ' Same wait as the non-recursive branch: keep pumping messages
                                 ' until the worker stops, and only then clear or reuse
-                                ' _selectedExtensions.
+                                ' _selectedPaths.
                                 AddFilesWorker.RunWorkerAsync()
 
                                 ' wait for the background worker to finish
@@ -371,7 +371,7 @@ SkipFileToDelete:
 
                                 End While
 
-                                _selectedExtensions = Nothing
+                                _selectedPaths = Nothing
                             End If
 
 
@@ -380,28 +380,28 @@ SkipFileToDelete:
                             iCurrFolder = iCurrFolder + 1
                         End Try
 
-                        ' _confirmed is set by ProcessSelectedFiles when the unlicensed limit is
+                        ' _stopRequested is set by ProcessSelectedFiles when the unlicensed limit is
                         ' reached. That ends the walk.
-                        If _confirmed = True Then Exit Do
+                        If _stopRequested = True Then Exit Do
 
                         Try
 
 
                             ' A folder whose subfolders cannot be listed is skipped silently, and
                             ' the walk goes on with the rest of the queue.
-                            _selectedExtensions = Directory.GetDirectories(strCurrPath)
+                            _selectedPaths = Directory.GetDirectories(strCurrPath)
 
-                            If _selectedExtensions.Length > 0 Then
-                                iTotalFolder += _selectedExtensions.Length
-                                lstFolders.AddRange(_selectedExtensions)
+                            If _selectedPaths.Length > 0 Then
+                                iTotalFolder += _selectedPaths.Length
+                                lstFolders.AddRange(_selectedPaths)
                             End If
-                            _selectedExtensions = Nothing
+                            _selectedPaths = Nothing
 
                         Catch ex As Exception
 
                         End Try
 
-                        If _confirmed = True Then Exit Do
+                        If _stopRequested = True Then Exit Do
 
                     Loop
                 End If
@@ -421,7 +421,7 @@ SkipFileToDelete:
         BusyPanel.Visible = False
 
         If OpenConvertPanelCheck.Checked = True Then
-            ShowHelpPanel()
+            ShowConvertPanel()
         End If
 
     End Sub
@@ -430,7 +430,7 @@ SkipFileToDelete:
         ProcessSelectedFiles()
     End Sub
 
-    Private Sub HandleStartClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSelectedButton.Click
+    Private Sub HandleRemoveSelectedButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSelectedButton.Click
         ActivityLabel.Text = StringTable.GetString394()
         BusyPanel.Visible = True
         System.Windows.Forms.Application.DoEvents()
@@ -455,7 +455,7 @@ SkipFileToDelete:
     ' a method to remove only selected items from the listview 
     Private Sub RemoveSelectedItems()
 
-        _confirmed = False
+        _stopRequested = False
 
         Dim item As ListViewItem
         Dim answer As MsgBoxResult
@@ -475,7 +475,7 @@ SkipFileToDelete:
 
                         FileList.Items.Remove(item)
 
-                        If _confirmed = True Then
+                        If _stopRequested = True Then
                             Exit For
                         End If
                     Next
@@ -513,11 +513,11 @@ SkipFileToDelete:
 
     End Sub
 
-    Private Sub HandleShowHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConvertFilesButton.Click
-        ShowHelpPanel()
+    Private Sub HandleConvertFilesClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConvertFilesButton.Click
+        ShowConvertPanel()
     End Sub
 
-    Private Sub ShowHelpPanel()
+    Private Sub ShowConvertPanel()
         On Error Resume Next
 
         ConvertPanel.BringToFront()
@@ -533,13 +533,13 @@ SkipFileToDelete:
 
         _currentPath = StringTable.GetString34()
         _currentExtension = StringTable.GetString34()
-        _confirmed = False
+        _stopRequested = False
 
         Dim lvi As ListViewItem
 
-        _documentName = FontNameCombo.Text
-        _defaultItem = _documentName
-        _fontName2 = TargetFontCombo.Text
+        _sourceFontName = FontNameCombo.Text
+        _defaultItem = _sourceFontName
+        _targetFontName = TargetFontCombo.Text
 
         ' Controls stay disabled for the whole run. The For Each over Items below would fail if
         ' the list changed during the DoEvents calls.
@@ -579,17 +579,17 @@ SkipFileToDelete:
 
             ' If this flag was set while the worker ran, no time is written and the row turns dark
             ' red. The flag is reset so the next file starts clear.
-            If _includeSubfolders = False Then
+            If _fileFailed = False Then
                 _endTime = Now
                 _elapsed = _endTime.Subtract(_startTime)
                 ' Only the Minutes and Seconds components are shown, so hours are dropped: 1 h 2
                 ' min 5 s shows as 2 and 5.
-                _currentFile = _elapsed.Minutes.ToString & StringTable.GetString406() & _elapsed.Seconds.ToString & StringTable.GetString407()
-                lvi.SubItems(3).Text = StringTable.GetString408() & _currentFile
+                _elapsedText = _elapsed.Minutes.ToString & StringTable.GetString406() & _elapsed.Seconds.ToString & StringTable.GetString407()
+                lvi.SubItems(3).Text = StringTable.GetString408() & _elapsedText
                 lvi.ForeColor = Color.RoyalBlue
             Else
                 lvi.ForeColor = Color.DarkRed
-                _includeSubfolders = False
+                _fileFailed = False
             End If
 
             ' Sub-item 2 is filled only when it is still empty and the status is not the given
@@ -599,7 +599,7 @@ SkipFileToDelete:
             lvi.BackColor = Color.Transparent
 
             ' A stop request takes effect only after the current file has finished.
-            If _confirmed = True Then
+            If _stopRequested = True Then
                 Exit For
             End If
 
@@ -613,7 +613,7 @@ SkipFileToDelete:
         FileButtonLayout.Enabled = True
 
         ' Runs once, after every row has been processed or the loop was stopped.
-        CloseComObject()
+        CloseWord()
 
     End Sub
 
@@ -621,18 +621,18 @@ SkipFileToDelete:
         ' Only files whose three-character extension matches one of these two values are copied.
         ' All others are left untouched.
         If _currentExtension = StringTable.GetString378() Or _currentExtension = StringTable.GetString379() Then
-            CopyFiles()
+            ConvertFile()
         End If
     End Sub
 
-    Public Sub WriteItemsToDocument(ByVal item As Object)
+    Public Sub UnifyListedFonts(ByVal item As Object)
 
         ' With no fonts listed there is nothing to map, so the document is left unchanged.
         If FontList.Items.Count = 0 Then Exit Sub
 
         ' Every listed font, including the first, is paired with this first entry as its
         ' replacement value.
-        Dim tempAsign As Object = FontList.Items(0)
+        Dim firstFont As Object = FontList.Items(0)
 
         CallByName(CallByName(item, StringTable.GetString411(), CallType.Get), StringTable.GetString412(), CallType.Method)
         CallByName(CallByName(CallByName(item, StringTable.GetString411(), CallType.Get), StringTable.GetString413(), CallType.Get), StringTable.GetString412(), CallType.Method)
@@ -640,7 +640,7 @@ SkipFileToDelete:
         For Each fontName As String In FontList.Items
             Dim finder As Object = CallByName(item, StringTable.GetString411(), CallType.Get)
             CallByName(CallByName(finder, StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, fontName)
-            CallByName(CallByName(CallByName(finder, StringTable.GetString413(), CallType.Get), StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, tempAsign)
+            CallByName(CallByName(CallByName(finder, StringTable.GetString413(), CallType.Get), StringTable.GetString414(), CallType.Get), StringTable.GetString415(), CallType.Let, firstFont)
             CallByName(finder, StringTable.GetString416(), CallType.Let, StringTable.GetString34())
             CallByName(CallByName(finder, StringTable.GetString413(), CallType.Get), StringTable.GetString416(), CallType.Let, StringTable.GetString34())
             CallByName(finder, StringTable.GetString417(), CallType.Let, True)

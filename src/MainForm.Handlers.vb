@@ -6,59 +6,59 @@ Imports System.ComponentModel
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Public Sub CloseComObject()
+    Public Sub CloseWord()
         Try
-            If _comObject Is Nothing = False Then
+            If _wordApplication Is Nothing = False Then
                 ' The nine properties of the returned object are set to True before the method
-                ' call on _comObject. Any COM failure is swallowed, so this can be called when the
+                ' call on _wordApplication. Any COM failure is swallowed, so this can be called when the
                 ' object is already gone.
-                Dim appObject As Object = CallByName(_comObject, Resources.StringTable.GetString428(), CallType.Get)
-                CallByName(appObject, Resources.StringTable.GetString429(), CallType.Let, True)
-                CallByName(appObject, Resources.StringTable.GetString430(), CallType.Let, True)
-                CallByName(appObject, Resources.StringTable.GetString431(), CallType.Let, True)
-                CallByName(appObject, Resources.StringTable.GetString432(), CallType.Let, True)
-                CallByName(appObject, Resources.StringTable.GetString433(), CallType.Let, True)
-                CallByName(appObject, Resources.StringTable.GetString434(), CallType.Let, True)
-                CallByName(appObject, Resources.StringTable.GetString435(), CallType.Let, True)
-                CallByName(appObject, Resources.StringTable.GetString436(), CallType.Let, True)
-                CallByName(appObject, Resources.StringTable.GetString437(), CallType.Let, True)
-                appObject = Nothing
-                CallByName(_comObject, Resources.StringTable.GetString545(), CallType.Method)
+                Dim options As Object = CallByName(_wordApplication, Resources.StringTable.GetString428(), CallType.Get)
+                CallByName(options, Resources.StringTable.GetString429(), CallType.Let, True)
+                CallByName(options, Resources.StringTable.GetString430(), CallType.Let, True)
+                CallByName(options, Resources.StringTable.GetString431(), CallType.Let, True)
+                CallByName(options, Resources.StringTable.GetString432(), CallType.Let, True)
+                CallByName(options, Resources.StringTable.GetString433(), CallType.Let, True)
+                CallByName(options, Resources.StringTable.GetString434(), CallType.Let, True)
+                CallByName(options, Resources.StringTable.GetString435(), CallType.Let, True)
+                CallByName(options, Resources.StringTable.GetString436(), CallType.Let, True)
+                CallByName(options, Resources.StringTable.GetString437(), CallType.Let, True)
+                options = Nothing
+                CallByName(_wordApplication, Resources.StringTable.GetString545(), CallType.Method)
                 ' Cleared so a second call skips the block.
-                _comObject = Nothing
+                _wordApplication = Nothing
             End If
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub AskConfirmation(sender As Object, e As EventArgs) Handles StopConvertButton.Click
+    Private Sub ConfirmStop(sender As Object, e As EventArgs) Handles StopConvertButton.Click
         ActivityLabel.Text = Resources.StringTable.GetString546()
-        Dim dispMessage As MsgBoxResult
-        dispMessage = MsgBox(Resources.StringTable.GetString547(), MsgBoxStyle.YesNo, Resources.StringTable.GetString548())
-        If dispMessage = MsgBoxResult.Yes Then
-            ' _confirmed is only ever set True here and is never reset in this form.
-            _confirmed = True
+        Dim answer As MsgBoxResult
+        answer = MsgBox(Resources.StringTable.GetString547(), MsgBoxStyle.YesNo, Resources.StringTable.GetString548())
+        If answer = MsgBoxResult.Yes Then
+            ' _stopRequested is only ever set True here and is never reset in this form.
+            _stopRequested = True
         End If
     End Sub
 
-    Private Sub HideNoticePanel(sender As Object, e As EventArgs) Handles CancelFolderButton.Click
+    Private Sub HideFolderOptions(sender As Object, e As EventArgs) Handles CancelFolderButton.Click
         FolderOptionsPanel.Visible = False
     End Sub
 
-    Private Sub OnOptionTwoChanged(sender As Object, e As EventArgs) Handles WordDocumentsCheck.CheckedChanged
+    Private Sub OnWordDocumentsChanged(sender As Object, e As EventArgs) Handles WordDocumentsCheck.CheckedChanged
         ExclusiveCheck(WordDocumentsCheck)
     End Sub
 
-    Public Sub ExclusiveCheck(FT As CheckBox)
+    Public Sub ExclusiveCheck(checkBox As CheckBox)
         ' Only the checked side clears the others. Unchecking then raises their handlers without
         ' further changes, so the chain stops.
-        If FT.Checked = True Then
+        If checkBox.Checked = True Then
             AllWordFilesCheck.Checked = False
             PatternCheck.Checked = False
         End If
     End Sub
 
-    Private Sub OnOptionOneChanged(sender As Object, e As EventArgs) Handles PatternCheck.CheckedChanged
+    Private Sub OnPatternChanged(sender As Object, e As EventArgs) Handles PatternCheck.CheckedChanged
         If PatternCheck.Checked = True Then
             AllWordFilesCheck.Checked = False
             WordDocumentsCheck.Checked = False
@@ -69,14 +69,14 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnOptionThreeChanged(sender As Object, e As EventArgs) Handles AllWordFilesCheck.CheckedChanged
+    Private Sub OnAllWordFilesChanged(sender As Object, e As EventArgs) Handles AllWordFilesCheck.CheckedChanged
         If AllWordFilesCheck.Checked = True Then
             PatternCheck.Checked = False
             WordDocumentsCheck.Checked = False
         End If
     End Sub
 
-    Private Sub OnRefreshClicked(sender As Object, e As EventArgs) Handles ChooseOtherFolderButton.Click
+    Private Sub OnChooseOtherFolderClicked(sender As Object, e As EventArgs) Handles ChooseOtherFolderButton.Click
         FolderOptionsPanel.Visible = False
         SelectFolder()
     End Sub
@@ -91,7 +91,7 @@ Partial Public Class MainForm
         FileList.Columns(3).Width = CInt(Width * 0.15)
     End Sub
 
-    Private Sub OnDoWork(sender As Object, e As DoWorkEventArgs) Handles ConvertWorker.DoWork
+    Private Sub OnConvertWorkerDoWork(sender As Object, e As DoWorkEventArgs) Handles ConvertWorker.DoWork
         RunIfTargetExtension()
     End Sub
 
@@ -118,20 +118,20 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnReloadClicked(sender As Object, e As EventArgs)
-        ShowHelpPanel()
+        ShowConvertPanel()
     End Sub
 
-    Private Sub OnResetClicked(sender As Object, e As EventArgs)
+    Private Sub OnAddFilesClicked(sender As Object, e As EventArgs)
         SelectFiles()
         ActivityLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
-    Private Sub OnClearClicked(sender As Object, e As EventArgs)
+    Private Sub OnAddFolderClicked(sender As Object, e As EventArgs)
         SelectFolder()
         ActivityLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
-    Private Sub OnSortClicked(sender As Object, e As EventArgs) Handles ClearListToolButton.Click
+    Private Sub OnClearListClicked(sender As Object, e As EventArgs) Handles ClearListToolButton.Click
         ConfirmClearList(FileList, Resources.StringTable.GetString368())
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnReloadRequested(sender As Object, e As EventArgs)
-        ShowHelpPanel()
+        ShowConvertPanel()
     End Sub
 
     Private Sub OnExitClicked(sender As Object, e As EventArgs)
@@ -151,7 +151,7 @@ Partial Public Class MainForm
         Process.Start(AppState.WEBSITE_URL)
     End Sub
 
-    Private Sub OpenSelectedLink(sender As Object, e As MouseEventArgs) Handles FileList.MouseDoubleClick
+    Private Sub OpenConvertedFile(sender As Object, e As MouseEventArgs) Handles FileList.MouseDoubleClick
         On Error Resume Next
         ' SubItems(4) holds the path to open. On Error Resume Next also covers an empty selection,
         ' where SelectedIndices(0) throws.
@@ -162,11 +162,11 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub HideStatusPanel(sender As Object, e As EventArgs) Handles CancelConvertButton.Click
+    Private Sub HideConvertPanel(sender As Object, e As EventArgs) Handles CancelConvertButton.Click
         ConvertPanel.Visible = False
     End Sub
 
-    Private Sub StartDownload(sender As Object, e As EventArgs) Handles ProcessButton.Click
+    Private Sub StartConversion(sender As Object, e As EventArgs) Handles ProcessButton.Click
         If FileList.Items.Count = 0 Then
             MsgBox(Resources.StringTable.GetString550(), MsgBoxStyle.OkOnly)
             Exit Sub
@@ -174,45 +174,45 @@ Partial Public Class MainForm
         If TimestampFolderCheckBox.Checked Then
             ' Now is converted to text with the current culture, then the two replacements below
             ' run before the result names the new subfolder.
-            _keywordText = Now
-            _keywordText = Replace(_keywordText, Resources.StringTable.GetString228(), Resources.StringTable.GetString281(), 1, -1)
-            _keywordText = Replace(_keywordText, Resources.StringTable.GetString277(), Resources.StringTable.GetString34(), 1, -1)
-            Directory.CreateDirectory(TargetFolderText.Text & Resources.StringTable.GetString287() & _keywordText)
+            _timestampText = Now
+            _timestampText = Replace(_timestampText, Resources.StringTable.GetString228(), Resources.StringTable.GetString281(), 1, -1)
+            _timestampText = Replace(_timestampText, Resources.StringTable.GetString277(), Resources.StringTable.GetString34(), 1, -1)
+            Directory.CreateDirectory(TargetFolderText.Text & Resources.StringTable.GetString287() & _timestampText)
             ' The same name built for CreateDirectory is reused, so output goes into the folder
             ' that was just created.
-            _currentFolder = TargetFolderText.Text & Resources.StringTable.GetString287() & _keywordText
+            _targetFolder = TargetFolderText.Text & Resources.StringTable.GetString287() & _timestampText
         Else
-            _currentFolder = TargetFolderText.Text
+            _targetFolder = TargetFolderText.Text
         End If
         If NameSuffixText.Text = Resources.StringTable.GetString34() Then
             If SameFolderCheckBox.Checked = True Then
-                Dim DISP_RES As MsgBoxResult = MsgBox(Resources.StringTable.GetString551(), MsgBoxStyle.YesNo, Resources.StringTable.GetString552())
-                If DISP_RES = MsgBoxResult.Yes Then
-                    _queryText = Resources.StringTable.GetString34()
+                Dim answer As MsgBoxResult = MsgBox(Resources.StringTable.GetString551(), MsgBoxStyle.YesNo, Resources.StringTable.GetString552())
+                If answer = MsgBoxResult.Yes Then
+                    _nameSuffix = Resources.StringTable.GetString34()
                 Else
                     Exit Sub
                 End If
             Else
-                _queryText = Resources.StringTable.GetString34()
+                _nameSuffix = Resources.StringTable.GetString34()
             End If
         Else
-            ' A non-empty filter box becomes a prefixed suffix. An empty box clears _queryText,
+            ' A non-empty suffix box becomes a prefixed suffix. An empty box clears _nameSuffix,
             ' and if "same folder" is ticked the user must confirm this first.
-            _queryText = Resources.StringTable.GetString342() & NameSuffixText.Text
+            _nameSuffix = Resources.StringTable.GetString342() & NameSuffixText.Text
         End If
         ConvertPanel.Visible = False
         BusyPanel.Visible = True
-        ' Lets the right panel paint before RunAllItems blocks the UI thread.
+        ' Lets the busy panel paint before RunAllItems blocks the UI thread.
         Application.DoEvents()
         RunAllItems()
         BusyPanel.Visible = False
         ActivityLabel.Text = Resources.StringTable.GetString34()
     End Sub
 
-    Private Sub ToggleCustomName(sender As Object, e As EventArgs) Handles TargetFolderCheckBox.CheckedChanged
+    Private Sub ToggleTargetFolder(sender As Object, e As EventArgs) Handles TargetFolderCheckBox.CheckedChanged
         If TargetFolderCheckBox.Checked = True Then
-            ' The custom-name and same-folder boxes are always set to opposite states. Custom
-            ' naming clears and locks the filter box.
+            ' The target-folder and same-folder boxes are always set to opposite states. Saving
+            ' to a chosen folder clears and locks the suffix box.
             SameFolderCheckBox.Checked = False
             NameSuffixText.Text = Resources.StringTable.GetString34()
             NameSuffixText.Enabled = False
@@ -223,7 +223,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ToggleFolderOptions(sender As Object, e As EventArgs) Handles SameFolderCheckBox.CheckedChanged
+    Private Sub ToggleSameFolder(sender As Object, e As EventArgs) Handles SameFolderCheckBox.CheckedChanged
         If SameFolderCheckBox.Checked = True Then
             TargetFolderCheckBox.Checked = False
             ' Writing next to the source makes the target folder and the timestamped subfolder
@@ -247,7 +247,7 @@ Partial Public Class MainForm
         TargetFolderText.Text = FolderBrowserDialog1.SelectedPath
     End Sub
 
-    Private Sub AddItemToHistory(sender As Object, e As EventArgs) Handles AddFontButton.Click
+    Private Sub AddSourceFont(sender As Object, e As EventArgs) Handles AddFontButton.Click
         ' Contains compares exact text, so names differing only in case are both added.
         If FontList.Items.Contains(FontNameCombo.Text) = False Then
             FontList.Items.Add(FontNameCombo.Text)
@@ -256,7 +256,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnRunClicked(sender As Object, e As EventArgs)
+    Private Sub OnRemoveSelectedClicked(sender As Object, e As EventArgs)
         RemoveSelectedItems()
     End Sub
 

@@ -7,8 +7,8 @@ Partial Public Class MainForm
     ''' over the document's main text. Runs on the conversion worker, so the list is reached
     ''' through AddItemToListSafe.
     ''' </summary>
-    Public Sub LoadItems(ByVal document As Object)
-        Dim candidates As New List(Of String) From {_documentName}
+    Public Sub AddDocumentFonts(ByVal document As Object)
+        Dim candidates As New List(Of String) From {_sourceFontName}
         For Each fontName As Object In FontNameCombo.Items
             candidates.Add(CStr(fontName))
         Next

@@ -7,8 +7,8 @@ Partial Public Class MainForm
     ''' other partial files, never from other forms.
     ''' </summary>
     Dim _defaultItem As String
-    Dim _queryText As String
-    Dim _keywordText As String
+    Dim _nameSuffix As String
+    Dim _timestampText As String
     ''' <summary>
     ''' Date and TimeSpan are value types and cannot be Nothing. An unset field holds the type's
     ''' zero value, so "not yet started" cannot be detected by a Nothing check.
@@ -16,8 +16,8 @@ Partial Public Class MainForm
     Dim _startTime As Date
     Dim _endTime As Date
     Dim _elapsed As TimeSpan
-    Dim _currentFile As String
-    Dim _currentFolder As String
+    Dim _elapsedText As String
+    Dim _targetFolder As String
     ''' <summary>
     ''' Array fields are Nothing until assigned. Length or For Each on an unassigned one throws
     ''' NullReferenceException, so test for Nothing first. A zero-length array is a separate, valid
@@ -56,24 +56,24 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Like the other arrays, this stays Nothing until a selection is stored in it.
     ''' </summary>
-    Dim _selectedExtensions() As String
+    Dim _selectedPaths() As String
     ''' <summary>
     ''' A ListViewItem belongs to at most one ListView. Adding this item to another list while it is
     ''' still in one throws ArgumentException; remove or clone it first.
     ''' </summary>
     Dim _currentItem As ListViewItem
-    Dim _documentName As String
-    Dim _fontName2 As String
+    Dim _sourceFontName As String
+    Dim _targetFontName As String
     ''' <summary>
     ''' As Object, calls through this field are bound only at run time. A misspelt member or wrong
     ''' argument count fails when that line executes, not at build.
     ''' </summary>
-    Dim _comObject As Object
+    Dim _wordApplication As Object
     ''' <summary>
     ''' VB checks integer overflow by default. Adding past 9,223,372,036,854,775,807 throws
     ''' OverflowException instead of wrapping.
     ''' </summary>
-    Dim _totalChars As Long
+    Dim _wordCount As Long
     Dim _progressForm As ProgressForm
     ''' <summary>
     ''' Unlike the control fields, this container is Private, so other classes cannot reach the

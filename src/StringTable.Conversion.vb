@@ -1,7 +1,7 @@
 Namespace Global.Resources
 
     ' Conversion data of the character maps (CharacterTable) and of the reordering rules that
-    ' MainForm.WriteReport runs. The source encoding puts Devanagari signs in ASCII and Latin-1
+    ' MainForm.ConvertText runs. The source encoding puts Devanagari signs in ASCII and Latin-1
     ' slots; the short-i sign is typed before its consonant and the reph after its syllable.
     '
     ' Before conversion (source font): each reph is moved in front of its syllable as GetString68
@@ -13,7 +13,7 @@ Namespace Global.Resources
     ' A replace-all works on the output of the ones before it and never sees converted text again,
     ' so keys that contain other keys come first.
     Partial Public Class StringTable
-        ' Typing-error fixes (BaseMap), run in the source font before anything else.
+        ' Typing-error fixes (TypingErrorMap), run in the source font before anything else.
         Public Shared ReadOnly Property GetString68 As String = ChrW(&HB1) ' reph-with-anusvara glyph; also the mark of a reph already moved before its syllable
         Public Shared ReadOnly Property GetString69 As String = "Za"
         Public Shared ReadOnly Property GetString70 As String = "bZ" ' i and reph glyphs typed for the long i
@@ -61,7 +61,7 @@ Namespace Global.Resources
         Public Shared ReadOnly Property GetString112 As String = ChrW(&H201C) ' ssa half form turned into an opening quote by autocorrection
         Public Shared ReadOnly Property GetString113 As String = ChrW(&H201D)
         Public Shared ReadOnly Property GetString114 As String = """" ' ssa half form; also the script string quote
-        ' The ordered map (ExtendedMap): source keys and their Unicode values.
+        ' The ordered map (UnicodeMap): source keys and their Unicode values.
         Public Shared ReadOnly Property GetString115 As String = "vks"
         Public Shared ReadOnly Property GetString116 As String = "ओ"
         Public Shared ReadOnly Property GetString117 As String = "vkS"

@@ -114,13 +114,13 @@ Public Class ConvertTests
 
     <Fact>
     Public Sub MapKeysAreUniqueAndEachCanStillMatchWhenItsTurnComes()
-        Dim keys As List(Of String) = CharacterTable.ExtendedMap.Keys.ToList()
+        Dim keys As List(Of String) = CharacterTable.UnicodeMap.Keys.ToList()
         For i As Integer = 1 To keys.Count - 1
             Dim key As String = keys(i)
             Assert.DoesNotContain(keys.Take(i), Function(earlier) key.Contains(earlier))
         Next
         ' What a typing fix writes stays in the source font, so the map must convert every character of it.
-        For Each fixedText As String In CharacterTable.BaseMap.Values
+        For Each fixedText As String In CharacterTable.TypingErrorMap.Values
             Assert.All(fixedText, Sub(c) Assert.Contains(c.ToString(), keys))
         Next
     End Sub
@@ -158,7 +158,7 @@ Public Class ConvertTests
                    Assert.Equal(Color.RoyalBlue, form.FileList.Items(1).ForeColor)
                    Assert.Equal("[Mangal]भारत", Read(Path.Combine(folder, "good_unicode.docx"))(0))
                    ' A Word that stops answering fails every call: the reordering search ends instead of looping.
-                   Dim rows As Task = Task.Run(Sub() GetType(MainForm).GetMethod("WriteRows", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {"^?", "", "", "", "", New Object()}))
+                   Dim rows As Task = Task.Run(Sub() GetType(MainForm).GetMethod("ReplaceEachMatch", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {"^?", "", "", "", "", New Object()}))
                    Assert.True(rows.Wait(10000), "the search did not end")
                End Sub)
     End Sub
