@@ -254,7 +254,7 @@ Partial Public Class MainForm
 
     Private Sub ClosePanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click, CancelButton.Click
 
-        SwatchPanel.Visible = False
+        ViewOptionsPanel.Visible = False
         WindowLayout.Enabled = True
     End Sub
     Private Sub HideInfoPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseInformationButton.Click

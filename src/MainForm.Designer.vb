@@ -20,19 +20,19 @@ Partial Class MainForm
         Me.StatusStrip1 = New StatusStrip()
         Me.FileCountCaption = New ToolStripStatusLabel()
         Me.FileCountLabel = New ToolStripStatusLabel()
-        Me.SwatchPanel = New Panel()
+        Me.ViewOptionsPanel = New Panel()
         Me.HuePanel = New Panel()
         Me.SaturationPanel = New Panel()
         Me.BrightnessPanel = New Panel()
         Me.SwatchTopPanel = New Panel()
-        Me.HexRadio = New RadioButton()
+        Me.CompactRadio = New RadioButton()
         Me.PickerPanel = New Panel()
         Me.CancelButton = New Button()
         Me.OkButton = New Button()
         Me.ButtonPanel = New Panel()
-        Me.PreviewLabel = New Label()
-        Me.AlphaRadio = New RadioButton()
-        Me.TintRadio = New RadioButton()
+        Me.ViewOptionsLabel = New Label()
+        Me.DetailedRadio = New RadioButton()
+        Me.DefaultRadio = New RadioButton()
         Me.InformationPanel = New Panel()
         Me.ToolbarPanel = New Panel()
         Me.StatusPanel = New Panel()
@@ -202,7 +202,7 @@ Partial Class MainForm
         Me.FirstLabel = New Label()
         Me.SecondLabel = New Label()
         Me.StatusStrip1.SuspendLayout()
-        Me.SwatchPanel.SuspendLayout()
+        Me.ViewOptionsPanel.SuspendLayout()
         Me.InformationPanel.SuspendLayout()
         Me.WindowLayout.SuspendLayout()
         CType(Me.DetailSplitter, ISupportInitialize).BeginInit()
@@ -333,27 +333,27 @@ Partial Class MainForm
         Me.FileCountLabel.Size = New Size(75, 15)
         Me.FileCountLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'SwatchPanel
+        'ViewOptionsPanel
         '
-        Me.SwatchPanel.BackColor = Color.WhiteSmoke
-        Me.SwatchPanel.BorderStyle = BorderStyle.FixedSingle
-        Me.SwatchPanel.Controls.Add(Me.HuePanel)
-        Me.SwatchPanel.Controls.Add(Me.SaturationPanel)
-        Me.SwatchPanel.Controls.Add(Me.BrightnessPanel)
-        Me.SwatchPanel.Controls.Add(Me.SwatchTopPanel)
-        Me.SwatchPanel.Controls.Add(Me.HexRadio)
-        Me.SwatchPanel.Controls.Add(Me.PickerPanel)
-        Me.SwatchPanel.Controls.Add(Me.CancelButton)
-        Me.SwatchPanel.Controls.Add(Me.OkButton)
-        Me.SwatchPanel.Controls.Add(Me.ButtonPanel)
-        Me.SwatchPanel.Controls.Add(Me.PreviewLabel)
-        Me.SwatchPanel.Controls.Add(Me.AlphaRadio)
-        Me.SwatchPanel.Controls.Add(Me.TintRadio)
-        Me.SwatchPanel.Location = New Point(111, 210)
-        Me.SwatchPanel.Name = StringTable.GetString579()
-        Me.SwatchPanel.Size = New Size(281, 198)
-        Me.SwatchPanel.TabIndex = 79
-        Me.SwatchPanel.Visible = False
+        Me.ViewOptionsPanel.BackColor = Color.WhiteSmoke
+        Me.ViewOptionsPanel.BorderStyle = BorderStyle.FixedSingle
+        Me.ViewOptionsPanel.Controls.Add(Me.HuePanel)
+        Me.ViewOptionsPanel.Controls.Add(Me.SaturationPanel)
+        Me.ViewOptionsPanel.Controls.Add(Me.BrightnessPanel)
+        Me.ViewOptionsPanel.Controls.Add(Me.SwatchTopPanel)
+        Me.ViewOptionsPanel.Controls.Add(Me.CompactRadio)
+        Me.ViewOptionsPanel.Controls.Add(Me.PickerPanel)
+        Me.ViewOptionsPanel.Controls.Add(Me.CancelButton)
+        Me.ViewOptionsPanel.Controls.Add(Me.OkButton)
+        Me.ViewOptionsPanel.Controls.Add(Me.ButtonPanel)
+        Me.ViewOptionsPanel.Controls.Add(Me.ViewOptionsLabel)
+        Me.ViewOptionsPanel.Controls.Add(Me.DetailedRadio)
+        Me.ViewOptionsPanel.Controls.Add(Me.DefaultRadio)
+        Me.ViewOptionsPanel.Location = New Point(111, 210)
+        Me.ViewOptionsPanel.Name = StringTable.GetString579()
+        Me.ViewOptionsPanel.Size = New Size(281, 198)
+        Me.ViewOptionsPanel.TabIndex = 79
+        Me.ViewOptionsPanel.Visible = False
         '
         'HuePanel
         '
@@ -395,17 +395,17 @@ Partial Class MainForm
         Me.SwatchTopPanel.Size = New Size(279, 2)
         Me.SwatchTopPanel.TabIndex = 72
         '
-        'HexRadio
+        'CompactRadio
         '
-        Me.HexRadio.AutoSize = True
-        Me.HexRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.HexRadio.ForeColor = Color.Indigo
-        Me.HexRadio.Location = New Point(38, 80)
-        Me.HexRadio.Name = StringTable.GetString584()
-        Me.HexRadio.Size = New Size(113, 22)
-        Me.HexRadio.TabIndex = 32
-        Me.HexRadio.Text = StringTable.GetString585()
-        Me.HexRadio.UseVisualStyleBackColor = True
+        Me.CompactRadio.AutoSize = True
+        Me.CompactRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.CompactRadio.ForeColor = Color.Indigo
+        Me.CompactRadio.Location = New Point(38, 80)
+        Me.CompactRadio.Name = StringTable.GetString584()
+        Me.CompactRadio.Size = New Size(113, 22)
+        Me.CompactRadio.TabIndex = 32
+        Me.CompactRadio.Text = StringTable.GetString585()
+        Me.CompactRadio.UseVisualStyleBackColor = True
         '
         'PickerPanel
         '
@@ -447,42 +447,42 @@ Partial Class MainForm
         Me.ButtonPanel.Size = New Size(247, 1)
         Me.ButtonPanel.TabIndex = 5
         '
-        'PreviewLabel
+        'ViewOptionsLabel
         '
-        Me.PreviewLabel.AutoSize = True
-        Me.PreviewLabel.Font = New Font(StringTable.GetString583(), 15.75!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviewLabel.ForeColor = Color.Maroon
-        Me.PreviewLabel.Location = New Point(12, 7)
-        Me.PreviewLabel.Name = StringTable.GetString592()
-        Me.PreviewLabel.Size = New Size(170, 27)
-        Me.PreviewLabel.TabIndex = 4
-        Me.PreviewLabel.Text = StringTable.GetString593()
+        Me.ViewOptionsLabel.AutoSize = True
+        Me.ViewOptionsLabel.Font = New Font(StringTable.GetString583(), 15.75!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.ViewOptionsLabel.ForeColor = Color.Maroon
+        Me.ViewOptionsLabel.Location = New Point(12, 7)
+        Me.ViewOptionsLabel.Name = StringTable.GetString592()
+        Me.ViewOptionsLabel.Size = New Size(170, 27)
+        Me.ViewOptionsLabel.TabIndex = 4
+        Me.ViewOptionsLabel.Text = StringTable.GetString593()
         '
-        'AlphaRadio
+        'DetailedRadio
         '
-        Me.AlphaRadio.AutoSize = True
-        Me.AlphaRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.AlphaRadio.ForeColor = Color.Indigo
-        Me.AlphaRadio.Location = New Point(38, 109)
-        Me.AlphaRadio.Name = StringTable.GetString594()
-        Me.AlphaRadio.Size = New Size(135, 22)
-        Me.AlphaRadio.TabIndex = 1
-        Me.AlphaRadio.Text = StringTable.GetString595()
-        Me.AlphaRadio.UseVisualStyleBackColor = True
+        Me.DetailedRadio.AutoSize = True
+        Me.DetailedRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.DetailedRadio.ForeColor = Color.Indigo
+        Me.DetailedRadio.Location = New Point(38, 109)
+        Me.DetailedRadio.Name = StringTable.GetString594()
+        Me.DetailedRadio.Size = New Size(135, 22)
+        Me.DetailedRadio.TabIndex = 1
+        Me.DetailedRadio.Text = StringTable.GetString595()
+        Me.DetailedRadio.UseVisualStyleBackColor = True
         '
-        'TintRadio
+        'DefaultRadio
         '
-        Me.TintRadio.AutoSize = True
-        Me.TintRadio.Checked = True
-        Me.TintRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.TintRadio.ForeColor = Color.Indigo
-        Me.TintRadio.Location = New Point(38, 48)
-        Me.TintRadio.Name = StringTable.GetString596()
-        Me.TintRadio.Size = New Size(128, 22)
-        Me.TintRadio.TabIndex = 0
-        Me.TintRadio.TabStop = True
-        Me.TintRadio.Text = StringTable.GetString597()
-        Me.TintRadio.UseVisualStyleBackColor = True
+        Me.DefaultRadio.AutoSize = True
+        Me.DefaultRadio.Checked = True
+        Me.DefaultRadio.Font = New Font(StringTable.GetString583(), 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.DefaultRadio.ForeColor = Color.Indigo
+        Me.DefaultRadio.Location = New Point(38, 48)
+        Me.DefaultRadio.Name = StringTable.GetString596()
+        Me.DefaultRadio.Size = New Size(128, 22)
+        Me.DefaultRadio.TabIndex = 0
+        Me.DefaultRadio.TabStop = True
+        Me.DefaultRadio.Text = StringTable.GetString597()
+        Me.DefaultRadio.UseVisualStyleBackColor = True
         '
         'InformationPanel
         '
@@ -2238,7 +2238,7 @@ Partial Class MainForm
         Me.Controls.Add(Me.ConvertPanel)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.ExitLabel)
-        Me.Controls.Add(Me.SwatchPanel)
+        Me.Controls.Add(Me.ViewOptionsPanel)
         Me.Controls.Add(Me.InformationPanel)
         Me.Controls.Add(Me.WindowLayout)
         Me.DoubleBuffered = True
@@ -2251,8 +2251,8 @@ Partial Class MainForm
         Me.WindowState = FormWindowState.Maximized
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()
-        Me.SwatchPanel.ResumeLayout(False)
-        Me.SwatchPanel.PerformLayout()
+        Me.ViewOptionsPanel.ResumeLayout(False)
+        Me.ViewOptionsPanel.PerformLayout()
         Me.InformationPanel.ResumeLayout(False)
         Me.InformationPanel.PerformLayout()
         Me.WindowLayout.ResumeLayout(False)
@@ -2306,18 +2306,18 @@ Partial Class MainForm
     Friend WithEvents StatusStrip1 As StatusStrip
     Friend WithEvents FileCountCaption As ToolStripStatusLabel
     Friend FileCountLabel As ToolStripStatusLabel
-    Friend WithEvents SwatchPanel As Panel
+    Friend WithEvents ViewOptionsPanel As Panel
     Friend WithEvents HuePanel As Panel
     Friend WithEvents SaturationPanel As Panel
     Friend WithEvents BrightnessPanel As Panel
     Friend WithEvents SwatchTopPanel As Panel
-    Friend WithEvents HexRadio As RadioButton
+    Friend WithEvents CompactRadio As RadioButton
     Friend WithEvents PickerPanel As Panel
     Friend WithEvents OkButton As Button
     Friend ButtonPanel As Panel
-    Friend WithEvents PreviewLabel As Label
-    Friend WithEvents AlphaRadio As RadioButton
-    Friend WithEvents TintRadio As RadioButton
+    Friend WithEvents ViewOptionsLabel As Label
+    Friend WithEvents DetailedRadio As RadioButton
+    Friend WithEvents DefaultRadio As RadioButton
     Friend WithEvents InformationPanel As Panel
     Friend WithEvents ToolbarPanel As Panel
     Friend StatusPanel As Panel

@@ -21,7 +21,7 @@ Partial Public Class MainForm
     ''' Created when the form is constructed. If the COM class is not registered, creating the form
     ''' fails.
     ''' </summary>
-    Dim _scriptEngine As ComAutomationHost = CType(CreateObject(StringTable.GetString367()), ComAutomationHost)
+    Dim _scriptEngine As ComAutomationHost = CreateObject(StringTable.GetString367())
     Dim _fontFamily As String = StringTable.GetString34()
 
     Public Sub New()

@@ -112,7 +112,7 @@ Partial Public Class MainForm
         BusyPanel.BackColor = colorPicker.Color
         InformationPanel.BackColor = colorPicker.Color
         FolderOptionsPanel.BackColor = colorPicker.Color
-        SwatchPanel.BackColor = colorPicker.Color
+        ViewOptionsPanel.BackColor = colorPicker.Color
         Core.AppWindows.GetMainWindow().BackColor = colorPicker.Color
         colorPicker = Nothing
     End Sub

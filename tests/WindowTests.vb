@@ -14,7 +14,7 @@ Public Class WindowTests
                                            End Function)
                        form.WindowColourToolButton.PerformClick()
                    End Using
-                   Assert.Equal({Color.LightPink, Color.LightPink, Color.LightPink, Color.LightPink}, {form.BackColor, form.BusyPanel.BackColor, form.FolderOptionsPanel.BackColor, form.SwatchPanel.BackColor})
+                   Assert.Equal({Color.LightPink, Color.LightPink, Color.LightPink, Color.LightPink}, {form.BackColor, form.BusyPanel.BackColor, form.FolderOptionsPanel.BackColor, form.ViewOptionsPanel.BackColor})
                    form.BackColor = before
                End Sub)
     End Sub
@@ -52,9 +52,9 @@ Public Class WindowTests
                    form.CloseInformationButton.PerformClick()
                    Assert.False(form.InformationPanel.Visible)
                    Assert.True(form.WindowLayout.Enabled)
-                   form.SwatchPanel.Visible = True
+                   form.ViewOptionsPanel.Visible = True
                    form.OkButton.PerformClick()
-                   Assert.False(form.SwatchPanel.Visible)
+                   Assert.False(form.ViewOptionsPanel.Visible)
                End Sub)
     End Sub
 
