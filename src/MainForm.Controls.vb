@@ -25,13 +25,13 @@ Partial Public Class MainForm
     Friend WithEvents TargetFontCombo As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents FirstSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SecondSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents LayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents FileListLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents SavedPathHeader As System.Windows.Forms.ColumnHeader
     Friend WithEvents AddFontButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents MaintainFormattingCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents AddFolderToolButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TypingErrorCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents MainSplitContainer As System.Windows.Forms.SplitContainer
+    Friend WithEvents FontListSplitter As System.Windows.Forms.SplitContainer
     Friend WithEvents FontList As System.Windows.Forms.ListBox
     Friend WithEvents ThirdSeparator As ToolStripSeparator
     Friend WithEvents HeaderPanel As Panel

@@ -68,17 +68,17 @@ Partial Class MainForm
         Me.ConvertWorker = New BackgroundWorker()
         Me.WindowLayout = New TableLayoutPanel()
         Me.DetailSplitter = New SplitContainer()
-        Me.ButtonLayout = New TableLayoutPanel()
+        Me.FilesSectionLayout = New TableLayoutPanel()
         Me.HeaderLabel = New Label()
-        Me.MainSplitter = New SplitContainer()
-        Me.LayoutPanel = New TableLayoutPanel()
+        Me.FileListSplitter = New SplitContainer()
+        Me.FileListLayout = New TableLayoutPanel()
         Me.FileList = New ListView()
         Me.FileNameColumn = New ColumnHeader()
         Me.FilePathColumn = New ColumnHeader()
         Me.WordCountColumn = New ColumnHeader()
         Me.StatusColumn = New ColumnHeader()
         Me.SavedPathHeader = New ColumnHeader()
-        Me.LeftPanel = New Panel()
+        Me.FileButtonsPanel = New Panel()
         Me.FileButtonLayout = New TableLayoutPanel()
         Me.ClearListButton = New Button()
         Me.RemoveSelectedButton = New Button()
@@ -105,7 +105,7 @@ Partial Class MainForm
         Me.SourceFontsLabel = New Label()
         Me.SourceFontsLayout = New TableLayoutPanel()
         Me.InformationButton = New Button()
-        Me.MainSplitContainer = New SplitContainer()
+        Me.FontListSplitter = New SplitContainer()
         Me.FontList = New ListBox()
         Me.HeaderPanel = New Panel()
         Me.MainToolStrip = New ToolStrip()
@@ -209,21 +209,21 @@ Partial Class MainForm
         Me.DetailSplitter.Panel1.SuspendLayout()
         Me.DetailSplitter.Panel2.SuspendLayout()
         Me.DetailSplitter.SuspendLayout()
-        Me.ButtonLayout.SuspendLayout()
-        CType(Me.MainSplitter, ISupportInitialize).BeginInit()
-        Me.MainSplitter.Panel1.SuspendLayout()
-        Me.MainSplitter.Panel2.SuspendLayout()
-        Me.MainSplitter.SuspendLayout()
-        Me.LayoutPanel.SuspendLayout()
-        Me.LeftPanel.SuspendLayout()
+        Me.FilesSectionLayout.SuspendLayout()
+        CType(Me.FileListSplitter, ISupportInitialize).BeginInit()
+        Me.FileListSplitter.Panel1.SuspendLayout()
+        Me.FileListSplitter.Panel2.SuspendLayout()
+        Me.FileListSplitter.SuspendLayout()
+        Me.FileListLayout.SuspendLayout()
+        Me.FileButtonsPanel.SuspendLayout()
         Me.FileButtonLayout.SuspendLayout()
         Me.BusyPanel.SuspendLayout()
         Me.SideLayoutPanel.SuspendLayout()
         Me.OptionsLayout.SuspendLayout()
         Me.SourceFontsLayout.SuspendLayout()
-        CType(Me.MainSplitContainer, ISupportInitialize).BeginInit()
-        Me.MainSplitContainer.Panel1.SuspendLayout()
-        Me.MainSplitContainer.SuspendLayout()
+        CType(Me.FontListSplitter, ISupportInitialize).BeginInit()
+        Me.FontListSplitter.Panel1.SuspendLayout()
+        Me.FontListSplitter.SuspendLayout()
         Me.HeaderPanel.SuspendLayout()
         Me.MainToolStrip.SuspendLayout()
         Me.FolderOptionsPanel.SuspendLayout()
@@ -846,7 +846,7 @@ Partial Class MainForm
         '
         'DetailSplitter.Panel1
         '
-        Me.DetailSplitter.Panel1.Controls.Add(Me.ButtonLayout)
+        Me.DetailSplitter.Panel1.Controls.Add(Me.FilesSectionLayout)
         '
         'DetailSplitter.Panel2
         '
@@ -855,22 +855,22 @@ Partial Class MainForm
         Me.DetailSplitter.SplitterDistance = 658
         Me.DetailSplitter.TabIndex = 114
         '
-        'ButtonLayout
+        'FilesSectionLayout
         '
-        Me.ButtonLayout.ColumnCount = 1
-        Me.ButtonLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 50.0!))
-        Me.ButtonLayout.Controls.Add(Me.HeaderLabel, 0, 0)
-        Me.ButtonLayout.Controls.Add(Me.MainSplitter, 0, 1)
-        Me.ButtonLayout.Dock = DockStyle.Fill
-        Me.ButtonLayout.Location = New Point(0, 0)
-        Me.ButtonLayout.Name = StringTable.GetString642()
-        Me.ButtonLayout.RowCount = 2
-        Me.ButtonLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 6.378987!))
-        Me.ButtonLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 93.62101!))
-        Me.ButtonLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, 20.0!))
-        Me.ButtonLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, 20.0!))
-        Me.ButtonLayout.Size = New Size(658, 588)
-        Me.ButtonLayout.TabIndex = 0
+        Me.FilesSectionLayout.ColumnCount = 1
+        Me.FilesSectionLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 50.0!))
+        Me.FilesSectionLayout.Controls.Add(Me.HeaderLabel, 0, 0)
+        Me.FilesSectionLayout.Controls.Add(Me.FileListSplitter, 0, 1)
+        Me.FilesSectionLayout.Dock = DockStyle.Fill
+        Me.FilesSectionLayout.Location = New Point(0, 0)
+        Me.FilesSectionLayout.Name = StringTable.GetString642()
+        Me.FilesSectionLayout.RowCount = 2
+        Me.FilesSectionLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 6.378987!))
+        Me.FilesSectionLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 93.62101!))
+        Me.FilesSectionLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, 20.0!))
+        Me.FilesSectionLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, 20.0!))
+        Me.FilesSectionLayout.Size = New Size(658, 588)
+        Me.FilesSectionLayout.TabIndex = 0
         '
         'HeaderLabel
         '
@@ -888,38 +888,38 @@ Partial Class MainForm
         Me.HeaderLabel.Text = StringTable.GetString644()
         Me.HeaderLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'MainSplitter
+        'FileListSplitter
         '
-        Me.MainSplitter.Dock = DockStyle.Fill
-        Me.MainSplitter.Location = New Point(3, 40)
-        Me.MainSplitter.Name = StringTable.GetString645()
-        Me.MainSplitter.Orientation = Orientation.Horizontal
+        Me.FileListSplitter.Dock = DockStyle.Fill
+        Me.FileListSplitter.Location = New Point(3, 40)
+        Me.FileListSplitter.Name = StringTable.GetString645()
+        Me.FileListSplitter.Orientation = Orientation.Horizontal
         '
-        'MainSplitter.Panel1
+        'FileListSplitter.Panel1
         '
-        Me.MainSplitter.Panel1.Controls.Add(Me.LayoutPanel)
-        Me.MainSplitter.Panel1MinSize = 80
+        Me.FileListSplitter.Panel1.Controls.Add(Me.FileListLayout)
+        Me.FileListSplitter.Panel1MinSize = 80
         '
-        'MainSplitter.Panel2
+        'FileListSplitter.Panel2
         '
-        Me.MainSplitter.Panel2.Controls.Add(Me.LeftPanel)
-        Me.MainSplitter.Panel2MinSize = 20
-        Me.MainSplitter.Size = New Size(652, 545)
-        Me.MainSplitter.SplitterDistance = 497
-        Me.MainSplitter.TabIndex = 112
+        Me.FileListSplitter.Panel2.Controls.Add(Me.FileButtonsPanel)
+        Me.FileListSplitter.Panel2MinSize = 20
+        Me.FileListSplitter.Size = New Size(652, 545)
+        Me.FileListSplitter.SplitterDistance = 497
+        Me.FileListSplitter.TabIndex = 112
         '
-        'LayoutPanel
+        'FileListLayout
         '
-        Me.LayoutPanel.ColumnCount = 1
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.LayoutPanel.Controls.Add(Me.FileList, 0, 0)
-        Me.LayoutPanel.Dock = DockStyle.Fill
-        Me.LayoutPanel.Location = New Point(0, 0)
-        Me.LayoutPanel.Name = StringTable.GetString646()
-        Me.LayoutPanel.RowCount = 1
-        Me.LayoutPanel.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
-        Me.LayoutPanel.Size = New Size(652, 497)
-        Me.LayoutPanel.TabIndex = 0
+        Me.FileListLayout.ColumnCount = 1
+        Me.FileListLayout.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.FileListLayout.Controls.Add(Me.FileList, 0, 0)
+        Me.FileListLayout.Dock = DockStyle.Fill
+        Me.FileListLayout.Location = New Point(0, 0)
+        Me.FileListLayout.Name = StringTable.GetString646()
+        Me.FileListLayout.RowCount = 1
+        Me.FileListLayout.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
+        Me.FileListLayout.Size = New Size(652, 497)
+        Me.FileListLayout.TabIndex = 0
         '
         'FileList
         '
@@ -961,15 +961,15 @@ Partial Class MainForm
         Me.SavedPathHeader.Text = StringTable.GetString652()
         Me.SavedPathHeader.Width = 0
         '
-        'LeftPanel
+        'FileButtonsPanel
         '
-        Me.LeftPanel.Controls.Add(Me.FileButtonLayout)
-        Me.LeftPanel.Controls.Add(Me.BusyPanel)
-        Me.LeftPanel.Dock = DockStyle.Fill
-        Me.LeftPanel.Location = New Point(0, 0)
-        Me.LeftPanel.Name = StringTable.GetString653()
-        Me.LeftPanel.Size = New Size(652, 44)
-        Me.LeftPanel.TabIndex = 0
+        Me.FileButtonsPanel.Controls.Add(Me.FileButtonLayout)
+        Me.FileButtonsPanel.Controls.Add(Me.BusyPanel)
+        Me.FileButtonsPanel.Dock = DockStyle.Fill
+        Me.FileButtonsPanel.Location = New Point(0, 0)
+        Me.FileButtonsPanel.Name = StringTable.GetString653()
+        Me.FileButtonsPanel.Size = New Size(652, 44)
+        Me.FileButtonsPanel.TabIndex = 0
         '
         'FileButtonLayout
         '
@@ -1185,7 +1185,7 @@ Partial Class MainForm
         Me.SideLayoutPanel.Controls.Add(Me.OptionsLabel, 0, 2)
         Me.SideLayoutPanel.Controls.Add(Me.SourceFontsLabel, 0, 0)
         Me.SideLayoutPanel.Controls.Add(Me.SourceFontsLayout, 0, 4)
-        Me.SideLayoutPanel.Controls.Add(Me.MainSplitContainer, 0, 1)
+        Me.SideLayoutPanel.Controls.Add(Me.FontListSplitter, 0, 1)
         Me.SideLayoutPanel.Dock = DockStyle.Fill
         Me.SideLayoutPanel.Location = New Point(0, 0)
         Me.SideLayoutPanel.Name = StringTable.GetString675()
@@ -1354,20 +1354,20 @@ Partial Class MainForm
         Me.InformationButton.UseMnemonic = False
         Me.InformationButton.UseVisualStyleBackColor = True
         '
-        'MainSplitContainer
+        'FontListSplitter
         '
-        Me.MainSplitContainer.Dock = DockStyle.Fill
-        Me.MainSplitContainer.Location = New Point(3, 35)
-        Me.MainSplitContainer.Name = StringTable.GetString694()
-        Me.MainSplitContainer.Orientation = Orientation.Horizontal
+        Me.FontListSplitter.Dock = DockStyle.Fill
+        Me.FontListSplitter.Location = New Point(3, 35)
+        Me.FontListSplitter.Name = StringTable.GetString694()
+        Me.FontListSplitter.Orientation = Orientation.Horizontal
         '
-        'MainSplitContainer.Panel1
+        'FontListSplitter.Panel1
         '
-        Me.MainSplitContainer.Panel1.Controls.Add(Me.FontList)
-        Me.MainSplitContainer.Panel2MinSize = 0
-        Me.MainSplitContainer.Size = New Size(338, 237)
-        Me.MainSplitContainer.SplitterDistance = 208
-        Me.MainSplitContainer.TabIndex = 118
+        Me.FontListSplitter.Panel1.Controls.Add(Me.FontList)
+        Me.FontListSplitter.Panel2MinSize = 0
+        Me.FontListSplitter.Size = New Size(338, 237)
+        Me.FontListSplitter.SplitterDistance = 208
+        Me.FontListSplitter.TabIndex = 118
         '
         'FontList
         '
@@ -2261,13 +2261,13 @@ Partial Class MainForm
         Me.DetailSplitter.Panel2.ResumeLayout(False)
         CType(Me.DetailSplitter, ISupportInitialize).EndInit()
         Me.DetailSplitter.ResumeLayout(False)
-        Me.ButtonLayout.ResumeLayout(False)
-        Me.MainSplitter.Panel1.ResumeLayout(False)
-        Me.MainSplitter.Panel2.ResumeLayout(False)
-        CType(Me.MainSplitter, ISupportInitialize).EndInit()
-        Me.MainSplitter.ResumeLayout(False)
-        Me.LayoutPanel.ResumeLayout(False)
-        Me.LeftPanel.ResumeLayout(False)
+        Me.FilesSectionLayout.ResumeLayout(False)
+        Me.FileListSplitter.Panel1.ResumeLayout(False)
+        Me.FileListSplitter.Panel2.ResumeLayout(False)
+        CType(Me.FileListSplitter, ISupportInitialize).EndInit()
+        Me.FileListSplitter.ResumeLayout(False)
+        Me.FileListLayout.ResumeLayout(False)
+        Me.FileButtonsPanel.ResumeLayout(False)
         Me.FileButtonLayout.ResumeLayout(False)
         Me.BusyPanel.ResumeLayout(False)
         Me.BusyPanel.PerformLayout()
@@ -2275,9 +2275,9 @@ Partial Class MainForm
         Me.OptionsLayout.ResumeLayout(False)
         Me.OptionsLayout.PerformLayout()
         Me.SourceFontsLayout.ResumeLayout(False)
-        Me.MainSplitContainer.Panel1.ResumeLayout(False)
-        CType(Me.MainSplitContainer, ISupportInitialize).EndInit()
-        Me.MainSplitContainer.ResumeLayout(False)
+        Me.FontListSplitter.Panel1.ResumeLayout(False)
+        CType(Me.FontListSplitter, ISupportInitialize).EndInit()
+        Me.FontListSplitter.ResumeLayout(False)
         Me.HeaderPanel.ResumeLayout(False)
         Me.HeaderPanel.PerformLayout()
         Me.MainToolStrip.ResumeLayout(False)
@@ -2353,15 +2353,15 @@ Partial Class MainForm
     Friend WithEvents ConvertWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents WindowLayout As TableLayoutPanel
     Friend WithEvents DetailSplitter As SplitContainer
-    Friend ButtonLayout As TableLayoutPanel
+    Friend FilesSectionLayout As TableLayoutPanel
     Friend WithEvents HeaderLabel As Label
-    Friend MainSplitter As SplitContainer
+    Friend FileListSplitter As SplitContainer
     Friend WithEvents FileList As ListView
     Friend FileNameColumn As ColumnHeader
     Friend WithEvents FilePathColumn As ColumnHeader
     Friend WithEvents WordCountColumn As ColumnHeader
     Friend StatusColumn As ColumnHeader
-    Friend WithEvents LeftPanel As Panel
+    Friend WithEvents FileButtonsPanel As Panel
     Friend WithEvents FileButtonLayout As TableLayoutPanel
     Friend WithEvents ClearListButton As Button
     Friend WithEvents RemoveSelectedButton As Button

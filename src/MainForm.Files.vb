@@ -30,13 +30,13 @@ Partial Public Class MainForm
         MainToolStrip.Items.Add(SettingsSplitButton)
     End Sub
 
-    Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleClearListRequest(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ConfirmClearList(FileList, StringTable.GetString368())
     End Sub
 
     ''
     ' // ListView-based method
-    Public Sub ConfirmClearList(ByVal obj As ListView, ByVal msg As String)
+    Public Sub ConfirmClearList(ByVal list As ListView, ByVal msg As String)
 
         If FileList.Items.Count = 0 Then
             MsgBox(StringTable.GetString369())
