@@ -54,7 +54,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Here target is typed as Object, so a handler must cast it before use.
     ''' </summary>
-    Public Delegate Sub ItemProcessHandler(ByVal control As Object, ByVal target As Object, ByVal value As String)
+    Public Delegate Sub SetPropertyHandler(ByVal control As Object, ByVal target As Object, ByVal value As String)
 
     ''' <summary>
     ''' The ListBox is a parameter, so one handler signature can serve any list on the form.

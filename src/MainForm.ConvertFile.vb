@@ -49,7 +49,7 @@ Partial Public Class MainForm
 		_wordCount = CLng(CallByName(document, StringTable.GetString446(), CallType.Get, 0, True))
 		CallByName(document, StringTable.GetString447(), CallType.Let, False)
 
-		' List columns used here: 2 holds the character count, 3 the status text, 4 the path of
+		' List columns used here: 2 holds the word count, 3 the status text, 4 the path of
 		' the copy.
 
 			Call SetPropertyThreadSafe(FileList, _currentItem.SubItems(2), CStr(_wordCount))

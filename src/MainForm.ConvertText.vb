@@ -123,8 +123,8 @@ Partial Public Class MainForm
 
     End Sub
     ''' <summary>
-    ''' This is the same search-and-replace loop as ReplaceEachMatch, but it counts matches and shows the
-    ''' running count in the status column.
+    ''' This is the same search-and-replace loop as ReplaceEachMatch, but it counts matches and
+    ''' shows the running count in the status column.
     ''' </summary>
     Private Sub ReplaceEachMatchWithStatus(ByVal searchText As String, ByVal prefix As String, ByVal firstExpression As String, ByVal middleText As String, ByVal lastExpression As String, ByVal selection As Object)
         Dim matchCount As Double
@@ -198,10 +198,10 @@ Partial Public Class MainForm
                     NewLateBinding.LateCall(selection, Nothing, Resources.StringTable.GetString474(), New Object() {0}, New String() {Resources.StringTable.GetString536()}, Nothing, Nothing, True)
                 End If
                 If .Found = True Then
-                    ' Each match swaps the current marker in firstExpression and lastExpression for the matched text
-                    ' wrapped in GetString114. That wrapped text then becomes the marker, so the
-                    ' next match overwrites the previous match's text. The marker starts as
-                    ' GetString534.
+                    ' Each match swaps the current marker in firstExpression and lastExpression
+                    ' for the matched text wrapped in GetString114. That wrapped text then becomes
+                    ' the marker, so the next match overwrites the previous match's text. The
+                    ' marker starts as GetString534.
                     firstExpression = Replace(firstExpression, marker, Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114())
                     lastExpression = Replace(lastExpression, marker, Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114())
                     marker = Resources.StringTable.GetString114() & matchedText & Resources.StringTable.GetString114()

@@ -82,7 +82,7 @@ Partial Public Class MainForm
         ' The Boolean read by name decides whether to marshal. The re-entry through Invoke must
         ' see it False and take the Else branch, or the call would recurse.
         If CallByName(ctl, StringTable.GetString371(), CallType.Get) Then
-            Dim handler As New ItemProcessHandler(AddressOf SetPropertyThreadSafe)
+            Dim handler As New SetPropertyHandler(AddressOf SetPropertyThreadSafe)
             Me.Invoke(handler, ctl, target, value)
         Else
             CallByName(target, StringTable.GetString372(), CallType.Let, value)

@@ -10,8 +10,8 @@ Partial Public Class MainForm
         Try
             If _wordApplication Is Nothing = False Then
                 ' The nine properties of the returned object are set to True before the method
-                ' call on _wordApplication. Any COM failure is swallowed, so this can be called when the
-                ' object is already gone.
+                ' call on _wordApplication. Any COM failure is swallowed, so this can be called
+                ' when the object is already gone.
                 Dim options As Object = CallByName(_wordApplication, Resources.StringTable.GetString428(), CallType.Get)
                 CallByName(options, Resources.StringTable.GetString429(), CallType.Let, True)
                 CallByName(options, Resources.StringTable.GetString430(), CallType.Let, True)
@@ -62,7 +62,7 @@ Partial Public Class MainForm
         If PatternCheck.Checked = True Then
             AllWordFilesCheck.Checked = False
             WordDocumentsCheck.Checked = False
-            ' The format combo is usable only while PatternCheck is ticked.
+            ' The pattern combo is usable only while PatternCheck is ticked.
             PatternCombo.Enabled = True
         Else
             PatternCombo.Enabled = False
